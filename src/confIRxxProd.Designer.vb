@@ -1,0 +1,142 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class confIRxxProd
+    Inherits Renriren.Controls.ConfigSection
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.tlpConfig = New Renriren.Controls.TableLayoutPanel()
+        Me.lblDate = New Renriren.Controls.Label()
+        Me.lblSerial = New Renriren.Controls.Label()
+        Me.txtSerial = New Renriren.Controls.TextBox()
+        Me.txtDate = New Renriren.Controls.TextBox()
+        Me.tlpConfig.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'tlpConfig
+        '
+        Me.tlpConfig.AutoSize = True
+        Me.tlpConfig.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.tlpConfig.ColumnCount = 2
+        Me.tlpConfig.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 200.0!))
+        Me.tlpConfig.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 150.0!))
+        Me.tlpConfig.Controls.Add(Me.lblDate, 0, 1)
+        Me.tlpConfig.Controls.Add(Me.lblSerial, 0, 0)
+        Me.tlpConfig.Controls.Add(Me.txtSerial, 1, 0)
+        Me.tlpConfig.Controls.Add(Me.txtDate, 1, 1)
+        Me.tlpConfig.Font = New System.Drawing.Font("Segoe UI", 8.0!)
+        Me.tlpConfig.Location = New System.Drawing.Point(160, 10)
+        Me.tlpConfig.Name = "tlpConfig"
+        Me.tlpConfig.Padding = New System.Windows.Forms.Padding(10, 0, 10, 0)
+        Me.tlpConfig.RowCount = 2
+        Me.tlpConfig.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.tlpConfig.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.tlpConfig.Size = New System.Drawing.Size(370, 56)
+        Me.tlpConfig.TabIndex = 0
+        '
+        'lblDate
+        '
+        Me.lblDate.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.lblDate.AutoSize = True
+        Me.lblDate.Identifier = "DateOfManufacture"
+        Me.lblDate.LicenseAction = Renriren.Controls.LicenseManager.LicenseAction.ViewEdit
+        Me.lblDate.LicenseType = Renriren.Controls.LicenseManager.LicenseType.SharedConfig
+        Me.lblDate.Location = New System.Drawing.Point(93, 35)
+        Me.lblDate.Name = "lblDate"
+        Me.lblDate.OverrideColor = True
+        Me.lblDate.Prefix = Nothing
+        Me.lblDate.Size = New System.Drawing.Size(114, 13)
+        Me.lblDate.Suffix = Nothing
+        Me.lblDate.TabIndex = 1
+        Me.lblDate.Text = "Date of Manufacture"
+        '
+        'lblSerial
+        '
+        Me.lblSerial.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.lblSerial.AutoSize = True
+        Me.lblSerial.Identifier = "SerialNumber"
+        Me.lblSerial.LicenseAction = Renriren.Controls.LicenseManager.LicenseAction.ViewEdit
+        Me.lblSerial.LicenseType = Renriren.Controls.LicenseManager.LicenseType.SharedConfig
+        Me.lblSerial.Location = New System.Drawing.Point(128, 7)
+        Me.lblSerial.Name = "lblSerial"
+        Me.lblSerial.OverrideColor = True
+        Me.lblSerial.Prefix = Nothing
+        Me.lblSerial.Size = New System.Drawing.Size(79, 13)
+        Me.lblSerial.Suffix = Nothing
+        Me.lblSerial.TabIndex = 0
+        Me.lblSerial.Text = "Serial Number"
+        '
+        'txtSerial
+        '
+        Me.txtSerial.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.txtSerial.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtSerial.Identifier = Nothing
+        Me.txtSerial.IsChanged = False
+        Me.txtSerial.IsError = False
+        Me.txtSerial.IsReadOnly = False
+        Me.txtSerial.LicenseAction = Renriren.Controls.LicenseManager.LicenseAction.Edit
+        Me.txtSerial.LicenseType = Renriren.Controls.LicenseManager.LicenseType.Admin
+        Me.txtSerial.Location = New System.Drawing.Point(213, 3)
+        Me.txtSerial.MaxLength = 16
+        Me.txtSerial.Name = "txtSerial"
+        Me.txtSerial.Prefix = Nothing
+        Me.txtSerial.Size = New System.Drawing.Size(144, 22)
+        Me.txtSerial.Suffix = Nothing
+        Me.txtSerial.TabIndex = 4
+        '
+        'txtDate
+        '
+        Me.txtDate.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.txtDate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtDate.Identifier = Nothing
+        Me.txtDate.IsChanged = False
+        Me.txtDate.IsError = False
+        Me.txtDate.IsReadOnly = False
+        Me.txtDate.LicenseAction = Renriren.Controls.LicenseManager.LicenseAction.Edit
+        Me.txtDate.LicenseType = Renriren.Controls.LicenseManager.LicenseType.Admin
+        Me.txtDate.Location = New System.Drawing.Point(213, 31)
+        Me.txtDate.MaxLength = 8
+        Me.txtDate.Name = "txtDate"
+        Me.txtDate.Prefix = Nothing
+        Me.txtDate.Size = New System.Drawing.Size(144, 22)
+        Me.txtDate.Suffix = Nothing
+        Me.txtDate.TabIndex = 5
+        '
+        'confIRxxProd
+        '
+        Me.Controls.Add(Me.tlpConfig)
+        Me.Font = New System.Drawing.Font("Segoe UI", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.Identifier = "Production"
+        Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.Name = "confIRxxProd"
+        Me.Size = New System.Drawing.Size(817, 92)
+        Me.tlpConfig.ResumeLayout(False)
+        Me.tlpConfig.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents tlpConfig As Renriren.Controls.TableLayoutPanel
+    Friend WithEvents lblDate As Renriren.Controls.Label
+    Friend WithEvents lblSerial As Renriren.Controls.Label
+    Friend WithEvents txtSerial As Renriren.Controls.TextBox
+    Friend WithEvents txtDate As Renriren.Controls.TextBox
+End Class

@@ -1,0 +1,36 @@
+Public Class confIRxxProd
+    Inherits Renriren.Controls.ConfigSection
+
+    Private IRmax As Renriren.Device.IRxx
+    Private Config As Renriren.Device.IRxx.ConfigurationData
+
+    Public Overrides Sub Init()
+
+        MyBase.Init()
+
+        IRmax = Device
+        Config = IRmax.IRxxConfiguration
+
+        txtSerial.InitValue(IRmax.Serial)
+        ' Uses the current culture's date format, which ToDataStructure parses back with
+        ' Convert.ToDateTime.
+        txtDate.InitValue(IRmax.IRxxIdentification.DateOfManufacture.ToString)
+
+    End Sub
+
+    Public Overrides Sub ToDataStructure()
+
+        IRmax.Serial = txtSerial.Text
+        ' Text that does not parse as a date throws FormatException.
+        IRmax.IRxxIdentification.DateOfManufacture = Convert.ToDateTime(txtDate.Text)
+
+    End Sub
+
+    Public Overrides Sub LoadConfig(ByVal dev As Renriren.Device.Device)
+
+    End Sub
+
+    Public Overrides Sub ValidateData()
+
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class dlgSettings
+    Inherits Renriren.Controls.Dialog
+
+End Class

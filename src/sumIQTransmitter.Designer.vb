@@ -1,0 +1,389 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class sumIQTransmitter
+    Inherits Renriren.Controls.Page
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.tmrUpdate = New System.Windows.Forms.Timer(Me.components)
+        Me.bgwUpdate = New System.ComponentModel.BackgroundWorker()
+        Me.tlpIQ = New Renriren.Controls.TableLayoutPanel()
+        Me.tlpInfo = New Renriren.Controls.TableLayoutPanel()
+        Me.lblName = New Renriren.Controls.Label()
+        Me.lblSerial = New Renriren.Controls.Label()
+        Me.lblVersion = New Renriren.Controls.Label()
+        Me.lblDeviceSerial = New Renriren.Controls.Label()
+        Me.lblDeviceVersion = New Renriren.Controls.Label()
+        Me.tlpLeft = New System.Windows.Forms.TableLayoutPanel()
+        Me.sectTransmitter = New DetectorsPro.sumSection()
+        Me.sectDisplay = New DetectorsPro.sumSection()
+        Me.sectSensor = New DetectorsPro.sumSection()
+        Me.tlpRight = New System.Windows.Forms.TableLayoutPanel()
+        Me.sectCalBump = New DetectorsPro.sumSection()
+        Me.sectOutput = New DetectorsPro.sumSection()
+        Me.sectStatus = New DetectorsPro.sumSection()
+        Me.imgIQ = New Renriren.Controls.PictureBox()
+        Me.btnRefresh = New Renriren.Controls.Button()
+        Me.tlpIQ.SuspendLayout()
+        Me.tlpInfo.SuspendLayout()
+        Me.tlpLeft.SuspendLayout()
+        Me.tlpRight.SuspendLayout()
+        CType(Me.imgIQ, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'tmrUpdate
+        '
+        Me.tmrUpdate.Interval = 2000
+        '
+        'bgwUpdate
+        '
+        '
+        'tlpIQ
+        '
+        Me.tlpIQ.ColumnCount = 3
+        Me.tlpIQ.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        Me.tlpIQ.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
+        Me.tlpIQ.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        Me.tlpIQ.Controls.Add(Me.tlpInfo, 0, 1)
+        Me.tlpIQ.Controls.Add(Me.tlpLeft, 0, 2)
+        Me.tlpIQ.Controls.Add(Me.tlpRight, 2, 2)
+        Me.tlpIQ.Controls.Add(Me.imgIQ, 1, 2)
+        Me.tlpIQ.Controls.Add(Me.btnRefresh, 2, 3)
+        Me.tlpIQ.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tlpIQ.Location = New System.Drawing.Point(0, 0)
+        Me.tlpIQ.Name = "tlpIQ"
+        Me.tlpIQ.Padding = New System.Windows.Forms.Padding(2)
+        Me.tlpIQ.RowCount = 4
+        Me.tlpIQ.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        Me.tlpIQ.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.tlpIQ.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.tlpIQ.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        Me.tlpIQ.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
+        Me.tlpIQ.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
+        Me.tlpIQ.Size = New System.Drawing.Size(793, 517)
+        Me.tlpIQ.TabIndex = 0
+        '
+        'tlpInfo
+        '
+        Me.tlpInfo.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.tlpInfo.AutoSize = True
+        Me.tlpInfo.ColumnCount = 2
+        Me.tlpIQ.SetColumnSpan(Me.tlpInfo, 3)
+        Me.tlpInfo.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
+        Me.tlpInfo.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
+        Me.tlpInfo.Controls.Add(Me.lblName, 0, 0)
+        Me.tlpInfo.Controls.Add(Me.lblSerial, 0, 1)
+        Me.tlpInfo.Controls.Add(Me.lblVersion, 0, 2)
+        Me.tlpInfo.Controls.Add(Me.lblDeviceSerial, 1, 1)
+        Me.tlpInfo.Controls.Add(Me.lblDeviceVersion, 1, 2)
+        Me.tlpInfo.Location = New System.Drawing.Point(268, 84)
+        Me.tlpInfo.Margin = New System.Windows.Forms.Padding(10, 3, 3, 3)
+        Me.tlpInfo.Name = "tlpInfo"
+        Me.tlpInfo.RowCount = 3
+        Me.tlpInfo.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.tlpInfo.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.tlpInfo.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.tlpInfo.Size = New System.Drawing.Size(263, 87)
+        Me.tlpInfo.TabIndex = 6
+        '
+        'lblName
+        '
+        Me.lblName.AutoSize = True
+        Me.tlpInfo.SetColumnSpan(Me.lblName, 2)
+        Me.lblName.Font = New System.Drawing.Font("Segoe UI", 24.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblName.Identifier = Nothing
+        Me.lblName.LicenseAction = Renriren.Controls.LicenseManager.LicenseAction.Disable
+        Me.lblName.LicenseType = Renriren.Controls.LicenseManager.LicenseType.None
+        Me.lblName.Location = New System.Drawing.Point(3, 0)
+        Me.lblName.Name = "lblName"
+        Me.lblName.OverrideColor = True
+        Me.lblName.Prefix = Nothing
+        Me.lblName.Size = New System.Drawing.Size(257, 45)
+        Me.lblName.Suffix = Nothing
+        Me.lblName.TabIndex = 0
+        Me.lblName.Text = "[FriendlyName]"
+        '
+        'lblSerial
+        '
+        Me.lblSerial.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.lblSerial.AutoSize = True
+        Me.lblSerial.Font = New System.Drawing.Font("Segoe UI", 12.0!)
+        Me.lblSerial.Identifier = Nothing
+        Me.lblSerial.LicenseAction = Renriren.Controls.LicenseManager.LicenseAction.Disable
+        Me.lblSerial.LicenseType = Renriren.Controls.LicenseManager.LicenseType.None
+        Me.lblSerial.Location = New System.Drawing.Point(17, 45)
+        Me.lblSerial.Name = "lblSerial"
+        Me.lblSerial.OverrideColor = True
+        Me.lblSerial.Prefix = Nothing
+        Me.lblSerial.Size = New System.Drawing.Size(49, 21)
+        Me.lblSerial.Suffix = Nothing
+        Me.lblSerial.TabIndex = 1
+        Me.lblSerial.Text = "Serial"
+        '
+        'lblVersion
+        '
+        Me.lblVersion.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.lblVersion.AutoSize = True
+        Me.lblVersion.Font = New System.Drawing.Font("Segoe UI", 12.0!)
+        Me.lblVersion.Identifier = Nothing
+        Me.lblVersion.LicenseAction = Renriren.Controls.LicenseManager.LicenseAction.Disable
+        Me.lblVersion.LicenseType = Renriren.Controls.LicenseManager.LicenseType.None
+        Me.lblVersion.Location = New System.Drawing.Point(3, 66)
+        Me.lblVersion.Name = "lblVersion"
+        Me.lblVersion.OverrideColor = True
+        Me.lblVersion.Prefix = Nothing
+        Me.lblVersion.Size = New System.Drawing.Size(63, 21)
+        Me.lblVersion.Suffix = Nothing
+        Me.lblVersion.TabIndex = 2
+        Me.lblVersion.Text = "Version"
+        '
+        'lblDeviceSerial
+        '
+        Me.lblDeviceSerial.AutoSize = True
+        Me.lblDeviceSerial.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.lblDeviceSerial.Identifier = Nothing
+        Me.lblDeviceSerial.LicenseAction = Renriren.Controls.LicenseManager.LicenseAction.Disable
+        Me.lblDeviceSerial.LicenseType = Renriren.Controls.LicenseManager.LicenseType.None
+        Me.lblDeviceSerial.Location = New System.Drawing.Point(72, 45)
+        Me.lblDeviceSerial.Name = "lblDeviceSerial"
+        Me.lblDeviceSerial.OverrideColor = True
+        Me.lblDeviceSerial.Prefix = Nothing
+        Me.lblDeviceSerial.Size = New System.Drawing.Size(65, 21)
+        Me.lblDeviceSerial.Suffix = Nothing
+        Me.lblDeviceSerial.TabIndex = 3
+        Me.lblDeviceSerial.Text = "[Serial]"
+        '
+        'lblDeviceVersion
+        '
+        Me.lblDeviceVersion.AutoSize = True
+        Me.lblDeviceVersion.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.lblDeviceVersion.Identifier = Nothing
+        Me.lblDeviceVersion.LicenseAction = Renriren.Controls.LicenseManager.LicenseAction.Disable
+        Me.lblDeviceVersion.LicenseType = Renriren.Controls.LicenseManager.LicenseType.None
+        Me.lblDeviceVersion.Location = New System.Drawing.Point(72, 66)
+        Me.lblDeviceVersion.Name = "lblDeviceVersion"
+        Me.lblDeviceVersion.OverrideColor = True
+        Me.lblDeviceVersion.Prefix = Nothing
+        Me.lblDeviceVersion.Size = New System.Drawing.Size(80, 21)
+        Me.lblDeviceVersion.Suffix = Nothing
+        Me.lblDeviceVersion.TabIndex = 4
+        Me.lblDeviceVersion.Text = "[Version]"
+        '
+        'tlpLeft
+        '
+        Me.tlpLeft.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.tlpLeft.AutoSize = True
+        Me.tlpLeft.ColumnCount = 1
+        Me.tlpLeft.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.tlpLeft.Controls.Add(Me.sectTransmitter, 0, 0)
+        Me.tlpLeft.Controls.Add(Me.sectDisplay, 0, 1)
+        Me.tlpLeft.Controls.Add(Me.sectSensor, 0, 2)
+        Me.tlpLeft.Location = New System.Drawing.Point(15, 174)
+        Me.tlpLeft.Margin = New System.Windows.Forms.Padding(0)
+        Me.tlpLeft.MinimumSize = New System.Drawing.Size(265, 144)
+        Me.tlpLeft.Name = "tlpLeft"
+        Me.tlpLeft.RowCount = 3
+        Me.tlpLeft.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.tlpLeft.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.tlpLeft.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.tlpLeft.Size = New System.Drawing.Size(265, 144)
+        Me.tlpLeft.TabIndex = 13
+        '
+        'sectTransmitter
+        '
+        Me.sectTransmitter.AutoScroll = True
+        Me.sectTransmitter.AutoSize = True
+        Me.sectTransmitter.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.sectTransmitter.Identifier = Nothing
+        Me.sectTransmitter.Location = New System.Drawing.Point(3, 3)
+        Me.sectTransmitter.MinimumSize = New System.Drawing.Size(200, 0)
+        Me.sectTransmitter.Name = "sectTransmitter"
+        Me.sectTransmitter.Prefix = Nothing
+        Me.sectTransmitter.Size = New System.Drawing.Size(259, 42)
+        Me.sectTransmitter.Suffix = Nothing
+        Me.sectTransmitter.TabIndex = 8
+        '
+        'sectDisplay
+        '
+        Me.sectDisplay.AutoScroll = True
+        Me.sectDisplay.AutoSize = True
+        Me.sectDisplay.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.sectDisplay.Identifier = Nothing
+        Me.sectDisplay.Location = New System.Drawing.Point(3, 51)
+        Me.sectDisplay.MinimumSize = New System.Drawing.Size(200, 0)
+        Me.sectDisplay.Name = "sectDisplay"
+        Me.sectDisplay.Prefix = Nothing
+        Me.sectDisplay.Size = New System.Drawing.Size(259, 42)
+        Me.sectDisplay.Suffix = Nothing
+        Me.sectDisplay.TabIndex = 12
+        '
+        'sectSensor
+        '
+        Me.sectSensor.AutoScroll = True
+        Me.sectSensor.AutoSize = True
+        Me.sectSensor.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.sectSensor.Identifier = Nothing
+        Me.sectSensor.Location = New System.Drawing.Point(3, 99)
+        Me.sectSensor.MinimumSize = New System.Drawing.Size(200, 0)
+        Me.sectSensor.Name = "sectSensor"
+        Me.sectSensor.Prefix = Nothing
+        Me.sectSensor.Size = New System.Drawing.Size(259, 42)
+        Me.sectSensor.Suffix = Nothing
+        Me.sectSensor.TabIndex = 9
+        '
+        'tlpRight
+        '
+        Me.tlpRight.AutoSize = True
+        Me.tlpRight.ColumnCount = 1
+        Me.tlpRight.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.tlpRight.Controls.Add(Me.sectCalBump, 0, 0)
+        Me.tlpRight.Controls.Add(Me.sectOutput, 0, 2)
+        Me.tlpRight.Controls.Add(Me.sectStatus, 0, 1)
+        Me.tlpRight.Location = New System.Drawing.Point(512, 174)
+        Me.tlpRight.Margin = New System.Windows.Forms.Padding(0)
+        Me.tlpRight.MinimumSize = New System.Drawing.Size(265, 144)
+        Me.tlpRight.Name = "tlpRight"
+        Me.tlpRight.RowCount = 3
+        Me.tlpRight.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.tlpRight.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.tlpRight.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.tlpRight.Size = New System.Drawing.Size(265, 144)
+        Me.tlpRight.TabIndex = 14
+        '
+        'sectCalBump
+        '
+        Me.sectCalBump.AutoScroll = True
+        Me.sectCalBump.AutoSize = True
+        Me.sectCalBump.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.sectCalBump.Identifier = Nothing
+        Me.sectCalBump.Location = New System.Drawing.Point(3, 3)
+        Me.sectCalBump.MinimumSize = New System.Drawing.Size(200, 0)
+        Me.sectCalBump.Name = "sectCalBump"
+        Me.sectCalBump.Prefix = Nothing
+        Me.sectCalBump.Size = New System.Drawing.Size(259, 42)
+        Me.sectCalBump.Suffix = Nothing
+        Me.sectCalBump.TabIndex = 12
+        '
+        'sectOutput
+        '
+        Me.sectOutput.AutoScroll = True
+        Me.sectOutput.AutoSize = True
+        Me.sectOutput.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.sectOutput.Identifier = Nothing
+        Me.sectOutput.Location = New System.Drawing.Point(3, 99)
+        Me.sectOutput.MinimumSize = New System.Drawing.Size(200, 0)
+        Me.sectOutput.Name = "sectOutput"
+        Me.sectOutput.Prefix = Nothing
+        Me.sectOutput.Size = New System.Drawing.Size(259, 42)
+        Me.sectOutput.Suffix = Nothing
+        Me.sectOutput.TabIndex = 11
+        '
+        'sectStatus
+        '
+        Me.sectStatus.AutoScroll = True
+        Me.sectStatus.AutoSize = True
+        Me.sectStatus.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.sectStatus.Identifier = Nothing
+        Me.sectStatus.Location = New System.Drawing.Point(3, 51)
+        Me.sectStatus.MinimumSize = New System.Drawing.Size(200, 0)
+        Me.sectStatus.Name = "sectStatus"
+        Me.sectStatus.Prefix = Nothing
+        Me.sectStatus.Size = New System.Drawing.Size(259, 42)
+        Me.sectStatus.Suffix = Nothing
+        Me.sectStatus.TabIndex = 10
+        '
+        'imgIQ
+        '
+        Me.imgIQ.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.imgIQ.BackgroundImage = My.Resources.XgardIQ_Stainless_256
+        Me.imgIQ.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
+        Me.imgIQ.Image = Nothing
+        Me.imgIQ.Location = New System.Drawing.Point(283, 177)
+        Me.imgIQ.Name = "imgIQ"
+        Me.imgIQ.Size = New System.Drawing.Size(226, 256)
+        Me.imgIQ.SizeMode = System.Windows.Forms.PictureBoxSizeMode.CenterImage
+        Me.imgIQ.TabIndex = 7
+        Me.imgIQ.TabStop = False
+        '
+        'btnRefresh
+        '
+        Me.btnRefresh.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnRefresh.AutosizeWidthOnText = False
+        Me.btnRefresh.BackColor = System.Drawing.Color.Transparent
+        Me.btnRefresh.DialogResult = System.Windows.Forms.DialogResult.None
+        Me.btnRefresh.Flash = False
+        Me.btnRefresh.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel)
+        Me.btnRefresh.Identifier = ""
+        Me.btnRefresh.Image = Nothing
+        Me.btnRefresh.LicenseAction = Renriren.Controls.LicenseManager.LicenseAction.Disable
+        Me.btnRefresh.LicenseType = Renriren.Controls.LicenseManager.LicenseType.None
+        Me.btnRefresh.Location = New System.Drawing.Point(740, 464)
+        Me.btnRefresh.Margin = New System.Windows.Forms.Padding(3, 0, 3, 3)
+        Me.btnRefresh.MenuStyle = False
+        Me.btnRefresh.MinimumAutosizeWidth = 120
+        Me.btnRefresh.MinimumSize = New System.Drawing.Size(48, 48)
+        Me.btnRefresh.Name = "btnRefresh"
+        Me.btnRefresh.PadAutosizeWidth = 5
+        Me.btnRefresh.Prefix = Nothing
+        Me.btnRefresh.Selected = False
+        Me.btnRefresh.Size = New System.Drawing.Size(48, 48)
+        Me.btnRefresh.Suffix = Nothing
+        Me.btnRefresh.TabIndex = 15
+        Me.btnRefresh.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'sumIQTransmitter
+        '
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.Controls.Add(Me.tlpIQ)
+        Me.Name = "sumIQTransmitter"
+        Me.Size = New System.Drawing.Size(793, 517)
+        Me.tlpIQ.ResumeLayout(False)
+        Me.tlpIQ.PerformLayout()
+        Me.tlpInfo.ResumeLayout(False)
+        Me.tlpInfo.PerformLayout()
+        Me.tlpLeft.ResumeLayout(False)
+        Me.tlpLeft.PerformLayout()
+        Me.tlpRight.ResumeLayout(False)
+        Me.tlpRight.PerformLayout()
+        CType(Me.imgIQ, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents tlpIQ As Renriren.Controls.TableLayoutPanel
+    Friend WithEvents tlpInfo As Renriren.Controls.TableLayoutPanel
+    Friend WithEvents lblName As Renriren.Controls.Label
+    Friend WithEvents lblSerial As Renriren.Controls.Label
+    Friend WithEvents lblVersion As Renriren.Controls.Label
+    Friend WithEvents lblDeviceSerial As Renriren.Controls.Label
+    Friend WithEvents lblDeviceVersion As Renriren.Controls.Label
+    Friend WithEvents imgIQ As Renriren.Controls.PictureBox
+    Friend WithEvents tlpLeft As TableLayoutPanel
+    Friend WithEvents sectOutput As sumSection
+    Friend WithEvents sectTransmitter As sumSection
+    Friend WithEvents sectStatus As sumSection
+    Friend WithEvents tlpRight As TableLayoutPanel
+    Friend WithEvents sectSensor As sumSection
+    Friend WithEvents sectDisplay As sumSection
+    Friend WithEvents tmrUpdate As Timer
+    Friend WithEvents sectCalBump As sumSection
+    Friend WithEvents bgwUpdate As System.ComponentModel.BackgroundWorker
+    Protected Friend WithEvents btnRefresh As Renriren.Controls.Button
+End Class
