@@ -1,5 +1,5 @@
-Imports Crowcon.Controls
-Imports Crowcon.Device
+Imports Renriren.Controls
+Imports Renriren.Device
 
 Public Class AOutSetup
     Inherits ToolPage
@@ -46,7 +46,7 @@ Public Class AOutSetup
         If CBool(e.Result) Then
             MyBase.OnNextPage()
         Else
-            CrowconMessageBox(LoadStr("CalFailedStart"), "DEFAULT", MessageBoxButtons.OK, Nothing, False, "")
+            RenrirenMessageBox(LoadStr("CalFailedStart"), "DEFAULT", MessageBoxButtons.OK, Nothing, False, "")
         End If
     End Sub
 

@@ -83,6 +83,13 @@ Module AppGlobalsModule
 
 
     ''' <summary>
+    ''' The image as it shows on the active theme: inverted on a dark theme, as it is on a light one.
+    ''' </summary>
+    Public Function DarkImage(img As Image) As Image
+        Return If(ActiveColourTheme.IsDark, InvertImage(img), img)
+    End Function
+
+    ''' <summary>
     ''' Works on a new Bitmap built from img and returns that, leaving img unchanged.
     ''' </summary>
     Public Function GreyScaleImage(img As Image) As Image

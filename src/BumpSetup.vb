@@ -1,4 +1,4 @@
-Imports Crowcon.Device
+Imports Renriren.Device
 
 Public Class BumpSetup
 
@@ -35,7 +35,7 @@ Public Class BumpSetup
         If CBool(e.Result) Then
             Me.OnNextPage()
         Else
-            CrowconMessageBox(LoadStr("BumpFailedStart"), "DEFAULT", MessageBoxButtons.OK, Nothing, False, "")
+            RenrirenMessageBox(LoadStr("BumpFailedStart"), "DEFAULT", MessageBoxButtons.OK, Nothing, False, "")
         End If
     End Sub
 

@@ -1,4 +1,4 @@
-Imports Crowcon.Device
+Imports Renriren.Device
 
 Public Class CalibrateGas
 #Region " private members "
@@ -174,7 +174,7 @@ Public Class CalibrateGas
         If CBool(e.Result) Then
             MyBase.OnNextPage()
         Else
-            AppGlobalsModule.CrowconMessageBox(AppGlobalsModule.LoadStr("CalFailedStart"))
+            AppGlobalsModule.RenrirenMessageBox(AppGlobalsModule.LoadStr("CalFailedStart"))
         End If
 
     End Sub

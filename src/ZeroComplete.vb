@@ -1,9 +1,9 @@
-Imports Crowcon.Device
-Imports Crowcon.Controls
+Imports Renriren.Device
+Imports Renriren.Controls
 Imports System.Windows.Forms.DataVisualization.Charting
 Imports System.ComponentModel
-Imports Crowcon.MathsAddon
-Imports Crowcon.Device.IQ
+Imports Renriren.MathsAddon
+Imports Renriren.Device.IQ
 Imports System.Drawing.Text
 Imports System.Drawing.Imaging
 

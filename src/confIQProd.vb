@@ -1,4 +1,4 @@
-Imports Crowcon.Controls
+Imports Renriren.Controls
 
 Public Class confIQProd
     Inherits ConfigSection

@@ -1,4 +1,4 @@
-Imports Crowcon.Device
+Imports Renriren.Device
 Public Class confIRmaxAlarm
     Private IRmax As IRxx
     Private Config As IRxx.ConfigurationData

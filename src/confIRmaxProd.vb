@@ -1,4 +1,4 @@
-Imports Crowcon.Device
+Imports Renriren.Device
 
 Public Class confIRmaxProd
     Inherits Crowcon.Controls.ConfigSection

@@ -1,4 +1,4 @@
-Imports Crowcon.Device
+Imports Renriren.Device
 
 Public Class confIRxxAlarm
 	Public Sub New()

@@ -1,5 +1,5 @@
-Imports Crowcon.Device
-Imports Crowcon.Device.IRxx
+Imports Renriren.Device
+Imports Renriren.Device.IRxx
 
 Public Class confIRxxMisc
     Inherits Crowcon.Controls.ConfigSection

@@ -1,5 +1,5 @@
 Partial Class dlgSettings
-    Inherits Global.Crowcon.Controls.Dialog
+    Inherits Global.Renriren.Controls.Dialog
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  

@@ -1,6 +1,6 @@
-Imports Crowcon.Controls
-Imports Crowcon.Controls.ListViewEx
-Imports Crowcon.Device
+Imports Renriren.Controls
+Imports Renriren.Controls.ListViewEx
+Imports Renriren.Device
 
 Partial Public Class dlgSettings
     Inherits Crowcon.Controls.Dialog
@@ -21,7 +21,7 @@ Partial Public Class dlgSettings
         ' Checks run in this order and the first failure stops the save. That tab is selected, its
         ' control gets focus, and no setting is written until every check passes.
         If Not IO.Directory.Exists(txtOutput.Text) Then
-            CrowconMessageBox(Me, "The selected output folder does not exist.", "Information", MessageBoxButtons.OK, My.Resources.ic_warning_amber_18dp, False, "")
+            RenrirenMessageBox(Me, "The selected output folder does not exist.", "Information", MessageBoxButtons.OK, My.Resources.ic_warning_amber_18dp, False, "")
             tcSettings.SelectedIndex = 0
             txtOutput.Focus()
             Return
@@ -30,14 +30,14 @@ Partial Public Class dlgSettings
         ' A port list is needed only when not scanning all ports. "And" evaluates both sides,
         ' which is harmless here.
         If Not chkAllCOM.Checked And lstCOMPorts.CheckedItems.Count = 0 Then
-            CrowconMessageBox(Me, "No COM ports selected for scan.", "Information", MessageBoxButtons.OK, My.Resources.ic_warning_amber_18dp, False, "")
+            RenrirenMessageBox(Me, "No COM ports selected for scan.", "Information", MessageBoxButtons.OK, My.Resources.ic_warning_amber_18dp, False, "")
             tcSettings.SelectedIndex = 1
             lstCOMPorts.Focus()
             Return
         End If
 
         If lstBaud.CheckedItems.Count = 0 Then
-            CrowconMessageBox(Me, "No baud rates selected for scan.", "Information", MessageBoxButtons.OK, My.Resources.ic_warning_amber_18dp, False, "")
+            RenrirenMessageBox(Me, "No baud rates selected for scan.", "Information", MessageBoxButtons.OK, My.Resources.ic_warning_amber_18dp, False, "")
             tcSettings.SelectedIndex = 1
             lstBaud.Focus()
             Return
@@ -45,7 +45,7 @@ Partial Public Class dlgSettings
 
         ' Equal start and end are accepted, giving a scan of one address.
         If nudMBEnd.Value < nudMBStart.Value Then
-            CrowconMessageBox(Me, "The modbus end address is lower than the modbus start address.", "Information", MessageBoxButtons.OK, My.Resources.ic_warning_amber_18dp, False, "")
+            RenrirenMessageBox(Me, "The modbus end address is lower than the modbus start address.", "Information", MessageBoxButtons.OK, My.Resources.ic_warning_amber_18dp, False, "")
             tcSettings.SelectedIndex = 1
             nudMBEnd.Focus()
             Return
@@ -54,7 +54,7 @@ Partial Public Class dlgSettings
         ' An empty logo path is allowed. Only a non-empty path has to point to an existing file.
         If Not txtLogo.Text = "" Then
             If Not IO.File.Exists(txtLogo.Text) Then
-                CrowconMessageBox(Me, "The selected image file does not exist.", "Information", MessageBoxButtons.OK, My.Resources.ic_warning_amber_18dp, False, "")
+                RenrirenMessageBox(Me, "The selected image file does not exist.", "Information", MessageBoxButtons.OK, My.Resources.ic_warning_amber_18dp, False, "")
                 tcSettings.SelectedIndex = 4
                 txtLogo.Focus()
                 Return

@@ -1,5 +1,5 @@
-Imports Crowcon.Detector
-Imports Crowcon.Controls
+Imports Renriren.Detector
+Imports Renriren.Controls
 Imports System.Windows.Forms.VisualStyles
 Imports System.IO
 

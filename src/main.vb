@@ -1,7 +1,7 @@
 Imports System.Security.Cryptography
-Imports Crowcon.Controls
-Imports Crowcon.Controls.AppGlobals
-Imports Crowcon.Device
+Imports Renriren.Controls
+Imports Renriren.Controls.AppGlobals
+Imports Renriren.Device
 
 Public Class Main
     Inherits frmMain

@@ -1,5 +1,5 @@
 Imports System.ComponentModel
-Imports Crowcon.Controls
+Imports Renriren.Controls
 
 Partial Public Class pgIQDisplayConfiguration
     Inherits ConfigPage

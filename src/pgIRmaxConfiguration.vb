@@ -1,5 +1,5 @@
-Imports Crowcon.Controls
-Imports Crowcon.Device
+Imports Renriren.Controls
+Imports Renriren.Device
 Imports System.ComponentModel
 
 Public Class pgIRmaxConfiguration
@@ -134,27 +134,27 @@ Public Class pgIRmaxConfiguration
 
             Case -1
                 'Init failure
-                CrowconMessageBox("Init write failure", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
+                RenrirenMessageBox("Init write failure", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
 
             Case 0
                 'OK
-                CrowconMessageBox("OK", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
+                RenrirenMessageBox("OK", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
 
             Case 1
                 'Write Failure
-                CrowconMessageBox("Write Failure", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
+                RenrirenMessageBox("Write Failure", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
 
             Case 2
                 'Config Error
-                CrowconMessageBox("Config Error", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
+                RenrirenMessageBox("Config Error", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
 
             Case 3
                 'Write/Verification Failure
-                CrowconMessageBox("Write/Verification Failure", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
+                RenrirenMessageBox("Write/Verification Failure", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
 
             Case 4
                 'Gas Write Failure Failure
-                CrowconMessageBox("Gas Write Failure", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
+                RenrirenMessageBox("Gas Write Failure", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
         End Select
 
         'OK, now reload

@@ -445,7 +445,7 @@ Partial Class pgLogIQ
         btnClear.Identifier = "Clear"
         btnClear.Image = Nothing
         btnClear.LicenseAction = Crowcon.Controls.LicenseManager.LicenseAction.Yes
-        btnClear.LicenseType = Crowcon.Controls.LicenseManager.LicenseType.Crowcon
+        btnClear.LicenseType = Crowcon.Controls.LicenseManager.LicenseType.Renriren
         btnClear.Location = New Point(237, 3)
         btnClear.MenuStyle = False
         btnClear.MinimumAutosizeWidth = 20

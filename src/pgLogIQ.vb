@@ -1,9 +1,9 @@
 Imports System.ComponentModel
 Imports System.IO
 Imports System.Threading
-Imports Crowcon.Controls
-Imports Crowcon.Device
-Imports Crowcon.Device.IQ
+Imports Renriren.Controls
+Imports Renriren.Device
+Imports Renriren.Device.IQ
 
 ''' <summary>
 ''' Page for one detector's event log. Seek runs init, then a From seek, then a To seek, then
@@ -269,7 +269,7 @@ Public Class pgLogIQ
             ' Dropping the post action sends a failed init to the None branch, which re-enables
             ' the buttons instead of seeking or reading.
             PostInit = PostInitOperation.None
-            CrowconMessageBox(LoadStr("FailedReadingLogInfo"))
+            RenrirenMessageBox(LoadStr("FailedReadingLogInfo"))
         End If
 
         ' Check for a post action - do it via the ui thread
@@ -772,7 +772,7 @@ Public Class pgLogIQ
         result.AddSubItem("")
 
         ' Set visible state
-        result.Visible = LicenseManager.Type >= LicenseManager.LicenseType.Crowcon
+        result.Visible = LicenseManager.Type >= LicenseManager.LicenseType.Renriren
     End Sub
 
     ''' <summary>
@@ -790,15 +790,15 @@ Public Class pgLogIQ
             Case LOG_EVENT.STATUS_SET
                 Dim ms As MAIN_STATUS = CType(item.DataUInt32, MAIN_STATUS)
                 result.AddSubItem(LoadEStr(ms))
-                result.Visible = LicenseManager.Type >= LicenseManager.LicenseType.Crowcon
+                result.Visible = LicenseManager.Type >= LicenseManager.LicenseType.Renriren
             Case LOG_EVENT.SENSOR_STATUS
                 Dim ss As SENSOR_STATUS = CType(item.DataUInt32, SENSOR_STATUS)
                 result.AddSubItem(LoadEStr(ss))
-                result.Visible = LicenseManager.Type >= LicenseManager.LicenseType.Crowcon
+                result.Visible = LicenseManager.Type >= LicenseManager.LicenseType.Renriren
             Case LOG_EVENT.DISPLAY_STATUS
                 Dim ds As DISPLAY_STATUS = CType(item.DataUInt32, DISPLAY_STATUS)
                 result.AddSubItem(LoadEStr(ds))
-                result.Visible = LicenseManager.Type >= LicenseManager.LicenseType.Crowcon
+                result.Visible = LicenseManager.Type >= LicenseManager.LicenseType.Renriren
             Case LOG_EVENT.AGGREGATED_STATUS
                 Dim ls As AGGREGATED_STATUS = CType(item.DataUInt32, AGGREGATED_STATUS)
                 result.AddSubItem(LoadEStr(ls))
@@ -1205,7 +1205,7 @@ Public Class pgLogIQ
 
     Private Sub btnClear_Click(sender As Object, e As EventArgs) Handles btnClear.Click
         ' Confirm the clear
-        If CrowconMessageBox(LoadStr("ConfirmClearLogs"), LoadStr("Confirm"), MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
+        If RenrirenMessageBox(LoadStr("ConfirmClearLogs"), LoadStr("Confirm"), MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
         ' Ensure we are not busy
         If bgwIQClear.IsBusy = True Then Exit Sub
@@ -1260,7 +1260,7 @@ Public Class pgLogIQ
                  , LOG_EVENT.DISPLAY_STATUS _
                  , LOG_EVENT.CALIBRATION_CHECKSUM _
                  , LOG_EVENT.ANALOGUE_OUTPUT_CAL
-                res = LicenseManager.LicenseType.Crowcon
+                res = LicenseManager.LicenseType.Renriren
         End Select
         Return res
     End Function

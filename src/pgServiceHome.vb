@@ -1,4 +1,4 @@
-Imports Crowcon.Controls
+Imports Renriren.Controls
 ''' <summary>
 ''' Class represents the home page of the service wizard
 ''' </summary>

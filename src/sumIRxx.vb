@@ -1,5 +1,5 @@
-Imports Crowcon.Controls
-Imports Crowcon.Device
+Imports Renriren.Controls
+Imports Renriren.Device
 
 Public Class sumIRxx
     Inherits Page

@@ -1,5 +1,5 @@
-Imports Crowcon.Device
-Imports Crowcon.Controls
+Imports Renriren.Device
+Imports Renriren.Controls
 Imports DetectorsPro.wzdIQMain
 Imports ConfigurableConnection
 

@@ -1,4 +1,4 @@
-Imports Crowcon.Device
+Imports Renriren.Device
 
 Public Class wzdIQMain : Inherits Crowcon.Controls.ServiceWizard
 
@@ -94,7 +94,7 @@ Public Class wzdIQMain : Inherits Crowcon.Controls.ServiceWizard
         If (OldDevice IsNot Nothing AndAlso OldDevice.Serial = AppGlobalsModule.ActiveDevice.Serial) Then
             SetPage(SameDevicePage)
         ElseIf OldDevice IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(AppGlobalsModule.ActiveDevice.Serial) Then
-            AppGlobalsModule.CrowconMessageBox(AppGlobalsModule.LoadStr("AlreadyConfigured"), "DEFAULT", MessageBoxButtons.OK, Nothing, False, "")
+            AppGlobalsModule.RenrirenMessageBox(AppGlobalsModule.LoadStr("AlreadyConfigured"), "DEFAULT", MessageBoxButtons.OK, Nothing, False, "")
             SetPage(ScanPage2)
         ElseIf ExtractPage.PageResult Then
             ConfigDownloadPage.OldDevice = OldDevice
