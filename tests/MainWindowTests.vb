@@ -1,11 +1,11 @@
 Imports Renriren.Controls
 
 ''' <summary>The main window as the start creates it.</summary>
-<Collection("UI")>
 Public Class MainWindowTests
 
     <Fact>
     Public Sub StartPutsSharedPagesOnTheSideBar()
+        TestEnvironment.Fresh()
         Using main As New DetectorsPro.Main()
             Assert.IsAssignableFrom(Of DetectorsPro.pgLogging)(main.pnlSideBar.btnEventLogging.Page)
             Assert.IsAssignableFrom(Of DetectorsPro.pgServicing)(main.pnlSideBar.btnService.Page)

@@ -1,0 +1,22 @@
+Imports System.IO
+Imports Renriren.Controls
+Imports Renriren.Device
+
+' The tests share the program's globals and windows, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>Gives each test a fresh start: own settings and storage folders, the simulated devices as shipped, no licence.</summary>
+Public Module TestEnvironment
+
+    Public Sub Fresh()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "DetectorsProTests", Guid.NewGuid().ToString("N"))
+        Settings.FilePath = Path.Combine(folder, "Settings.xml")
+        ConfigurableConnection.Connection.StorageFolder = Path.Combine(folder, "Storage")
+        AppGlobals.AppSettings = Settings.Load()
+        AppGlobals.LicenseManager = New LicenseManager()
+        AppGlobals.MessageBoxAnswer = DialogResult.OK
+        AppGlobals.ActiveDevice = Nothing
+        SimulatedDevice.Reload()
+    End Sub
+
+End Module
