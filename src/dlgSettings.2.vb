@@ -55,12 +55,13 @@ Partial Public Class dlgSettings
         If Not txtLogo.Text = "" Then
             If Not IO.File.Exists(txtLogo.Text) Then
                 RenrirenMessageBox(Me, "The selected image file does not exist.", "Information", MessageBoxButtons.OK, My.Resources.ic_warning_amber_18dp, False, "")
-                tcSettings.SelectedIndex = 4
+                tcSettings.SelectedTab = tpReporting
                 txtLogo.Focus()
                 Return
             End If
         End If
 
+        AppSettings.AutoSaveLogsFolder = txtOutput.Text
         AppSettings.ScanOnStartup = chkScanOnStartup.Checked
         AppSettings.StopScanOnFirst = chkStopScan.Checked
         AppSettings.Language = cmbLanguage.Text
@@ -185,7 +186,7 @@ Partial Public Class dlgSettings
 
 
     ''' <summary>
-    ''' The reset button shows only on the tab at index 4, the same tab the logo check selects.
+    ''' The reset button shows only on the tab at index 4, the Connections tab.
     ''' </summary>
     Private Sub tcSettings_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tcSettings.SelectedIndexChanged
         If tcSettings.SelectedIndex = 4 Then

@@ -12,10 +12,10 @@ Public Module TestEnvironment
         Dim folder As String = Path.Combine(Path.GetTempPath(), "DetectorsProTests", Guid.NewGuid().ToString("N"))
         Settings.FilePath = Path.Combine(folder, "Settings.xml")
         ConfigurableConnection.Connection.StorageFolder = Path.Combine(folder, "Storage")
-        AppGlobals.AppSettings = Settings.Load()
-        AppGlobals.LicenseManager = New LicenseManager()
-        AppGlobals.MessageBoxAnswer = DialogResult.OK
-        AppGlobals.ActiveDevice = Nothing
+        Renriren.Controls.AppGlobals.AppSettings = Settings.Load()
+        Renriren.Controls.AppGlobals.LicenseManager = New LicenseManager()
+        Renriren.Controls.AppGlobals.MessageBoxAnswer = DialogResult.OK
+        Renriren.Controls.AppGlobals.ActiveDevice = Nothing
         SimulatedDevice.Reload()
     End Sub
 
