@@ -88,6 +88,7 @@ Public Class confIQMisc
 
         txtIdentification.Text = configData.Identification
         cmbZeroSuppression.SelectedIndex = configData.ZeroSuppression
+        chkFaultInhibit.Checked = (configData.FaultRelayWhenInhibit = 1)
 
         radChange(configData.ActionOnSensorChange).Checked = True
 

@@ -11,7 +11,7 @@ Public Class confIRxxAlarm
 	Public Overloads Overrides Sub Init()
 		MyBase.Init()
 
-		MyBase.InitStrings()
+		InitStrings()
 		IRmax = CType(Device, IRxx)
 		Ident = IRmax.IRxxIdentification
 		nudOnThresh1.InitValue(Ident.SensorAlarm1, 10F)

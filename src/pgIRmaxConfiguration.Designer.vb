@@ -23,7 +23,7 @@ Partial Class pgIRmaxConfiguration
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Prod = New DetectorsPro.confIRmaxProd()
-        Me.Misc = New DetectorsPro.confIRmaxMisc()
+        Me.Misc = New DetectorsPro.confIRxxMisc()
         Me.Alarm = New DetectorsPro.confIRmaxAlarm()
         Me.AOut = New DetectorsPro.confIRmaxAOut()
         Me.Comms = New DetectorsPro.confIRmaxComms()
@@ -112,7 +112,7 @@ Partial Class pgIRmaxConfiguration
 
     End Sub
     Friend WithEvents Prod As DetectorsPro.confIRmaxProd
-    Friend WithEvents Misc As DetectorsPro.confIRmaxMisc
+    Friend WithEvents Misc As DetectorsPro.confIRxxMisc
     Friend WithEvents Alarm As DetectorsPro.confIRmaxAlarm
     Friend WithEvents AOut As DetectorsPro.confIRmaxAOut
     Friend WithEvents Comms As DetectorsPro.confIRmaxComms

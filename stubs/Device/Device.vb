@@ -40,6 +40,13 @@ Namespace Renriren.Device
         Public Property BaudRate As Integer
         Public Property ModbusAddress As Integer
 
+        ''' <summary>A virtual device is a configuration held on the PC, not a unit on a port.</summary>
+        Public ReadOnly Property IsVirtual As Boolean
+            Get
+                Return Sim Is Nothing
+            End Get
+        End Property
+
         ''' <summary>True when the simulated unit answers on its port.</summary>
         Public ReadOnly Property IsConnected As Boolean
             Get
@@ -53,13 +60,6 @@ Namespace Renriren.Device
         Inherits CommsObject
 
         Public MustOverride ReadOnly Property Type As DeviceType
-
-        ''' <summary>A virtual device is a configuration held on the PC, not a unit on a port.</summary>
-        Public ReadOnly Property IsVirtual As Boolean
-            Get
-                Return Sim Is Nothing
-            End Get
-        End Property
 
         Public Property Serial As String
             Get

@@ -320,16 +320,19 @@ Namespace Renriren.Device
 
         ''' <summary>A virtual T stored under name; with a source it starts as a copy of that device's values.</summary>
         Public Function GetDevice(Of T As {Device, New})(name As String, source As Device) As T
-            Dim dev As New T With {.StoreName = name}
-            If source IsNot Nothing Then
-                Dim values As Dictionary(Of String, Object) = If(source.Sim IsNot Nothing, source.Sim.Values, source.StoredValues)
-                SyncLock values
-                    For Each kv As KeyValuePair(Of String, Object) In values
-                        dev.StoredValues(kv.Key) = kv.Value
-                    Next
-                End SyncLock
-                If dev.Configuration IsNot Nothing AndAlso source.Configuration IsNot Nothing Then dev.Configuration.CopyFrom(source.Configuration)
-            End If
+            Return DirectCast(Make(New T, name, source), T)
+        End Function
+
+        Friend Function Make(dev As Device, name As String, source As Device) As Device
+            dev.StoreName = name
+            If source Is Nothing Then Return dev
+            Dim values As Dictionary(Of String, Object) = If(source.Sim IsNot Nothing, source.Sim.Values, source.StoredValues)
+            SyncLock values
+                For Each kv As KeyValuePair(Of String, Object) In values
+                    dev.StoredValues(kv.Key) = kv.Value
+                Next
+            End SyncLock
+            If dev.Configuration IsNot Nothing AndAlso source.Configuration IsNot Nothing Then dev.Configuration.CopyFrom(source.Configuration)
             Return dev
         End Function
 
