@@ -190,9 +190,12 @@ Namespace Renriren.Controls
             AddHandler lbl.Click, Sub() If Enabled Then Checked = True
         End Sub
 
+        ''' <summary>A click checks the button (Mono's base flips a button that does not check itself).</summary>
         Protected Overrides Sub OnClick(e As EventArgs)
-            If Not Checked Then Checked = True
+            Dim was As Boolean = Checked, wasChanged As Boolean = IsChanged
             MyBase.OnClick(e)
+            Checked = True
+            If was Then IsChanged = wasChanged
         End Sub
 
         Protected Overrides Sub OnCheckedChanged(e As EventArgs)

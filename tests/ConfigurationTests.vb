@@ -1,0 +1,224 @@
+Imports System.IO
+Imports System.Threading
+Imports Renriren.Controls
+Imports Renriren.Device
+
+''' <summary>The configuration page as the main window opens it for the simulated detectors.</summary>
+Public Class ConfigurationTests
+
+    ''' <summary>Runs the message loop until done holds (the page's reads end on it).</summary>
+    Private Shared Sub WaitFor(done As Func(Of Boolean))
+        Dim limit As Date = Date.Now.AddSeconds(20)
+        While Not done()
+            If Date.Now > limit Then Throw New TimeoutException()
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>Shows the window, scans, selects the device of class cls and opens its configuration.</summary>
+    Private Shared Function Open(main As DetectorsPro.Main, cls As String) As DetectorsPro.pgConfiguration
+        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        main.Show()
+        main.Scan()
+        main.SetActiveDevice(main.pnlSideBar.Devices.First(Function(d) d.GetType().Name = cls))
+        main.pnlSideBar.btnConfiguration.PerformClick()
+        Dim page As DetectorsPro.pgConfiguration = DirectCast(main.ActivePage, DetectorsPro.pgConfiguration)
+        WaitFor(Function() page.ActiveConfigPage.Enabled)
+        Return page
+    End Function
+
+    ''' <summary>Clicks a page button and waits for the re-read the page starts after it.</summary>
+    Private Shared Sub ClickAndWait(page As DetectorsPro.pgConfiguration, button As Button)
+        button.PerformClick()
+        WaitFor(Function() page.ActiveConfigPage.Enabled)
+    End Sub
+
+    Private Shared Function Unit(cls As String) As SimulatedDevice
+        Return SimulatedDevice.All.First(Function(s) s.DeviceClass.Name = cls)
+    End Function
+
+    <Fact>
+    Public Sub OpenShowsWhatEachDeviceHolds()
+        TestEnvironment.Fresh()
+        Unit("IQ").SetValue("Identification", "Tank 4")
+        Unit("IQ").SetValue("Alarm1OnThreshold", 15)
+        Unit("IRxx").SetValue("SensorAlarm1", 12)
+        Unit("IRxx").SetValue("MBDelay", 80)
+        Using main As New DetectorsPro.Main()
+            Dim page = Open(main, "IQ")
+            Dim iq = Assert.IsType(Of DetectorsPro.pgIQConfiguration)(page.ActiveConfigPage)
+            Assert.Equal("Tank 4", iq.Misc.txtIdentification.Text)
+            Assert.Equal("Methane", iq.Misc.txtName1.Text)
+            Assert.Equal(15D, iq.Alarm.nudOnThresh1.Value)
+            Assert.Equal("IQ-100234", iq.Prod.txtSerial.Text)
+            Assert.True(page.btnSaveCopy.Visible)
+
+            page = Open(main, "IRxx")
+            Dim ir = Assert.IsType(Of DetectorsPro.pgIRxxConfiguration)(page.ActiveConfigPage)
+            Assert.Equal(12D, ir.Alarm.nudOnThresh1.Value)
+            Assert.Equal(80D, ir.Comms.nudDelay.Value)
+            Assert.Equal("Propane", ir.Misc.txtName1.Text)
+            Assert.False(ir.Misc.IsChanged Or ir.AOut.IsChanged Or ir.Alarm.IsChanged Or ir.Comms.IsChanged)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WriteSetsTheClockAndTheChangedSectionsThenReadsBack()
+        TestEnvironment.Fresh()
+        Using main As New DetectorsPro.Main()
+            Dim page = Open(main, "IQ")
+            Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
+            iq.Misc.txtIdentification.Text = "Line 7"
+            iq.Alarm.nudOnThresh1.Value = 30
+            iq.Time.dtpTime.Value = Date.Now.AddHours(1)
+            ClickAndWait(page, page.btnWrite)
+
+            Assert.Equal("The configuration was written.", Renriren.Controls.AppGlobals.LastMessage)
+            Assert.Equal("Line 7", Unit("IQ").GetValue("Identification"))
+            Assert.Equal(30.0F, CSng(Unit("IQ").GetValue("Alarm1OnThreshold")))
+            Assert.InRange(CDbl(Unit("IQ").GetValue("ClockOffset")), 3590, 3610)
+            Assert.False(iq.Misc.IsChanged)
+            Assert.Equal("Line 7", iq.Misc.txtIdentification.Text)
+            main.Scan()
+            Dim again As IQ = main.pnlSideBar.Devices.OfType(Of IQ)().First()
+            Assert.True(again.IQConfiguration.ReadFromDevice())
+            Assert.Equal("Line 7", again.IQConfiguration.Identification)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SavedCopyLoadsBackToBeWritten()
+        TestEnvironment.Fresh()
+        Unit("IQ").SetValue("Identification", "Copy A")
+        Unit("IQ").SetValue("FaultRelayWhenInhibit", 1)
+        Using main As New DetectorsPro.Main()
+            Dim page = Open(main, "IQ")
+            Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
+            page.txtCopyName.Text = "Plant A"
+            page.btnSaveCopy.PerformClick()
+            Assert.True(File.Exists(Path.Combine(ConfigurableConnection.Connection.StorageFolder, "Configurations", "IQ", "Plant A.xml")))
+
+            iq.Misc.txtIdentification.Text = "Other"
+            iq.Misc.chkFaultInhibit.Checked = False
+            ClickAndWait(page, page.btnWrite)
+            Assert.Equal(0US, CUShort(Unit("IQ").GetValue("FaultRelayWhenInhibit")))
+
+            page.cmbCopies.SelectedItem = "Plant A"
+            page.btnLoad.PerformClick()
+            Assert.Equal("Copy A", iq.Misc.txtIdentification.Text)
+            Assert.True(iq.Misc.chkFaultInhibit.Checked)
+            ClickAndWait(page, page.btnWrite)
+            Assert.Equal("Copy A", Unit("IQ").GetValue("Identification"))
+            Assert.Equal(1US, CUShort(Unit("IQ").GetValue("FaultRelayWhenInhibit")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DefaultsFillTheIRPanelUntilWritten()
+        TestEnvironment.Fresh()
+        Unit("IRxx").SetValue("MBDelay", 80)
+        Using main As New DetectorsPro.Main()
+            Dim page = Open(main, "IRxx")
+            Dim ir = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIRxxConfiguration)
+            Assert.True(page.btnDefaults.Visible)
+            page.btnDefaults.PerformClick()
+            Assert.Equal(50D, ir.Comms.nudDelay.Value)
+            Assert.Equal("Methane", ir.Misc.txtName1.Text)
+            Assert.Equal(80.0, Unit("IRxx").GetValue("MBDelay"))
+            ClickAndWait(page, page.btnWrite)
+            Assert.Equal("The configuration was written.", Renriren.Controls.AppGlobals.LastMessage)
+            Assert.Equal(50US, CUShort(Unit("IRxx").GetValue("MBDelay")))
+            Assert.Equal("Methane", Unit("IRxx").GetValue("GasName"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnchangedWriteTouchesNothingAndAFailedWriteSaysSo()
+        TestEnvironment.Fresh()
+        Using main As New DetectorsPro.Main()
+            Dim page = Open(main, "IQ")
+            Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
+            Dim before As New Dictionary(Of String, Object)(Unit("IQ").Values)
+            ClickAndWait(page, page.btnWrite)
+            Assert.Equal("The configuration was written.", Renriren.Controls.AppGlobals.LastMessage)
+            Assert.Equal(before, Unit("IQ").Values)
+
+            iq.Misc.txtIdentification.Text = "Lost"
+            Unit("IQ").Connected = False
+            ClickAndWait(page, page.btnWrite)
+            Assert.Equal("Failed: the configuration could not be written.", Renriren.Controls.AppGlobals.LastMessage)
+            Assert.False(Unit("IQ").Values.ContainsKey("Identification"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SensorSwapReadsThePageAgain()
+        TestEnvironment.Fresh()
+        Using main As New DetectorsPro.Main()
+            Dim page = Open(main, "IQ")
+            Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
+            Unit("IQ").Children.First(Function(c) c.DeviceClass Is GetType(IQSensor)).SetValue("Serial", "S-60001")
+            Unit("IQ").SetValue("Identification", "New sensor")
+            DirectCast(page.Device, IQ).IQIdentification.ReadFromDevice()
+            WaitFor(Function() iq.Misc.txtIdentification.Text = "New sensor")
+        End Using
+    End Sub
+
+    ''' <summary>Only the sections changed on screen reach the device; IR alarm levels go to the sensor.</summary>
+    <Fact>
+    Public Sub WriteSendsOnlyTheChangedSections()
+        TestEnvironment.Fresh()
+        Using main As New DetectorsPro.Main()
+            Dim page = Open(main, "IQ")
+            Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
+            Unit("IQ").SetValue("SignalRange", 50.0F)
+            iq.Misc.txtIdentification.Text = "Only this"
+            ClickAndWait(page, page.btnWrite)
+            Assert.Equal(50.0F, CSng(Unit("IQ").GetValue("SignalRange")))
+            Assert.Equal("Only this", Unit("IQ").GetValue("Identification"))
+
+            page = Open(main, "IRxx")
+            Dim ir = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIRxxConfiguration)
+            ir.Alarm.nudOnThresh1.Value = 18
+            ClickAndWait(page, page.btnWrite)
+            Assert.Equal(18.0F, CSng(Unit("IRxx").GetValue("SensorAlarm1")))
+            Assert.False(Unit("IRxx").Values.ContainsKey("MBDelay"))
+        End Using
+    End Sub
+
+    ''' <summary>A stored value the box cannot take shows the section's fallback and is not counted as an edit.</summary>
+    <Fact>
+    Public Sub OutOfRangeValuesShowTheFallback()
+        TestEnvironment.Fresh()
+        Unit("IQ").SetValue("BumpTestTime", 1000)
+        Unit("IRxx").SetValue("FaultLevel", 9)
+        Using main As New DetectorsPro.Main()
+            Dim iq = DirectCast(Open(main, "IQ").ActiveConfigPage, DetectorsPro.pgIQConfiguration)
+            Assert.Equal(30D, iq.Cal.nudBumpTime.Value)
+            Assert.False(iq.Cal.IsChanged)
+            Dim ir = DirectCast(Open(main, "IRxx").ActiveConfigPage, DetectorsPro.pgIRxxConfiguration)
+            Assert.Equal(1D, ir.AOut.nudFault.Value)
+            Assert.Equal(0D, ir.AOut.nudLower.Minimum)
+        End Using
+    End Sub
+
+    ''' <summary>Several radio groups share one table: choosing in one leaves the others as they were.</summary>
+    <Fact>
+    Public Sub RadioGroupsInOneTableStayApart()
+        TestEnvironment.Fresh()
+        Unit("IQ").SetValue("FaultLevel", 2)
+        Using main As New DetectorsPro.Main()
+            Dim page = Open(main, "IQ")
+            Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
+            iq.AOut.radWarn2.PerformClick()
+            Assert.True(iq.AOut.radWarn2.Checked)
+            Assert.True(iq.AOut.radFault3.Checked)
+            Assert.False(iq.AOut.radWarn1.Checked)
+            ClickAndWait(page, page.btnWrite)
+            Assert.Equal(1US, CUShort(Unit("IQ").GetValue("WarningLevel")))
+            Assert.Equal(2US, CUShort(Unit("IQ").GetValue("FaultLevel")))
+        End Using
+    End Sub
+
+End Class
