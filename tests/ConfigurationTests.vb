@@ -20,7 +20,7 @@ Public Class ConfigurationTests
     Private Shared Function Open(main As DetectorsPro.Main, cls As String) As DetectorsPro.pgConfiguration
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         main.Show()
-        main.Scan()
+        If Not main.pnlSideBar.Devices.Any(Function(d) d.GetType().Name = cls) Then main.Scan()
         main.SetActiveDevice(main.pnlSideBar.Devices.First(Function(d) d.GetType().Name = cls))
         main.pnlSideBar.btnConfiguration.PerformClick()
         Dim page As DetectorsPro.pgConfiguration = DirectCast(main.ActivePage, DetectorsPro.pgConfiguration)
@@ -63,28 +63,60 @@ Public Class ConfigurationTests
         End Using
     End Sub
 
+    ''' <summary>A detector's parts (listed from the licence tiers up) open their own panels, without stored copies.</summary>
     <Fact>
-    Public Sub WriteSetsTheClockAndTheChangedSectionsThenReadsBack()
+    Public Sub PartsOpenTheirOwnPanels()
         TestEnvironment.Fresh()
+        Renriren.Controls.AppGlobals.LicenseManager.Type = LicenseManager.LicenseType.Factory
         Using main As New DetectorsPro.Main()
-            Dim page = Open(main, "IQ")
-            Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
-            iq.Misc.txtIdentification.Text = "Line 7"
-            iq.Alarm.nudOnThresh1.Value = 30
-            iq.Time.dtpTime.Value = Date.Now.AddHours(1)
-            ClickAndWait(page, page.btnWrite)
+            Open(main, "IQ")
+            Dim page = Open(main, "IQSensor")
+            Assert.Equal("S-55821", Assert.IsType(Of DetectorsPro.pgIQSensorConfiguration)(page.ActiveConfigPage).Prod.txtSerial.Text)
+            Assert.False(page.btnSaveCopy.Visible)
+            page = Open(main, "IQDisplay")
+            Assert.Equal("D-20417", Assert.IsType(Of DetectorsPro.pgIQDisplayConfiguration)(page.ActiveConfigPage).Prod.txtSerial.Text)
 
+            Open(main, "IRxx")
+            page = Open(main, "IRmaxIModule")
+            Dim imod = Assert.IsType(Of DetectorsPro.pgIrmaxIModuleConfiguration)(page.ActiveConfigPage)
+            Assert.Equal("IM-30118", imod.Prod.txtModuleSerial.Text)
+            imod.Prod.txtSerial.Text = "SS-1"
+            ClickAndWait(page, page.btnWrite)
             Assert.Equal("The configuration was written.", Renriren.Controls.AppGlobals.LastMessage)
-            Assert.Equal("Line 7", Unit("IQ").GetValue("Identification"))
-            Assert.Equal(30.0F, CSng(Unit("IQ").GetValue("Alarm1OnThreshold")))
-            Assert.InRange(CDbl(Unit("IQ").GetValue("ClockOffset")), 3590, 3610)
-            Assert.False(iq.Misc.IsChanged)
-            Assert.Equal("Line 7", iq.Misc.txtIdentification.Text)
-            main.Scan()
-            Dim again As IQ = main.pnlSideBar.Devices.OfType(Of IQ)().First()
-            Assert.True(again.IQConfiguration.ReadFromDevice())
-            Assert.Equal("Line 7", again.IQConfiguration.Identification)
+            Assert.Equal("SS-1", Unit("IRxx").Children(0).GetValue("SensorSerialNumber"))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub WriteSetsClockSectionsAndLanguageThenReadsBack()
+        TestEnvironment.Fresh()
+        Dim french As String = Path.Combine(Language.Folder, "French.xml")
+        File.WriteAllText(french, "<Language />")
+        Try
+            Using main As New DetectorsPro.Main()
+                Dim page = Open(main, "IQ")
+                Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
+                iq.Misc.txtIdentification.Text = "Line 7"
+                iq.Alarm.nudOnThresh1.Value = 30
+                iq.Time.dtpTime.Value = Date.Now.AddHours(1)
+                iq.Lang.cmbLanguage.SelectedItem = "French"
+                ClickAndWait(page, page.btnWrite)
+
+                Assert.Equal("The configuration was written.", Renriren.Controls.AppGlobals.LastMessage)
+                Assert.Equal("Line 7", Unit("IQ").GetValue("Identification"))
+                Assert.Equal(30.0F, CSng(Unit("IQ").GetValue("Alarm1OnThreshold")))
+                Assert.InRange(CDbl(Unit("IQ").GetValue("ClockOffset")), 3590, 3610)
+                Assert.Equal("French", Unit("IQ").Children.First(Function(c) c.DeviceClass Is GetType(IQDisplay)).GetValue("Language"))
+                Assert.False(iq.Misc.IsChanged Or iq.Lang.IsChanged)
+                Assert.Equal("Line 7", iq.Misc.txtIdentification.Text)
+                main.Scan()
+                Dim again As IQ = main.pnlSideBar.Devices.OfType(Of IQ)().First()
+                Assert.True(again.IQConfiguration.ReadFromDevice())
+                Assert.Equal("Line 7", again.IQConfiguration.Identification)
+            End Using
+        Finally
+            File.Delete(french)
+        End Try
     End Sub
 
     <Fact>
