@@ -223,12 +223,21 @@ Namespace Renriren.Device
 
     Partial Public MustInherit Class Device
 
-        ''' <summary>The device's configuration block; Nothing for a device without one.</summary>
-        Public Overridable ReadOnly Property Configuration As DeviceDataObject
+        Private _configuration As DeviceDataObject
+        ''' <summary>The device's configuration block (Nothing for a device without one); another's can be given it.</summary>
+        Public Property Configuration As DeviceDataObject
             Get
-                Return Nothing
+                If _configuration Is Nothing Then _configuration = NewConfiguration()
+                Return _configuration
             End Get
+            Set(value As DeviceDataObject)
+                _configuration = value
+            End Set
         End Property
+
+        Protected Overridable Function NewConfiguration() As DeviceDataObject
+            Return Nothing
+        End Function
 
         ''' <summary>Whether copies of the configuration can be kept on the PC.</summary>
         Public Overridable ReadOnly Property AllowDBConfigurations As Boolean

@@ -48,20 +48,16 @@ Namespace Renriren.Device
             If changed Then RaiseEvent SensorChangedEvent()
         End Sub
 
-        Private _configuration As ConfigurationData
         ''' <summary>The configuration, typed; the same object as Configuration.</summary>
         Public ReadOnly Property IQConfiguration As ConfigurationData
             Get
-                If _configuration Is Nothing Then _configuration = New ConfigurationData(Me)
-                Return _configuration
+                Return DirectCast(Configuration, ConfigurationData)
             End Get
         End Property
 
-        Public Overrides ReadOnly Property Configuration As DeviceDataObject
-            Get
-                Return IQConfiguration
-            End Get
-        End Property
+        Protected Overrides Function NewConfiguration() As DeviceDataObject
+            Return New ConfigurationData(Me)
+        End Function
 
         Private _identification As IdentificationData
         Public ReadOnly Property IQIdentification As IdentificationData

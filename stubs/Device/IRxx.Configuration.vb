@@ -4,19 +4,16 @@ Namespace Renriren.Device
 
     Partial Public Class IRxx
 
-        Private _IRxxConfiguration As ConfigurationData
+        ''' <summary>The configuration, typed; the same object as Configuration.</summary>
         Public ReadOnly Property IRxxConfiguration As ConfigurationData
             Get
-                If _IRxxConfiguration Is Nothing Then _IRxxConfiguration = New ConfigurationData(Me)
-                Return _IRxxConfiguration
+                Return DirectCast(Configuration, ConfigurationData)
             End Get
         End Property
 
-        Public Overrides ReadOnly Property Configuration As DeviceDataObject
-            Get
-                Return IRxxConfiguration
-            End Get
-        End Property
+        Protected Overrides Function NewConfiguration() As DeviceDataObject
+            Return New ConfigurationData(Me)
+        End Function
 
         Private _IRxxIdentification As IdentificationData
         Public ReadOnly Property IRxxIdentification As IdentificationData

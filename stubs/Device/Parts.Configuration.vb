@@ -4,19 +4,16 @@ Namespace Renriren.Device
 
     Partial Public Class IQSensor
 
-        Private _IQSensorConfiguration As ConfigurationData
+        ''' <summary>The configuration, typed; the same object as Configuration.</summary>
         Public ReadOnly Property IQSensorConfiguration As ConfigurationData
             Get
-                If _IQSensorConfiguration Is Nothing Then _IQSensorConfiguration = New ConfigurationData(Me)
-                Return _IQSensorConfiguration
+                Return DirectCast(Configuration, ConfigurationData)
             End Get
         End Property
 
-        Public Overrides ReadOnly Property Configuration As DeviceDataObject
-            Get
-                Return IQSensorConfiguration
-            End Get
-        End Property
+        Protected Overrides Function NewConfiguration() As DeviceDataObject
+            Return New ConfigurationData(Me)
+        End Function
 
         Private _IQSensorIdentification As IdentificationData
         Public ReadOnly Property IQSensorIdentification As IdentificationData
@@ -87,19 +84,16 @@ Namespace Renriren.Device
 
     Partial Public Class IQDisplay
 
-        Private _IQDisplayConfiguration As ConfigurationData
+        ''' <summary>The configuration, typed; the same object as Configuration.</summary>
         Public ReadOnly Property IQDisplayConfiguration As ConfigurationData
             Get
-                If _IQDisplayConfiguration Is Nothing Then _IQDisplayConfiguration = New ConfigurationData(Me)
-                Return _IQDisplayConfiguration
+                Return DirectCast(Configuration, ConfigurationData)
             End Get
         End Property
 
-        Public Overrides ReadOnly Property Configuration As DeviceDataObject
-            Get
-                Return IQDisplayConfiguration
-            End Get
-        End Property
+        Protected Overrides Function NewConfiguration() As DeviceDataObject
+            Return New ConfigurationData(Me)
+        End Function
 
         Public ReadOnly Property IQLanguage As DeviceLanguage
             Get
@@ -164,19 +158,16 @@ Namespace Renriren.Device
             Normal = 5
         End Enum
 
-        Private _IRmaxIModuleConfiguration As ConfigurationData
+        ''' <summary>The configuration, typed; the same object as Configuration.</summary>
         Public ReadOnly Property IRmaxIModuleConfiguration As ConfigurationData
             Get
-                If _IRmaxIModuleConfiguration Is Nothing Then _IRmaxIModuleConfiguration = New ConfigurationData(Me)
-                Return _IRmaxIModuleConfiguration
+                Return DirectCast(Configuration, ConfigurationData)
             End Get
         End Property
 
-        Public Overrides ReadOnly Property Configuration As DeviceDataObject
-            Get
-                Return IRmaxIModuleConfiguration
-            End Get
-        End Property
+        Protected Overrides Function NewConfiguration() As DeviceDataObject
+            Return New ConfigurationData(Me)
+        End Function
 
         Private _IRmaxIModuleCharacterisation As CharacterisationData
         Public ReadOnly Property IRmaxIModuleCharacterisation As CharacterisationData
