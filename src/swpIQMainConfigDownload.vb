@@ -103,14 +103,17 @@ Public Class swpIQMainConfigDownload
         'release the Home button again
         LockHomeButton(False)
 
-        ' Next appears only once the write has ended, whether it passed or failed.
+        ' Next appears only once the write has ended; after a failure it reads Retry and writes
+        ' again.
+        PageResult = CBool(e.Result)
+        btnNext.Text = LoadStr(If(PageResult, "Next", "Retry"))
         btnNext.Visible = True
 
     End Sub
 
     '________________________________________________________________
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
-        OnNextPage()
+        If PageResult Then OnNextPage() Else Init()
     End Sub
 
 End Class

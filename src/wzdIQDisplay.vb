@@ -44,11 +44,12 @@ Public Class wzdIQDisplay
         ' one.
         OldDevice = Nothing
 
-        ' When PageResult is false the old-board scan is skipped, so OldDevice stays Nothing, the
-        ' serial check is bypassed and the download page gets Nothing.
+        ' When PageResult is false the old-board scan is skipped; a blank display board then carries
+        ' the default configuration to the download page.
         If (ExtractPage.PageResult) Then
             SetPage(ScanPage)
         Else
+            OldDevice = New IQDisplay()
             SetPage(ScanPage2)
         End If
     End Sub
