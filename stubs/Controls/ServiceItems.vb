@@ -132,10 +132,31 @@ Namespace Renriren.Controls
     End Class
 
     Partial Public Class ProgressBar
-        ''' <summary>A transparent background lets the page show through, as the designer files set.</summary>
+
+        ''' <summary>Drawn here, so a transparent background (as the designer files set) and the Text show.</summary>
         Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+            SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer, True)
         End Sub
+
+        ''' <summary>The filled part (hatched all along while spinning), a border, and the Text over them.</summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim r As Rectangle = ClientRectangle
+            If Mode = ProgressBarMode.Indeterminate Then
+                Using hatch As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.WideUpwardDiagonal, SystemColors.Highlight, Color.Transparent)
+                    e.Graphics.FillRectangle(hatch, r)
+                End Using
+            Else
+                e.Graphics.FillRectangle(SystemBrushes.Highlight, New Rectangle(r.X, r.Y, CInt(r.Width * (Value - Minimum) / Math.Max(1, Maximum - Minimum)), r.Height))
+            End If
+            e.Graphics.DrawRectangle(SystemPens.ControlDark, r.X, r.Y, r.Width - 1, r.Height - 1)
+            TextRenderer.DrawText(e.Graphics, Text, Font, r, ForeColor)
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            Invalidate()
+        End Sub
+
     End Class
 
     Partial Public Class CheckButton

@@ -70,8 +70,8 @@ Namespace Renriren.Controls
     Partial Public Class swpSerialNumber
         Inherits ServiceWizardPage
 
-        Public ReadOnly txtSerial As New System.Windows.Forms.TextBox With {.Anchor = AnchorStyles.Top, .Width = 240, .Location = New Point(40, 80)}
-        Public ReadOnly btnNext As New System.Windows.Forms.Button With {.Anchor = AnchorStyles.Top, .Width = 120, .Location = New Point(40, 120), .Enabled = False}
+        Public ReadOnly txtSerial As New System.Windows.Forms.TextBox With {.Width = 240, .Location = New Point(40, 80)}
+        Public ReadOnly btnNext As New System.Windows.Forms.Button With {.Width = 120, .Location = New Point(40, 120), .Enabled = False}
 
         Public ReadOnly Property Serial As String
             Get
