@@ -12,6 +12,14 @@ Namespace Renriren.Controls
             End Function
         End Class
 
+        ''' <summary>Owner-drawn lists draw their items' text.</summary>
+        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+            e.DrawFocusRectangle()
+            MyBase.OnDrawItem(e)
+        End Sub
+
         Public Sub AddItem(text As String, tag As Object)
             Items.Add(New TaggedItem With {.Text = text, .Tag = tag})
         End Sub

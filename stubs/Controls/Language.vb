@@ -64,7 +64,8 @@ Namespace Renriren.Controls
             Next
         End Sub
 
-        Private Shared Sub Update(ctrl As Control)
+        ''' <summary>Translates again ctrl and every control in it that has an identifier.</summary>
+        Public Shared Sub Update(ctrl As Control)
             If TypeOf ctrl Is ITranslatable Then DirectCast(ctrl, ITranslatable).Translate()
             For Each c As Control In ctrl.Controls
                 Update(c)

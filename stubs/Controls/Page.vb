@@ -21,7 +21,9 @@ Namespace Renriren.Controls
         Public Overridable Sub Deinit()
         End Sub
 
+        ''' <summary>Translates the page's controls that have an identifier.</summary>
         Public Overridable Sub InitStrings()
+            Language.Update(Me)
         End Sub
 
     End Class
@@ -56,8 +58,10 @@ Namespace Renriren.Controls
             MinimizeBox = False
         End Sub
 
+        ''' <summary>Translates the title and the controls that have an identifier.</summary>
         Public Overridable Sub InitStrings()
             Identifier = _identifier
+            Language.Update(Me)
         End Sub
 
         Protected Overrides Sub OnLoad(e As EventArgs)
