@@ -49,18 +49,10 @@ Namespace Renriren.Controls
             page.Dock = DockStyle.Fill
             If Not Controls.Contains(page) Then Controls.Add(page)
             AppGlobals.ActiveColourTheme.Apply(page)
-            Translate(page)
+            Language.Update(page)
             page.Init()
             Return True
         End Function
-
-        ''' <summary>Gives the controls with a string id their text in the active language.</summary>
-        Private Shared Sub Translate(ctrl As Control)
-            If TypeOf ctrl Is ITranslatable Then DirectCast(ctrl, ITranslatable).Translate()
-            For Each c As Control In ctrl.Controls
-                Translate(c)
-            Next
-        End Sub
 
         ''' <summary>Shows the active device again on the service page.</summary>
         Public Sub UpdateDevice()
