@@ -16,12 +16,12 @@ Public Class ConfigurationTests
         End While
     End Sub
 
-    ''' <summary>Shows the window, scans, selects the device of class cls and opens its configuration.</summary>
-    Private Shared Function Open(main As DetectorsPro.Main, cls As String) As DetectorsPro.pgConfiguration
+    ''' <summary>Shows the window, scans, selects the device with the serial and opens its configuration.</summary>
+    Private Shared Function Open(main As DetectorsPro.Main, serial As String) As DetectorsPro.pgConfiguration
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         main.Show()
-        If Not main.pnlSideBar.Devices.Any(Function(d) d.GetType().Name = cls) Then main.Scan()
-        main.SetActiveDevice(main.pnlSideBar.Devices.First(Function(d) d.GetType().Name = cls))
+        If Not main.pnlSideBar.Devices.Any(Function(d) d.Serial = serial) Then main.Scan()
+        main.SetActiveDevice(main.pnlSideBar.Devices.First(Function(d) d.Serial = serial))
         main.pnlSideBar.btnConfiguration.PerformClick()
         Dim page As DetectorsPro.pgConfiguration = DirectCast(main.ActivePage, DetectorsPro.pgConfiguration)
         WaitFor(Function() page.ActiveConfigPage.Enabled)
@@ -34,19 +34,20 @@ Public Class ConfigurationTests
         WaitFor(Function() page.ActiveConfigPage.Enabled)
     End Sub
 
-    Private Shared Function Unit(cls As String) As SimulatedDevice
-        Return SimulatedDevice.All.First(Function(s) s.DeviceClass.Name = cls)
+    ''' <summary>The simulated detector with the serial.</summary>
+    Private Shared Function Unit(serial As String) As SimulatedDevice
+        Return SimulatedDevice.All.First(Function(s) CStr(s.GetValue("Serial")) = serial)
     End Function
 
     <Fact>
     Public Sub OpenShowsWhatEachDeviceHolds()
         TestEnvironment.Fresh()
-        Unit("IQ").SetValue("Identification", "Tank 4")
-        Unit("IQ").SetValue("Alarm1OnThreshold", 15)
-        Unit("IRxx").SetValue("SensorAlarm1", 12)
-        Unit("IRxx").SetValue("MBDelay", 80)
+        Unit("IQ-100234").SetValue("Identification", "Tank 4")
+        Unit("IQ-100234").SetValue("Alarm1OnThreshold", 15)
+        Unit("IR-771502").SetValue("SensorAlarm1", 12)
+        Unit("IR-771502").SetValue("MBDelay", 80)
         Using main As New DetectorsPro.Main()
-            Dim page = Open(main, "IQ")
+            Dim page = Open(main, "IQ-100234")
             Dim iq = Assert.IsType(Of DetectorsPro.pgIQConfiguration)(page.ActiveConfigPage)
             Assert.Equal("Tank 4", iq.Misc.txtIdentification.Text)
             Assert.Equal("Methane", iq.Misc.txtName1.Text)
@@ -54,7 +55,7 @@ Public Class ConfigurationTests
             Assert.Equal("IQ-100234", iq.Prod.txtSerial.Text)
             Assert.True(page.btnSaveCopy.Visible)
 
-            page = Open(main, "IRxx")
+            page = Open(main, "IR-771502")
             Dim ir = Assert.IsType(Of DetectorsPro.pgIRxxConfiguration)(page.ActiveConfigPage)
             Assert.Equal(12D, ir.Alarm.nudOnThresh1.Value)
             Assert.Equal(80D, ir.Comms.nudDelay.Value)
@@ -69,21 +70,21 @@ Public Class ConfigurationTests
         TestEnvironment.Fresh()
         Renriren.Controls.AppGlobals.LicenseManager.Type = LicenseManager.LicenseType.Factory
         Using main As New DetectorsPro.Main()
-            Open(main, "IQ")
-            Dim page = Open(main, "IQSensor")
+            Open(main, "IQ-100234")
+            Dim page = Open(main, "S-55821")
             Assert.Equal("S-55821", Assert.IsType(Of DetectorsPro.pgIQSensorConfiguration)(page.ActiveConfigPage).Prod.txtSerial.Text)
             Assert.False(page.btnSaveCopy.Visible)
-            page = Open(main, "IQDisplay")
+            page = Open(main, "D-20417")
             Assert.Equal("D-20417", Assert.IsType(Of DetectorsPro.pgIQDisplayConfiguration)(page.ActiveConfigPage).Prod.txtSerial.Text)
 
-            Open(main, "IRxx")
-            page = Open(main, "IRmaxIModule")
+            Open(main, "IR-771502")
+            page = Open(main, "IM-30118")
             Dim imod = Assert.IsType(Of DetectorsPro.pgIrmaxIModuleConfiguration)(page.ActiveConfigPage)
             Assert.Equal("IM-30118", imod.Prod.txtModuleSerial.Text)
             imod.Prod.txtSerial.Text = "SS-1"
             ClickAndWait(page, page.btnWrite)
             Assert.Equal("The configuration was written.", Renriren.Controls.AppGlobals.LastMessage)
-            Assert.Equal("SS-1", Unit("IRxx").Children(0).GetValue("SensorSerialNumber"))
+            Assert.Equal("SS-1", Unit("IR-771502").Children(0).GetValue("SensorSerialNumber"))
         End Using
     End Sub
 
@@ -94,7 +95,7 @@ Public Class ConfigurationTests
         File.WriteAllText(french, "<Language />")
         Try
             Using main As New DetectorsPro.Main()
-                Dim page = Open(main, "IQ")
+                Dim page = Open(main, "IQ-100234")
                 Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
                 iq.Misc.txtIdentification.Text = "Line 7"
                 iq.Alarm.nudOnThresh1.Value = 30
@@ -103,10 +104,10 @@ Public Class ConfigurationTests
                 ClickAndWait(page, page.btnWrite)
 
                 Assert.Equal("The configuration was written.", Renriren.Controls.AppGlobals.LastMessage)
-                Assert.Equal("Line 7", Unit("IQ").GetValue("Identification"))
-                Assert.Equal(30.0F, CSng(Unit("IQ").GetValue("Alarm1OnThreshold")))
-                Assert.InRange(CDbl(Unit("IQ").GetValue("ClockOffset")), 3590, 3610)
-                Assert.Equal("French", Unit("IQ").Children.First(Function(c) c.DeviceClass Is GetType(IQDisplay)).GetValue("Language"))
+                Assert.Equal("Line 7", Unit("IQ-100234").GetValue("Identification"))
+                Assert.Equal(30.0F, CSng(Unit("IQ-100234").GetValue("Alarm1OnThreshold")))
+                Assert.InRange(CDbl(Unit("IQ-100234").GetValue("ClockOffset")), 3590, 3610)
+                Assert.Equal("French", Unit("IQ-100234").Children.First(Function(c) c.DeviceClass Is GetType(IQDisplay)).GetValue("Language"))
                 Assert.False(iq.Misc.IsChanged Or iq.Lang.IsChanged)
                 Assert.Equal("Line 7", iq.Misc.txtIdentification.Text)
                 main.Scan()
@@ -122,10 +123,10 @@ Public Class ConfigurationTests
     <Fact>
     Public Sub SavedCopyLoadsBackToBeWritten()
         TestEnvironment.Fresh()
-        Unit("IQ").SetValue("Identification", "Copy A")
-        Unit("IQ").SetValue("FaultRelayWhenInhibit", 1)
+        Unit("IQ-100234").SetValue("Identification", "Copy A")
+        Unit("IQ-100234").SetValue("FaultRelayWhenInhibit", 1)
         Using main As New DetectorsPro.Main()
-            Dim page = Open(main, "IQ")
+            Dim page = Open(main, "IQ-100234")
             Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
             page.txtCopyName.Text = "Plant A"
             page.btnSaveCopy.PerformClick()
@@ -134,34 +135,34 @@ Public Class ConfigurationTests
             iq.Misc.txtIdentification.Text = "Other"
             iq.Misc.chkFaultInhibit.Checked = False
             ClickAndWait(page, page.btnWrite)
-            Assert.Equal(0US, CUShort(Unit("IQ").GetValue("FaultRelayWhenInhibit")))
+            Assert.Equal(0US, CUShort(Unit("IQ-100234").GetValue("FaultRelayWhenInhibit")))
 
             page.cmbCopies.SelectedItem = "Plant A"
             page.btnLoad.PerformClick()
             Assert.Equal("Copy A", iq.Misc.txtIdentification.Text)
             Assert.True(iq.Misc.chkFaultInhibit.Checked)
             ClickAndWait(page, page.btnWrite)
-            Assert.Equal("Copy A", Unit("IQ").GetValue("Identification"))
-            Assert.Equal(1US, CUShort(Unit("IQ").GetValue("FaultRelayWhenInhibit")))
+            Assert.Equal("Copy A", Unit("IQ-100234").GetValue("Identification"))
+            Assert.Equal(1US, CUShort(Unit("IQ-100234").GetValue("FaultRelayWhenInhibit")))
         End Using
     End Sub
 
     <Fact>
     Public Sub DefaultsFillTheIRPanelUntilWritten()
         TestEnvironment.Fresh()
-        Unit("IRxx").SetValue("MBDelay", 80)
+        Unit("IR-771502").SetValue("MBDelay", 80)
         Using main As New DetectorsPro.Main()
-            Dim page = Open(main, "IRxx")
+            Dim page = Open(main, "IR-771502")
             Dim ir = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIRxxConfiguration)
             Assert.True(page.btnDefaults.Visible)
             page.btnDefaults.PerformClick()
             Assert.Equal(50D, ir.Comms.nudDelay.Value)
             Assert.Equal("Methane", ir.Misc.txtName1.Text)
-            Assert.Equal(80.0, Unit("IRxx").GetValue("MBDelay"))
+            Assert.Equal(80.0, Unit("IR-771502").GetValue("MBDelay"))
             ClickAndWait(page, page.btnWrite)
             Assert.Equal("The configuration was written.", Renriren.Controls.AppGlobals.LastMessage)
-            Assert.Equal(50US, CUShort(Unit("IRxx").GetValue("MBDelay")))
-            Assert.Equal("Methane", Unit("IRxx").GetValue("GasName"))
+            Assert.Equal(50US, CUShort(Unit("IR-771502").GetValue("MBDelay")))
+            Assert.Equal("Methane", Unit("IR-771502").GetValue("GasName"))
         End Using
     End Sub
 
@@ -169,18 +170,18 @@ Public Class ConfigurationTests
     Public Sub UnchangedWriteTouchesNothingAndAFailedWriteSaysSo()
         TestEnvironment.Fresh()
         Using main As New DetectorsPro.Main()
-            Dim page = Open(main, "IQ")
+            Dim page = Open(main, "IQ-100234")
             Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
-            Dim before As New Dictionary(Of String, Object)(Unit("IQ").Values)
+            Dim before As New Dictionary(Of String, Object)(Unit("IQ-100234").Values)
             ClickAndWait(page, page.btnWrite)
             Assert.Equal("The configuration was written.", Renriren.Controls.AppGlobals.LastMessage)
-            Assert.Equal(before, Unit("IQ").Values)
+            Assert.Equal(before, Unit("IQ-100234").Values)
 
             iq.Misc.txtIdentification.Text = "Lost"
-            Unit("IQ").Connected = False
+            Unit("IQ-100234").Connected = False
             ClickAndWait(page, page.btnWrite)
             Assert.Equal("Failed: the configuration could not be written.", Renriren.Controls.AppGlobals.LastMessage)
-            Assert.False(Unit("IQ").Values.ContainsKey("Identification"))
+            Assert.False(Unit("IQ-100234").Values.ContainsKey("Identification"))
         End Using
     End Sub
 
@@ -188,10 +189,10 @@ Public Class ConfigurationTests
     Public Sub SensorSwapReadsThePageAgain()
         TestEnvironment.Fresh()
         Using main As New DetectorsPro.Main()
-            Dim page = Open(main, "IQ")
+            Dim page = Open(main, "IQ-100234")
             Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
-            Unit("IQ").Children.First(Function(c) c.DeviceClass Is GetType(IQSensor)).SetValue("Serial", "S-60001")
-            Unit("IQ").SetValue("Identification", "New sensor")
+            Unit("IQ-100234").Children.First(Function(c) c.DeviceClass Is GetType(IQSensor)).SetValue("Serial", "S-60001")
+            Unit("IQ-100234").SetValue("Identification", "New sensor")
             DirectCast(page.Device, IQ).IQIdentification.ReadFromDevice()
             WaitFor(Function() iq.Misc.txtIdentification.Text = "New sensor")
         End Using
@@ -202,20 +203,20 @@ Public Class ConfigurationTests
     Public Sub WriteSendsOnlyTheChangedSections()
         TestEnvironment.Fresh()
         Using main As New DetectorsPro.Main()
-            Dim page = Open(main, "IQ")
+            Dim page = Open(main, "IQ-100234")
             Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
-            Unit("IQ").SetValue("SignalRange", 50.0F)
+            Unit("IQ-100234").SetValue("SignalRange", 50.0F)
             iq.Misc.txtIdentification.Text = "Only this"
             ClickAndWait(page, page.btnWrite)
-            Assert.Equal(50.0F, CSng(Unit("IQ").GetValue("SignalRange")))
-            Assert.Equal("Only this", Unit("IQ").GetValue("Identification"))
+            Assert.Equal(50.0F, CSng(Unit("IQ-100234").GetValue("SignalRange")))
+            Assert.Equal("Only this", Unit("IQ-100234").GetValue("Identification"))
 
-            page = Open(main, "IRxx")
+            page = Open(main, "IR-771502")
             Dim ir = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIRxxConfiguration)
             ir.Alarm.nudOnThresh1.Value = 18
             ClickAndWait(page, page.btnWrite)
-            Assert.Equal(18.0F, CSng(Unit("IRxx").GetValue("SensorAlarm1")))
-            Assert.False(Unit("IRxx").Values.ContainsKey("MBDelay"))
+            Assert.Equal(18.0F, CSng(Unit("IR-771502").GetValue("SensorAlarm1")))
+            Assert.False(Unit("IR-771502").Values.ContainsKey("MBDelay"))
         End Using
     End Sub
 
@@ -223,13 +224,13 @@ Public Class ConfigurationTests
     <Fact>
     Public Sub OutOfRangeValuesShowTheFallback()
         TestEnvironment.Fresh()
-        Unit("IQ").SetValue("BumpTestTime", 1000)
-        Unit("IRxx").SetValue("FaultLevel", 9)
+        Unit("IQ-100234").SetValue("BumpTestTime", 1000)
+        Unit("IR-771502").SetValue("FaultLevel", 9)
         Using main As New DetectorsPro.Main()
-            Dim iq = DirectCast(Open(main, "IQ").ActiveConfigPage, DetectorsPro.pgIQConfiguration)
+            Dim iq = DirectCast(Open(main, "IQ-100234").ActiveConfigPage, DetectorsPro.pgIQConfiguration)
             Assert.Equal(30D, iq.Cal.nudBumpTime.Value)
             Assert.False(iq.Cal.IsChanged)
-            Dim ir = DirectCast(Open(main, "IRxx").ActiveConfigPage, DetectorsPro.pgIRxxConfiguration)
+            Dim ir = DirectCast(Open(main, "IR-771502").ActiveConfigPage, DetectorsPro.pgIRxxConfiguration)
             Assert.Equal(1D, ir.AOut.nudFault.Value)
             Assert.Equal(0D, ir.AOut.nudLower.Minimum)
         End Using
@@ -239,17 +240,17 @@ Public Class ConfigurationTests
     <Fact>
     Public Sub RadioGroupsInOneTableStayApart()
         TestEnvironment.Fresh()
-        Unit("IQ").SetValue("FaultLevel", 2)
+        Unit("IQ-100234").SetValue("FaultLevel", 2)
         Using main As New DetectorsPro.Main()
-            Dim page = Open(main, "IQ")
+            Dim page = Open(main, "IQ-100234")
             Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
             iq.AOut.radWarn2.PerformClick()
             Assert.True(iq.AOut.radWarn2.Checked)
             Assert.True(iq.AOut.radFault3.Checked)
             Assert.False(iq.AOut.radWarn1.Checked)
             ClickAndWait(page, page.btnWrite)
-            Assert.Equal(1US, CUShort(Unit("IQ").GetValue("WarningLevel")))
-            Assert.Equal(2US, CUShort(Unit("IQ").GetValue("FaultLevel")))
+            Assert.Equal(1US, CUShort(Unit("IQ-100234").GetValue("WarningLevel")))
+            Assert.Equal(2US, CUShort(Unit("IQ-100234").GetValue("FaultLevel")))
         End Using
     End Sub
 

@@ -118,12 +118,6 @@ Namespace Renriren.Controls
             MyBase.OnSelectedIndexChanged(e)
         End Sub
 
-        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
-            e.DrawBackground()
-            If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
-            e.DrawFocusRectangle()
-            MyBase.OnDrawItem(e)
-        End Sub
 
     End Class
 

@@ -101,7 +101,7 @@ Namespace Renriren.Device
             End Get
         End Property
 
-        ''' <summary>Sections: 1 production, 2 language.</summary>
+        ''' <summary>Sections: 1 production, 2 display settings (language, backlight, contrast).</summary>
         Partial Public Class ConfigurationData
             Inherits DeviceDataObject
 
@@ -111,7 +111,7 @@ Namespace Renriren.Device
 
             Protected Overrides ReadOnly Property Layout As String()
                 Get
-                    Return {"", "Serial DateOfManufacture", "Language"}
+                    Return {"", "Serial DateOfManufacture", "Language Backlight Contrast"}
                 End Get
             End Property
 
