@@ -21,7 +21,7 @@ Public Class sumIRxx
 
         'Display an image for the IRxx
         If irxx.Identifier = "IRmax" Then
-            imgIRx.Image = Crowcon.Controls.AppGlobals.GetDeviceImage(Device.Type, AppGlobalsModule.ImageSize.ImageHuge, False) 'Using the Product type string, display device image
+            imgIRx.Image = Crowcon.Controls.AppGlobals.GetDeviceImage(Device.Type, Crowcon.Controls.AppGlobalsModule.ImageSize.ImageHuge, False) 'Using the Product type string, display device image
         Else
             imgIRx.Image = My.Resources.IRPlus
         End If
@@ -100,7 +100,7 @@ Public Class sumIRxx
             sectSensor.AddItem("Version", "---", False)
             sectSensor.AddItem("GasName", "---", False)
             sectSensor.AddItem("SensorRange", "---", False)
-            sectSensor.AddItem("Temperature", "---", False)
+            sectOutput.AddItem("Temperature", "---", False)
 
             sectOutput.AddItem("GasReading", "---", False)
 
@@ -111,6 +111,7 @@ Public Class sumIRxx
     Private Sub bgwUpdate_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwUpdate.RunWorkerCompleted
         ' RunWorkerCompleted runs on the UI thread, so controls are updated here rather than in
         ' DoWork, which only talks to the device.
+        UpdateHost()
         UpdateSensor()
         btnRefresh.Enabled = True
     End Sub

@@ -45,6 +45,11 @@ Namespace Renriren.Controls
             Return Renriren.Device.AppGlobals.CalcSecs(d)
         End Function
 
+        ''' <summary>A picture of the device type at the given size; dark gives it for a dark theme.</summary>
+        Public Function GetDeviceImage(type As DeviceType, size As AppGlobalsModule.ImageSize, dark As Boolean) As Image
+            Return DeviceImages.Draw(type, size, dark)
+        End Function
+
         Public Sub DoEvents()
             Application.DoEvents()
         End Sub

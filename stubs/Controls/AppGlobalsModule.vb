@@ -9,6 +9,7 @@ Namespace Renriren.Controls
             Small
             Medium
             Large
+            ImageHuge
         End Enum
 
         ''' <summary>The main window; set by frmMain when it is built.</summary>
@@ -25,6 +26,11 @@ Namespace Renriren.Controls
                 Next
             Next
             Return bm
+        End Function
+
+        ''' <summary>The text for an alarm state: 0 clear, above 0 on.</summary>
+        Public Function GetAlarmStateString(state As Integer) As String
+            Return AppGlobals.ActiveLanguage.LoadString(If(state > 0, "AlarmOn", "AlarmClear"))
         End Function
 
         ''' <summary>The name shown for a device type.</summary>

@@ -11,13 +11,13 @@ Namespace Renriren.Controls
             Inherit = 0 : Unspecified = 0 : Undefined = 0 : NotSpecified = 0 : Free = 0 : Public_Access = 0
             NoLimit = 0 : Normal = 0 : Base = 0 : Show = 0 : View = 0 : standard = 0 : ver100 = 0
             NotCommercial = 0 : Software = 0 : [Sub] = 0 : Independent = 0 : Dependent = 0 : Hidden = 0
-            [ReadOnly] = 0 : Disabled = 0 : User = 0 : BestLogic = 0 : INDI = 0 : IQ = 0 : SharedConfig = 0
+            [ReadOnly] = 0 : Disabled = 0 : User = 0 : BestLogic = 0 : INDI = 0 : IQ = 0 : SharedConfig = 0 : ID = 0
             LE = 1
             Full = 2
             Service = 3 : Period = 3
             Managers = 4 : Administrators = 4 : Administrator = 4 : Admin = 4 : Advisors = 4 : Level2Technician = 4 : PM = 4
             Engineering = 5 : Diagnostics = 5 : Config = 5 : Production = 5 : ProductionCalibration = 5
-            Zero = 5 : ZeroComplete = 5 : IR = 5 : ID = 5
+            Zero = 5 : ZeroComplete = 5 : IR = 5
             Factory = 6
             PID = 7
             Renriren = 8
