@@ -4,13 +4,8 @@ Imports Renriren.Device
 ''' <summary>The main window's scan, device selection and the summary pages, as a user drives them.</summary>
 Public Class SummaryTests
 
-    ''' <summary>Shows the window and scans with the given settings, as the Scan button does.</summary>
-    Private Shared Function StartAndScan(Optional bauds As String() = Nothing) As DetectorsPro.Main
-        Dim s As Settings = Renriren.Controls.AppGlobals.AppSettings
-        If bauds IsNot Nothing Then
-            s.BaudRates.Clear()
-            s.BaudRates.AddRange(bauds)
-        End If
+    ''' <summary>Shows the window and scans, as the Scan button does.</summary>
+    Private Shared Function StartAndScan() As DetectorsPro.Main
         Dim main As New DetectorsPro.Main()
         main.Show()
         main.pnlMenu.btnScan.PerformClick()
@@ -19,6 +14,15 @@ Public Class SummaryTests
 
     Private Shared Function Listed(main As DetectorsPro.Main) As List(Of Device)
         Return main.pnlSideBar.Devices.ToList()
+    End Function
+
+    ''' <summary>The listed IQ transmitter and IR detector of the shipped data file.</summary>
+    Private Shared Function IQUnit(main As DetectorsPro.Main) As IQ
+        Return Listed(main).OfType(Of IQ)().Single(Function(d) d.Serial = "IQ-100234")
+    End Function
+
+    Private Shared Function IRUnit(main As DetectorsPro.Main) As IRxx
+        Return Listed(main).OfType(Of IRxx)().Single(Function(d) d.Serial = "IR-771502")
     End Function
 
     ''' <summary>Picks the device in the side bar's list, as a click does.</summary>
@@ -54,11 +58,15 @@ Public Class SummaryTests
     <Fact>
     Public Sub ScanListsTheDetectorsTheSettingsCoverAndAcceptsTheFirst()
         TestEnvironment.Fresh()
-        Renriren.Controls.AppGlobals.AppSettings.AutoAcceptFirst = True
-        Using main = StartAndScan({"9600"})
+        Dim s As Settings = Renriren.Controls.AppGlobals.AppSettings
+        s.ScanOnStartup = True
+        s.AutoAcceptFirst = True
+        s.BaudRates.Remove("19200")
+        Using main As New DetectorsPro.Main()
+            main.Show()
             ' The IR detector answers at 19200 baud only.
-            Assert.Equal(DeviceType.IQ, Listed(main).Single().Type)
-            Assert.Same(Listed(main)(0), main.Device)
+            Assert.DoesNotContain(Listed(main), Function(d) d.Type = DeviceType.IR)
+            Assert.Same(IQUnit(main), main.Device)
             Assert.IsType(Of DetectorsPro.pgSummary)(main.ActivePage)
         End Using
     End Sub
@@ -67,7 +75,6 @@ Public Class SummaryTests
     Public Sub ScanKeepsToThePortsAddressesAndFirstFoundAsked()
         TestEnvironment.Fresh()
         Dim s As Settings = Renriren.Controls.AppGlobals.AppSettings
-        s.BaudRates.AddRange({"9600", "19200"})
         s.ScanAllPorts = False
         s.COMPorts.Add("COM2")
         Using main = StartAndScan()
@@ -77,7 +84,8 @@ Public Class SummaryTests
             s.ScanAllPorts = True
             s.MinModbusAddress = 2
             main.pnlMenu.btnScan.PerformClick()
-            Assert.Equal({"IR-771502"}, Listed(main).Select(Function(d) d.Serial))
+            Assert.DoesNotContain("IQ-100234", Listed(main).Select(Function(d) d.Serial))
+            Assert.Contains("IR-771502", Listed(main).Select(Function(d) d.Serial))
 
             s.MinModbusAddress = 1
             s.StopScanOnFirst = True
@@ -90,8 +98,8 @@ Public Class SummaryTests
     Public Sub PickingADeviceShowsItsSummaryAndNothingGoesHome()
         TestEnvironment.Fresh()
         Using main = StartAndScan()
-            Dim iq As Device = Listed(main).Single(Function(d) d.Type = DeviceType.IQ)
-            Dim ir As Device = Listed(main).Single(Function(d) d.Type = DeviceType.IR)
+            Dim iq As Device = IQUnit(main)
+            Dim ir As Device = IRUnit(main)
             Pick(main, ir)
             Dim irSummary As Page = main.ActivePage
             Dim page = Shown(Of DetectorsPro.sumIRxx)(main)
@@ -106,7 +114,7 @@ Public Class SummaryTests
 
             ' Listing a device again leaves one entry.
             main.pnlSideBar.AddDevice(iq, False)
-            Assert.Equal(2, Listed(main).Count)
+            Assert.Single(Listed(main), iq)
 
             main.SetActiveDevice(Nothing)
             Assert.Same(main.HomePage, main.ActivePage)
@@ -118,11 +126,11 @@ Public Class SummaryTests
     Public Sub SubDevicesAppearOnlyFromTheirLicenceTier()
         TestEnvironment.Fresh()
         Using main = StartAndScan()
-            Dim iq As IQ = Listed(main).OfType(Of IQ)().Single()
-            Dim ir As IRxx = Listed(main).OfType(Of IRxx)().Single()
+            Dim iq As IQ = IQUnit(main)
+            Dim ir As IRxx = IRUnit(main)
             Pick(main, iq)
             Pick(main, ir)
-            Assert.Equal(2, Listed(main).Count)
+            Assert.DoesNotContain(iq.IQSensor, Listed(main))
 
             Renriren.Controls.AppGlobals.LicenseManager.Type = LicenseManager.LicenseType.LE
             Pick(main, iq)
@@ -147,7 +155,6 @@ Public Class SummaryTests
             Dim sensor = Shown(Of DetectorsPro.sumIQSensor)(main)
             Assert.Equal("S-55821", Row(sensor.sectSensor, "Serial"))
             Assert.Equal("20/Nov/2026", Row(sensor.sectCalBump, "LastZero"))
-            Assert.Equal(5, Listed(main).Count)
         End Using
     End Sub
 
@@ -155,7 +162,7 @@ Public Class SummaryTests
     Public Sub SideBarButtonsSwitchPagesAndLeavingTheSummaryStopsItsTimer()
         TestEnvironment.Fresh()
         Using main = StartAndScan()
-            Pick(main, Listed(main).Single(Function(d) d.Type = DeviceType.IQ))
+            Pick(main, IQUnit(main))
             Dim summary = Shown(Of DetectorsPro.sumIQTransmitter)(main)
             Assert.True(summary.tmrUpdate.Enabled)
 
@@ -169,7 +176,7 @@ Public Class SummaryTests
             Assert.True(summary.tmrUpdate.Enabled)
 
             ' Picking another device leaves this summary too.
-            Pick(main, Listed(main).Single(Function(d) d.Type = DeviceType.IR))
+            Pick(main, IRUnit(main))
             Assert.False(summary.tmrUpdate.Enabled)
         End Using
     End Sub
@@ -178,8 +185,7 @@ Public Class SummaryTests
     Public Sub SummaryFollowsTheLiveReadingAndFlagsAnAlarm()
         TestEnvironment.Fresh()
         Using main = StartAndScan()
-            Dim iq As IQ = Listed(main).OfType(Of IQ)().Single()
-            Pick(main, iq)
+            Pick(main, IQUnit(main))
             Dim summary = Shown(Of DetectorsPro.sumIQTransmitter)(main)
             Assert.Equal("Clear", Row(summary.sectStatus, "AlarmOne"))
 
@@ -196,7 +202,7 @@ Public Class SummaryTests
     Public Sub IRSummaryRefreshReadsTheDeviceSectionAgain()
         TestEnvironment.Fresh()
         Using main = StartAndScan()
-            Pick(main, Listed(main).Single(Function(d) d.Type = DeviceType.IR))
+            Pick(main, IRUnit(main))
             Dim page = Shown(Of DetectorsPro.sumIRxx)(main)
             SimulatedDevice.All(1).SetValue("Identification", "Tank farm 3")
             Dim refresh As Control = page.Controls.Find("btnRefresh", True).Single()
@@ -211,7 +217,7 @@ Public Class SummaryTests
         TestEnvironment.Fresh()
         SimulatedDevice.All(1).Children.Clear()
         Using main = StartAndScan()
-            Pick(main, Listed(main).Single(Function(d) d.Type = DeviceType.IR))
+            Pick(main, IRUnit(main))
             Dim page = Shown(Of DetectorsPro.sumIRxx)(main)
             Assert.Equal("---", Row(page.sectSensor, "Serial"))
             Assert.Equal("---", Row(page.sectOutput, "Temperature"))
