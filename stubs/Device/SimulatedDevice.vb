@@ -74,10 +74,10 @@ Namespace Renriren.Device
             Return sim
         End Function
 
-        ''' <summary>Numbers become Double, true/false Boolean; anything else stays text.</summary>
+        ''' <summary>Numbers that read back the same become Double, true/false Boolean; anything else (such as "1.30") stays text.</summary>
         Private Shared Function ParseValue(text As String) As Object
             Dim d As Double
-            If Double.TryParse(text, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, d) Then Return d
+            If Double.TryParse(text, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, d) AndAlso d.ToString(Globalization.CultureInfo.InvariantCulture) = text Then Return d
             Dim b As Boolean
             If Boolean.TryParse(text, b) Then Return b
             Return text
