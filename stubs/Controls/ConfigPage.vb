@@ -8,6 +8,10 @@ Namespace Renriren.Controls
     Partial Public Class ConfigPage
         Inherits UserControl
 
+        Public Property Identifier As String
+        Public Property Prefix As String
+        Public Property Suffix As String
+
         Protected Progress As dlgProgress
         ''' <summary>The section IDs the running write sends.</summary>
         Protected Sections As List(Of Integer)
