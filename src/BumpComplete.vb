@@ -82,7 +82,7 @@ Public Class BumpComplete
 
         ' Requires an IQ device and a BumpDataContainer, otherwise the casts throw.
         CType(ActiveDevice, IQ).IQIdentification.ReadFromDevice()
-        CType(Container.Data, BumpDataContainer).BumpDue = CalcDate(CType(ActiveDevice, IQ).BumpDueDate)
+        CType(Container.Data, BumpDataContainer).BumpDue = Renriren.Device.AppGlobals.CalcDate(CType(ActiveDevice, IQ).BumpDueDate)
         CType(Container.Data, BumpDataContainer).Temperature = CType(ActiveDevice, IQ).IQOperational.TemperatureSensor
 
         e.Result = ActiveDevice.GetProcessValue(Container.Type)

@@ -80,7 +80,7 @@ Public Class BumpStarting
 
         ' set the bump criteria
         Select Case Container.Type
-            Case FeatureType.Bump
+            Case FeatureType.BumpTest
 
                 tag.BumpType = 0
 
@@ -94,7 +94,7 @@ Public Class BumpStarting
 
                 criteria += tag.AlarmOne.ToString(format)
 
-            Case FeatureType.SmartBump
+            Case FeatureType.BUMPTEST_SMART
 
                 tag.BumpType = 1
 
@@ -104,8 +104,8 @@ Public Class BumpStarting
 
         End Select
 
-        ' The criteria are stored before the result is checked. For a type other than Bump or
-        ' SmartBump they stay empty and BumpType is left unchanged.
+        ' The criteria are stored before the result is checked. For a type other than BumpTest or
+        ' BUMPTEST_SMART they stay empty and BumpType is left unchanged.
         tag.BumpCriteria = criteria
 
         ' get the result

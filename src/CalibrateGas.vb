@@ -23,7 +23,7 @@ Public Class CalibrateGas
 
         Select Case ActiveDevice.Type
 
-            Case DeviceType.IQM
+            Case DeviceType.IQ
                 CharData = CType(ActiveDevice, IQ).IQSensor.IQSensorCharacterisation
 
                 CrossCalData1.Name = CharData.CrossCalGasName1
@@ -32,7 +32,7 @@ Public Class CalibrateGas
                 CrossCalData2.Unit = CharData.CrossCalGasUnit2
                 CrossCalData1.Level = CharData.CrossCalLevel1
                 CrossCalData2.Level = CharData.CrossCalLevel2
-            Case DeviceType.IQS
+            Case DeviceType.IQSensor
                 CharData = CType(ActiveDevice, IQSensor).IQSensorCharacterisation
 
                 CrossCalData1.Name = CharData.CrossCalGasName1
@@ -42,7 +42,7 @@ Public Class CalibrateGas
                 CrossCalData1.Level = CharData.CrossCalLevel1
                 CrossCalData2.Level = CharData.CrossCalLevel2
 
-            Case DeviceType.MultiRAE, DeviceType.IRxx
+            Case DeviceType.HT4, DeviceType.IRxx
                 CrossCalCapable = False
 
         End Select

@@ -38,10 +38,10 @@ Public Class ZeroComplete
         ' Calibration details are written only on Success or AlreadyCalibrated, and only for these
         ' device types.
         Select Case ActiveDevice.Type
-            Case Crowcon.Device.DeviceType.Rae, Crowcon.Device.DeviceType.Rae_Beta
+            Case Crowcon.Device.DeviceType.IRxx, Crowcon.Device.DeviceType.HT4
                 'Clear cal info for these two results            
                 If CInt(e.Result) = CAL_STATUS_ZERO.Success Or CInt(e.Result) = CAL_STATUS_ZERO.AlreadyCalibrated Then CType(ActiveDevice, IRxx).SetZeroDetails()
-            Case Crowcon.Device.DeviceType.Flame3
+            Case Crowcon.Device.DeviceType.IQSensor
                 'Clear cal info for these two results            
                 If CInt(e.Result) = CAL_STATUS_ZERO.Success Or CInt(e.Result) = CAL_STATUS_ZERO.AlreadyCalibrated Then CType(ActiveDevice, IQSensor).SetCalProcessInfo(Container.Type, "Detector Pro", False)
         End Select
@@ -60,7 +60,7 @@ Public Class ZeroComplete
             Dim ResultCode As Integer = CInt(e.Result)
 
             Select Case ActiveDevice.Type
-                Case Crowcon.Device.DeviceType.Flame3, DeviceType.Rae, DeviceType.Rae_Beta, DeviceType.Draegerx3, DeviceType.Strider
+                Case Crowcon.Device.DeviceType.IQSensor, DeviceType.IRxx, DeviceType.HT4, DeviceType.IQ, DeviceType.Profusion
                     Dim Status_Zero As CAL_STATUS_ZERO = ResultCode
 
                     If ResultCode = CAL_STATUS_ZERO.Success Then

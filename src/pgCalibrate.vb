@@ -396,8 +396,9 @@ Public Class pgCalibrate
 		chrtRaw.Series.Item(0).Color = citRaw.SeriesColour
 		chrtRawAvg.Series.Item(0).Color = citRawAvg.SeriesColour
 
-		' Work out which chart columns are shown.
+		' Work out which chart columns are shown. The gas chart (column 0) always is: its item is ForceActive.
 		Dim columns As New List(Of Integer)
+		columns.Add(0)
 		If citAOut.Checked Then
 			columns.Add(1)
 		End If
@@ -458,7 +459,7 @@ Public Class pgCalibrate
 		If Device.Operational Is Nothing Then Throw New NullReferenceException("Cannot update the graph with no operational data.")
 
 		If CBool(e.Result) = False Then
-			AppGlobals.OutMsg("Failed retrieving output values.", False)
+			AppGlobalsModule.OutMsg("Failed retrieving output values.", False)
 
 			' RunWorkerAsync throws while the worker is busy, so this waits for it. DoEvents keeps
 			' the UI thread pumping while it waits.

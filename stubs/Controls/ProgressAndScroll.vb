@@ -7,7 +7,7 @@ Namespace Renriren.Controls
 
         ' The files name the spinning mode and the filled mode several ways; each spelling shares its mode's value.
         Public Enum ProgressBarMode
-            Determinate = 0 : Stepped = 0 : [Static] = 0 : Percentage = 0
+            Determinate = 0 : Stepped = 0 : [Static] = 0 : Percentage = 0 : [Default] = 0
             Indeterminate = 1 : Marquee = 1 : Ticking = 1 : MarqueeAnimation = 1
         End Enum
 
