@@ -121,7 +121,7 @@ Partial Class CalibrateGas
         Me.lblSelectGas.AutoSize = True
         Me.tlpCalSetup.SetColumnSpan(Me.lblSelectGas, 2)
         Me.lblSelectGas.Font = New System.Drawing.Font("Segoe UI", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel)
-        Me.lblSelectGas.Identifier = "CalEnterCalLevel"
+        Me.lblSelectGas.Identifier = "CalSelectGas"
         Me.lblSelectGas.LicenseAction = Crowcon.Controls.LicenseManager.LicenseAction.Hide
         Me.lblSelectGas.LicenseType = Crowcon.Controls.LicenseManager.LicenseType.Unspecified
         Me.lblSelectGas.Location = New System.Drawing.Point(260, 66)

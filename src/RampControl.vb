@@ -79,10 +79,9 @@ Public Class RampControl
         RampValueChanging = True
 
         ' Check that ramp value text is a valid number
-        Dim intValue As Integer
-        ' Only whole-number text passes here, so text such as "20.9" leaves RampValue and the
-        ' slider unchanged.
-        If Integer.TryParse(nudRamp.Text, intValue) = False Then
+        Dim intValue As Decimal
+        ' Decimal text such as "20.9" passes too, as the box shows decimals for small ranges.
+        If Decimal.TryParse(nudRamp.Text, intValue) = False Then
             ' The guard must be cleared on every exit, or both handlers stay blocked.
             RampValueChanging = False
             Exit Sub

@@ -100,9 +100,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim px As Func(Of Double, Single) = Function(x) CSng(plot.Left + (x - xMin) / (xMax - xMin) * plot.Width)
             Dim py As Func(Of Double, Single) = Function(y) CSng(plot.Bottom - (y - yMin) / (yMax - yMin) * plot.Height)
             ' Grid and labels: the Y axis at its interval (or five steps), the X axis in five steps.
-            Dim yStep As Double = If(area.AxisY.Interval > 0 AndAlso (yMax - yMin) / area.AxisY.Interval <= 20, area.AxisY.Interval, (yMax - yMin) / 5)
+            Dim yStep As Double = If(area.AxisY.Interval > 0 AndAlso (yMax - yMin) / area.AxisY.Interval <= 20, area.AxisY.Interval, NiceStep((yMax - yMin) / 5))
             Using grid As New Pen(area.AxisY.MajorGrid.LineColor), lb As New SolidBrush(area.AxisY.LabelStyle.ForeColor)
-                For y As Double = yMin To yMax + yStep / 1000 Step yStep
+                For y As Double = Math.Ceiling(yMin / yStep - 0.001) * yStep To yMax + yStep / 1000 Step yStep
                     g.DrawLine(grid, plot.Left, py(y), plot.Right, py(y))
                     Dim text As String = y.ToString("0.##")
                     Dim sz As SizeF = g.MeasureString(text, area.AxisY.LabelStyle.Font)
@@ -146,6 +146,15 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Next
             g.ResetClip()
         End Sub
+
+        ''' <summary>The step of 1, 2 or 5 times a power of ten at or above raw.</summary>
+        Private Shared Function NiceStep(raw As Double) As Double
+            Dim p As Double = Math.Pow(10, Math.Floor(Math.Log10(raw)))
+            For Each m As Double In {1, 2, 5}
+                If m * p >= raw Then Return m * p
+            Next
+            Return 10 * p
+        End Function
 
     End Class
 

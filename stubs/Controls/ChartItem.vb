@@ -1,7 +1,8 @@
 ' Stand-in for the outside controls library (Renriren.Controls): the calibration page's controls. A
 ' ChartItem is one live reading (name, value) that, when graphable, can show or hide its chart and pick
 ' its series colour. Also the tab control's page hiding and tab lock, the track bar's decimal values,
-' a radio button's CheckState, the numeric box's Setup and a progress bar's transparent background.
+' a radio button's CheckState, the numeric box's Setup, a progress bar's transparent background and a
+' button's width that follows its text.
 Namespace Renriren.Controls
 
     Public Class ChartItem
@@ -248,6 +249,16 @@ Namespace Renriren.Controls
         ' The tool pages lay progress bars over their own background.
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
+
+    End Class
+
+    Partial Public Class Button
+
+        ''' <summary>With AutosizeWidthOnText, the button widens to its text (never below MinimumAutosizeWidth).</summary>
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            If AutosizeWidthOnText Then Width = Math.Max(MinimumAutosizeWidth, TextRenderer.MeasureText(Text, Font).Width + 2 * PadAutosizeWidth + 8)
         End Sub
 
     End Class

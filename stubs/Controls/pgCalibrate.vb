@@ -29,8 +29,8 @@ Namespace Renriren.Controls
         Private closingForm As Form
 
         Public Sub New()
-            pnlHeader = New Panel With {.Name = "pnlHeader", .Dock = DockStyle.Top, .Height = 360}
-            tcTools = New TabControl With {.Name = "tcTools", .Dock = DockStyle.Bottom, .Height = 280}
+            pnlHeader = New Panel With {.Name = "pnlHeader", .Dock = DockStyle.Fill}
+            tcTools = New TabControl With {.Name = "tcTools", .Dock = DockStyle.Bottom, .Height = 360}
             tpZero = New TabPage With {.Name = "tpZero", .TxtIdentifier = "Zero"}
             tpCalibrate = New TabPage With {.Name = "tpCalibrate", .TxtIdentifier = "Calibrate"}
             tpBump = New TabPage With {.Name = "tpBump", .TxtIdentifier = "BumpTest"}

@@ -121,7 +121,7 @@ Namespace Renriren.Device
                     If state = 1 Then Return StartProcess(ft)
                     StopProcess(ft)
                 Case FeatureType.Bump, FeatureType.IOLatch
-                    ' Outputs are held while latched; releasing the latch also ends an output inhibit.
+                    ' Latches the unit's I/O for the process; releasing the latch also ends an output inhibit.
                     SetValue("IOLatch", CInt(state))
                     If state = 0 Then SetValue("InhibitAO", 0)
                 Case FeatureType.InhibitAO
