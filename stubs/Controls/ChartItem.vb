@@ -32,7 +32,7 @@ Namespace Renriren.Controls
         Private ReadOnly pnlColour As New System.Windows.Forms.Panel With {.Dock = DockStyle.Left, .Width = 12, .Cursor = Cursors.Hand, .BorderStyle = BorderStyle.FixedSingle}
         Private ReadOnly lblName As New System.Windows.Forms.Label With {.Dock = DockStyle.Left, .AutoSize = True, .TextAlign = ContentAlignment.MiddleLeft}
         Private ReadOnly lblReading As New System.Windows.Forms.Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleRight}
-        Private _identifier As String, _prefix As String, _suffix As String, _forceActive As Boolean
+        Private _identifier As String, _prefix As String, _suffix As String, _forceActive As Boolean, _graphable As Boolean = True
 
         Public Sub New()
             Controls.Add(lblReading)
@@ -68,9 +68,10 @@ Namespace Renriren.Controls
         ''' <summary>Whether the reading has a chart (tick and colour shown).</summary>
         Public Property Graphable As Boolean
             Get
-                Return chkShow.Visible
+                Return _graphable
             End Get
             Set(value As Boolean)
+                _graphable = value
                 chkShow.Visible = value
                 pnlColour.Visible = value
             End Set

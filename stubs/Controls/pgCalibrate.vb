@@ -93,7 +93,7 @@ Namespace Renriren.Controls
         Private Sub bgwAreYouThere_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwAreYouThere.RunWorkerCompleted
             If e.Error Is Nothing AndAlso CBool(e.Result) Then Return
             tmrChart.Stop()
-            AppGlobals.OutMsg("NotConnected")
+            AppGlobals.OutMsg("DeviceNotAnswering")
         End Sub
 
     End Class
