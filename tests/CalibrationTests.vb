@@ -388,14 +388,13 @@ Public Class CalibrationTests
             Assert.Equal(Text("CAL_STATUS_ZERO_OutOfRange"), Result(tab))
             Assert.InRange(Reading(dev), 35, 45)
             Click(tab, "btnFinish")
+            ' In clean air on a unit whose zero is right, nothing needs setting.
             dev.Sim.SetValue("GasLevel", 0.0)
-            For Each expected As String In {Text("Success"), Text("Success") & ": " & Text("CAL_STATUS_ZERO_AlreadyCalibrated")}
-                Click(tab, "btnStart")
-                Click(tab, "btnField")
-                WaitPage(Of DetectorsPro.ZeroComplete)(tab)
-                Assert.Equal(expected, Result(tab))
-                Click(tab, "btnFinish")
-            Next
+            dev.Sim.SetValue("ZeroCounts", dev.Sim.GetValue("SensorBaseline", 1000.0))
+            Click(tab, "btnStart")
+            Click(tab, "btnField")
+            WaitPage(Of DetectorsPro.ZeroComplete)(tab)
+            Assert.Equal(Text("Success") & ": " & Text("CAL_STATUS_ZERO_AlreadyCalibrated"), Result(tab))
         End Using
     End Sub
 

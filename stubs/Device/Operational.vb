@@ -72,7 +72,7 @@ Namespace Renriren.Device
         ''' <summary>The gas at the sensor: it follows the gas applied with a short response time.</summary>
         Friend Function GasAtSensor() As Double
             Dim target As Double = Num("GasLevel", 0), from As Double = Num("GasFrom", 0)
-            Return target + (from - target) * Math.Exp(-Math.Max(0, SimSeconds - Num("GasAt", 0)) / 0.4)
+            Return target + (from - target) * Math.Exp(-Math.Max(0, SimSeconds - Num("GasAt", 0)) / 0.2)
         End Function
 
         ''' <summary>Applies gas at level (0 takes it away); the reading moves there from where it is now.</summary>

@@ -202,14 +202,14 @@ Namespace Renriren.Device
             If Busy() OrElse Num("RampMode", ProcessMode.None) <> ProcessMode.None OrElse Num("AOCalState", 0) <> 0 Then Return False
             Dim p As New SimProcess With {.Feature = ft, .Started = SimSeconds}
             Select Case ft
-                Case FeatureType.ZeroProdModeQuick : p.Durations = {0.5, 1.0}
-                Case FeatureType.ZeroFieldMode, FeatureType.ZeroProdMode : p.Durations = {1.0, 1.0}
+                Case FeatureType.ZeroProdModeQuick : p.Durations = {0.25, 0.75}
+                Case FeatureType.ZeroFieldMode, FeatureType.ZeroProdMode : p.Durations = {0.5, 0.75}
                 Case FeatureType.BumpTest, FeatureType.BUMPTEST_SMART
-                    p.Durations = {1.0, 1.5, 1.0}
+                    p.Durations = {0.5, 0.75, 0.5}
                     ApplyGas(Num("BumpGasLevel", Range / 2))
                 Case Else
                     ' Calibration: the gas applied is the level entered, or the chosen cross-cal gas's level.
-                    p.Durations = {1.5, 1.0}
+                    p.Durations = {1.0, 0.5}
                     ApplyGas(CalGasLevel())
             End Select
             SetValue("IOLatch", 1)
