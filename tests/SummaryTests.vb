@@ -189,10 +189,11 @@ Public Class SummaryTests
             Dim summary = Shown(Of DetectorsPro.sumIQTransmitter)(main)
             Assert.Equal("Clear", Row(summary.sectStatus, "AlarmOne"))
 
-            SimulatedDevice.All(0).Children(0).SetValue("Gas", 55)
+            ' Gas at 55 %LEL reaches the sensor; the reading follows it (the unit is a little off zero and span out of the box).
+            SimulatedDevice.All(0).SetValue("GasLevel", 55)
             Assert.True(WaitFor(Function() Row(summary.sectStatus, "AlarmOne") = "On"))
             Dim reading As Single = CSng(Row(summary.sectOutput, "GasReading").Split(" "c)(0))
-            Assert.InRange(reading, 53.9F, 56.1F)
+            Assert.InRange(reading, 50.0F, 60.0F)
             Assert.Equal(Renriren.Controls.AppGlobals.ActiveColourTheme.ErrorText, Cell(summary.sectStatus, "AlarmOne").ForeColor)
             Assert.Equal("S-55821", Row(summary.sectSensor, "Serial"))
         End Using

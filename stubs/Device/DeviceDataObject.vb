@@ -246,12 +246,6 @@ Namespace Renriren.Device
             End Get
         End Property
 
-        Public ReadOnly Property AOutUnit As AOutUnit
-            Get
-                Return CInt(GetValue("AOutUnit", 0))
-            End Get
-        End Property
-
         ''' <summary>The unit whose display language Language is.</summary>
         Protected Overridable ReadOnly Property LanguageHolder As Device
             Get
