@@ -315,7 +315,7 @@ Public Class pgLogIQ
                     st = SEEK_TYPE.SEEK_AFTER_DATE
                     ' Only the date part is used, so the From seek starts at midnight of the
                     ' chosen day.
-                    sd = AppGlobals.CalcSecs(dtpFrom.Value.Date)
+                    sd = Renriren.Device.AppGlobals.CalcSecs(dtpFrom.Value.Date)
                 Case 2
                     st = SEEK_TYPE.SEEK_FROM_POWER_ON
                     sd = CUInt(nudFrom.Value)
@@ -334,7 +334,7 @@ Public Class pgLogIQ
     ''' </summary>
     Private Sub btnSeek_Click(sender As Object, e As EventArgs) Handles btnSeek.Click
         ' Set the ui lock
-        AppGlobals.SetUILock(True)
+        Renriren.Controls.AppGlobals.SetUILock(True)
 
         ' Perform the init
         PerformInit(PostInitOperation.Seek)
@@ -445,7 +445,7 @@ Public Class pgLogIQ
                         ' stops before midnight at the start of the following day and keeps every
                         ' entry on the chosen day. The picker limits bound the date to the span of
                         ' a signed 32-bit seconds count from 1970.
-                        sd = AppGlobals.CalcSecs(dtpTo.Value.Date.AddDays(1))
+                        sd = Renriren.Device.AppGlobals.CalcSecs(dtpTo.Value.Date.AddDays(1))
                     Case 2
                         st = SEEK_TYPE.SEEK_BEFORE_POWER_ON
                         sd = CUInt(nudTo.Value)
@@ -464,7 +464,7 @@ Public Class pgLogIQ
                 ' Force the ui lock off
                 Mode = LogMode.Idle
                 ' Releases the UI lock taken in btnSeek_Click.
-                AppGlobals.SetUILock(False)
+                Renriren.Controls.AppGlobals.SetUILock(False)
 
                 ' If more than one log then might read
                 Dim c As Integer = CInt(lblSeekVal.Text)
@@ -518,7 +518,7 @@ Public Class pgLogIQ
     ''' </summary>
     Private Sub btnRead_Click(sender As Object, e As EventArgs) Handles btnRead.Click
         ' Set the ui lock
-        AppGlobals.SetUILock(True)
+        Renriren.Controls.AppGlobals.SetUILock(True)
 
         ' start the ui refresh stopwatch
         ReadTimer = Stopwatch.StartNew()
@@ -1200,7 +1200,7 @@ Public Class pgLogIQ
         ' UI lock from btnRead_Click is released.
         Mode = LogMode.Idle
         Logging.RefreshDatabaseList()
-        AppGlobals.SetUILock(False)
+        Renriren.Controls.AppGlobals.SetUILock(False)
     End Sub
 
     Private Sub btnClear_Click(sender As Object, e As EventArgs) Handles btnClear.Click
@@ -1249,7 +1249,7 @@ Public Class pgLogIQ
     ''' <summary>
     ''' Get the correct licence type based on the current view
     ''' </summary>
-    Private Function GetLogLicense(ByVal item As IQLogEntry) As LicenseManager.LicenseType
+    Private Function GetLogLicense(ByVal item As IQLogEntry) As Renriren.Controls.LicenseManager.LicenseType
         ' Only the listed IDs need the Crowcon licence; everything else is None and passes the
         ' check in LogEntryToListViewItem.
         Dim res = LicenseManager.LicenseType.None
