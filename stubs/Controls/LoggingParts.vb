@@ -1,7 +1,8 @@
 ' Stand-in for the outside controls library (Renriren.Controls): what the event log adds to the extended
 ' list view (row time stamp, category and colour, the rows of a group), the log's row colours, the
-' themed colours of a number box, and the lock that keeps the main window's device list and menu still
-' while a long device operation runs.
+' themed colours of a number box, a progress bar's transparent background, the size of an auto-sized
+' group box, and the lock that keeps the main window's device list and menu still while a long device
+' operation runs.
 Namespace Renriren.Controls
 
     Partial Public Class ListViewExItem
@@ -45,6 +46,34 @@ Namespace Renriren.Controls
             ForeColor = If(InError, theme.ErrorText, theme.ForeGround)
             BackColor = If(theme.IsDark, theme.Background, SystemColors.Window)
         End Sub
+
+    End Class
+
+    Partial Public Class ProgressBar
+
+        ''' <summary>Pages lay their progress bars on a transparent background.</summary>
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
+
+    End Class
+
+    Partial Public Class GroupBox
+
+        ''' <summary>
+        ''' Auto-sized, the box fits what its contents ask for. (Mono would take their present bounds, so
+        ''' a child docked to fill it grew the box at each layout.)
+        ''' </summary>
+        Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+            If Not AutoSize Then Return MyBase.GetPreferredSize(proposedSize)
+            Dim inner As Size = Size.Empty
+            For Each c As Control In Controls
+                If Visible AndAlso Not c.Visible Then Continue For
+                Dim p As Size = c.GetPreferredSize(Size.Empty)
+                inner = New Size(Math.Max(inner.Width, p.Width + c.Margin.Horizontal), Math.Max(inner.Height, p.Height + c.Margin.Vertical))
+            Next
+            Return inner + Size - DisplayRectangle.Size
+        End Function
 
     End Class
 

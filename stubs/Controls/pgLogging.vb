@@ -46,6 +46,7 @@ Namespace Renriren.Controls
                 _controlColumn = value
                 If value Is Nothing Then Return
                 value.Dock = DockStyle.Top
+                value.Height = Math.Min(value.Height, value.PreferredSize.Height)
                 pnlControls.Controls.Add(value)
                 AppGlobals.ActiveColourTheme.Apply(value)
             End Set

@@ -1,8 +1,9 @@
 ' Stand-in for the outside device library (Renriren.Device): an IQ's event log. The simulated unit keeps
 ' its log in its value bag: the entries of SimulatedDevices.xml (values named Log1, Log2, ... as
 ' "time|LOG_EVENT|aux|data"), a power-on when it is attached, and what the stand-in records as it is used.
-' A seek narrows the part of the log a read returns; seek and read step through the entries on their
-' own thread and report from there; a completed read is saved to the log store (SavedEventLog).
+' A seek narrows the part of the log a read returns; a read returns it newest first, so each power-on
+' comes after the entries of its cycle. Seek and read step through the entries on their own thread and
+' report from there; a completed read is saved to the log store (SavedEventLog).
 Imports System.ComponentModel
 Imports System.Globalization
 Imports System.Threading
@@ -85,9 +86,14 @@ Namespace Renriren.Device
         ''' <summary>An entry written as "time|LOG_EVENT|aux|data"; data is a number, f:float or t:text.</summary>
         Public Shared Function Parse(line As String) As IQLogEntry
             Dim p As String() = line.Split("|"c)
-            Dim data As Object = CUInt(p(3))
-            If p(3).StartsWith("f:") Then data = Single.Parse(p(3).Substring(2), CultureInfo.InvariantCulture)
-            If p(3).StartsWith("t:") Then data = p(3).Substring(2)
+            Dim data As Object
+            If p(3).StartsWith("f:") Then
+                data = Single.Parse(p(3).Substring(2), CultureInfo.InvariantCulture)
+            ElseIf p(3).StartsWith("t:") Then
+                data = p(3).Substring(2)
+            Else
+                data = UInt32.Parse(p(3), CultureInfo.InvariantCulture)
+            End If
             Return New IQLogEntry(CType([Enum].Parse(GetType(IQ.LOG_EVENT), p(1)), IQ.LOG_EVENT), Date.Parse(p(0), CultureInfo.InvariantCulture), CInt(p(2)), data)
         End Function
 
@@ -412,6 +418,8 @@ Namespace Renriren.Device
                     SeekCount = w(1) - w(0)
                 End If
                 RaiseEvent SeekUpdated(Me, New ProgressChangedEventArgs(100, Nothing))
+                ' Done before the last event, so its handler can start the next seek.
+                busy = False
                 RaiseEvent SeekCompleted(Me, New RunWorkerCompletedEventArgs(SeekCount, Nothing, cancelSeekRequested))
             End Sub
 
@@ -419,7 +427,7 @@ Namespace Renriren.Device
                 cancelSeekRequested = True
             End Sub
 
-            ''' <summary>Reads the seek's entries in batches; a complete read is then saved to the log store.</summary>
+            ''' <summary>Reads the seek's entries in batches, newest first; a complete read is then saved to the log store.</summary>
             Public Function PerformRead() As Boolean
                 cancelReadRequested = False
                 Return Start(AddressOf Read)
@@ -432,6 +440,7 @@ Namespace Renriren.Device
                     Dim w As Integer() = Window(log)
                     entries = log.GetRange(w(0), w(1) - w(0))
                 End SyncLock
+                entries.Reverse()
                 EventLog.Clear()
                 For i As Integer = 0 To entries.Count - 1 Step BatchSize
                     If cancelReadRequested Then Exit For
@@ -443,6 +452,7 @@ Namespace Renriren.Device
                 Dim cancelled As Boolean = cancelReadRequested
                 RaiseEvent ReadCompleted(Me, New RunWorkerCompletedEventArgs(EventLog.Count, Nothing, cancelled))
                 If Not cancelled Then SavedEventLog.Save(iq, EventLog)
+                busy = False
                 RaiseEvent WriteCompleted(Me, New RunWorkerCompletedEventArgs(Not cancelled, Nothing, cancelled))
             End Sub
 
