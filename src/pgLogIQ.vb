@@ -267,8 +267,9 @@ Public Class pgLogIQ
             lblSeekVal.Text = "---"
             prgStatus.Max = 100
             ' Dropping the post action sends a failed init to the None branch, which re-enables
-            ' the buttons instead of seeking or reading.
+            ' the buttons instead of seeking or reading; the UI lock a Seek or Read took is released.
             PostInit = PostInitOperation.None
+            Renriren.Controls.AppGlobals.SetUILock(False)
             RenrirenMessageBox(LoadStr("FailedReadingLogInfo"))
         End If
 
@@ -389,8 +390,8 @@ Public Class pgLogIQ
     ''' <param name="sender">The object calling this routine</param>
     ''' <param name="e">The arguments passed from the object</param>
     Private Sub bgwIQSeek_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwIQSeek.RunWorkerCompleted, bgwIQRead.RunWorkerCompleted
-        ' Did the operation fail
-        If Not CBool(e.Result) Then Mode = LogMode.Idle
+        ' Did the operation fail (then the UI lock the Seek or Read took is released too)
+        If Not CBool(e.Result) Then Mode = LogMode.Idle : Renriren.Controls.AppGlobals.SetUILock(False)
 
         ' Enable the window
         Me.Enabled = True

@@ -186,4 +186,43 @@ Public Class EventLogTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheTopLicenceShowsServiceRowsAndRawBytes()
+        TestEnvironment.Fresh()
+        Renriren.Controls.AppGlobals.LicenseManager.Type = LicenseManager.LicenseType.All
+        Using main As New DetectorsPro.Main()
+            Dim pg = OpenLog(main)
+            Read(pg)
+            Assert.Equal(5, Page(main).lvwLog.Columns.Count)
+            Dim r = Rows(main)
+            Assert.Equal(25, r.Count)
+            Assert.Contains(r, Function(s) s.EndsWith("| Status | Entered | FAULT"))
+            Dim clock = Page(main).lvwLog.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(1).Text = "Clock set")
+            Assert.Equal("84 21 58 2F 06 00 84 21 58 2F", clock.SubItems(4).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AUnitThatStopsAnsweringFreesTheWindow()
+        TestEnvironment.Fresh()
+        Using main As New DetectorsPro.Main()
+            Dim pg = OpenLog(main)
+            Dim sim As SimulatedDevice = DirectCast(pg.Device, IQ).Sim
+            ' During the seek's first stage: the second cannot start.
+            pg.cmbFrom.SelectedIndex = 1
+            pg.dtpFrom.Value = New Date(2025, 3, 20)
+            pg.btnSeek.PerformClick()
+            WaitFor(Function() pg.lblStatusVal.Text = "Seeking the start")
+            sim.Connected = False
+            WaitFor(Function() pg.lblStatusVal.Text = "Idle")
+            Assert.True(main.pnlSideBar.Enabled)
+            ' Before the seek: the counts cannot be read.
+            pg.btnSeek.PerformClick()
+            WaitFor(Function() pg.lblTotalVal.Text = "---")
+            Assert.Equal("The log information could not be read from the device.", Renriren.Controls.AppGlobals.LastMessage)
+            Assert.True(pg.btnSeek.Enabled)
+            Assert.True(main.pnlSideBar.Enabled)
+        End Using
+    End Sub
+
 End Class

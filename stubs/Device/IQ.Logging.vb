@@ -372,6 +372,7 @@ Namespace Renriren.Device
             End Function
 
             Private Sub Seek(type As SEEK_TYPE, value As UInt32)
+                Thread.Sleep(RequestTime)
                 Dim log As List(Of IQLogEntry) = UnitLog()
                 Dim entries As IQLogEntry(), w As Integer()
                 SyncLock log
@@ -397,15 +398,15 @@ Namespace Renriren.Device
                         target = Array.FindIndex(entries, Function(en) en.Time >= d)
                         If target < 0 Then target = entries.Length
                 End Select
-                ' Step through the log to the target, as the unit does.
-                Do While pos < target AndAlso Not cancelSeekRequested
+                ' Step through the log to the target, as the unit does; a unit that stops answering stops the seek.
+                Do While pos < target AndAlso Not cancelSeekRequested AndAlso iq.IsConnected
                     Thread.Sleep(SeekStep)
                     pos += 1
                     SeekProgress = pos
                     SeekCount = Math.Max(0, pos - w(0))
                     RaiseEvent SeekUpdated(Me, New ProgressChangedEventArgs(0, Nothing))
                 Loop
-                If Not cancelSeekRequested Then
+                If pos = target Then
                     If toStart Then
                         iq.SetValue("LogSeekFrom", pos)
                         iq.SetValue("LogSeekTo", -1)
@@ -434,6 +435,7 @@ Namespace Renriren.Device
             End Function
 
             Private Sub Read()
+                Thread.Sleep(RequestTime)
                 Dim log As List(Of IQLogEntry) = UnitLog()
                 Dim entries As List(Of IQLogEntry)
                 SyncLock log
@@ -443,13 +445,13 @@ Namespace Renriren.Device
                 entries.Reverse()
                 EventLog.Clear()
                 For i As Integer = 0 To entries.Count - 1 Step BatchSize
-                    If cancelReadRequested Then Exit For
+                    If cancelReadRequested OrElse Not iq.IsConnected Then Exit For
                     Thread.Sleep(ReadStep)
                     Dim batch As List(Of IQLogEntry) = entries.Skip(i).Take(BatchSize).ToList()
                     EventLog.AddRange(batch)
                     RaiseEvent ReadUpdated(Me, New ProgressChangedEventArgs(batch.Count, batch))
                 Next
-                Dim cancelled As Boolean = cancelReadRequested
+                Dim cancelled As Boolean = EventLog.Count < entries.Count
                 RaiseEvent ReadCompleted(Me, New RunWorkerCompletedEventArgs(EventLog.Count, Nothing, cancelled))
                 If Not cancelled Then SavedEventLog.Save(iq, EventLog)
                 busy = False
