@@ -181,6 +181,7 @@ Public Class EventLogTests
             page.chkTypes.SetItemChecked(i, False)
             Assert.Equal(19, Rows(main).Count)
             Assert.DoesNotContain(Rows(main), Function(s) s.Contains("| Power on |"))
+            Assert.Equal(New Date(2025, 3, 20, 7, 0, 0).ToString(), page.lvwLog.Items(0).Group.Header)
             page.chkTypes.SetItemChecked(i, True)
             Assert.Equal(23, Rows(main).Count)
         End Using

@@ -137,9 +137,14 @@ Namespace Renriren.Controls
             Dim type As String = CStr(chkTypes.Items(e.Index))
             Dim changed As Boolean = If(e.NewValue = CheckState.Checked, hiddenTypes.Remove(type), hiddenTypes.Add(type))
             If Not changed Then Return
+            Dim shown As ListViewExItem() = lvwLog.AllItems.Except(pending).Where(AddressOf IsShown).ToArray()
             lvwLog.BeginUpdate()
             lvwLog.Items.Clear()
-            lvwLog.Items.AddRange(lvwLog.AllItems.Except(pending).Where(AddressOf IsShown).ToArray())
+            ' A row taken out of the list leaves its group; it joins it again.
+            For Each item As ListViewExItem In shown
+                item.Group = item.Group
+            Next
+            lvwLog.Items.AddRange(shown)
             lvwLog.EndUpdate()
         End Sub
 
