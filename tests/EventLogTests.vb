@@ -88,7 +88,9 @@ Public Class EventLogTests
             pg.nudTo.Value = 1
             Seek(pg)
             Assert.Equal("5", pg.lblSeekVal.Text)
+            ' An end before the start: nothing to read.
             pg.nudFrom.Value = 1
+            pg.nudTo.Value = 2
             Seek(pg)
             Assert.Equal("0", pg.lblSeekVal.Text)
             Assert.False(pg.btnRead.Enabled)

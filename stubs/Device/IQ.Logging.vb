@@ -398,6 +398,8 @@ Namespace Renriren.Device
                         target = Array.FindIndex(entries, Function(en) en.Time >= d)
                         If target < 0 Then target = entries.Length
                 End Select
+                ' An end before the start leaves the seek empty.
+                If Not toStart Then target = Math.Max(target, w(0))
                 ' Step through the log to the target, as the unit does; a unit that stops answering stops the seek.
                 Do While pos < target AndAlso Not cancelSeekRequested AndAlso iq.IsConnected
                     Thread.Sleep(SeekStep)
