@@ -1,8 +1,7 @@
 ' Stand-in for the outside controls library (Renriren.Controls): what the event log adds to the extended
 ' list view (row time stamp, category and colour, the rows of a group), the log's row colours, the
-' themed colours of a number box, a progress bar's transparent background, the size of an auto-sized
-' group box, and the lock that keeps the main window's device list and menu still while a long device
-' operation runs.
+' themed colours of a number box, the size of an auto-sized group box, and the lock that keeps the
+' main window's device list and menu still while a long device operation runs.
 Namespace Renriren.Controls
 
     Partial Public Class ListViewExItem
@@ -45,15 +44,6 @@ Namespace Renriren.Controls
             Dim theme As IColourTheme = AppGlobals.ActiveColourTheme
             ForeColor = If(InError, theme.ErrorText, theme.ForeGround)
             BackColor = If(theme.IsDark, theme.Background, SystemColors.Window)
-        End Sub
-
-    End Class
-
-    Partial Public Class ProgressBar
-
-        ''' <summary>Pages lay their progress bars on a transparent background.</summary>
-        Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
         End Sub
 
     End Class

@@ -257,6 +257,20 @@ Namespace Renriren.Device
             AutoDetect
         End Enum
 
+        Partial Public Class ConfigurationData
+
+            ''' <summary>A configuration written to the unit goes in its event log, with the sections' checksum.</summary>
+            Public Overrides Function WriteToDevice(sections As List(Of Integer), worker As BackgroundWorker) As Boolean
+                If Not MyBase.WriteToDevice(sections, worker) Then Return False
+                If Parent.IsVirtual Then Return True
+                Dim names As String() = String.Join(" ", Layout).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+                Dim crc As Integer = names.Sum(Function(n) CStr(Parent.GetValue(n, "")).Sum(Function(c) AscW(c))) And &HFFFF
+                DirectCast(Parent, IQ).IQLogging.Record(LOG_EVENT.CONFIGURATION_CHECKSUM, SECTION_STATUS.CHANGED, CUInt(crc))
+                Return True
+            End Function
+
+        End Class
+
         Private _logging As LoggingData
 
         ''' <summary>The unit's event log.</summary>
