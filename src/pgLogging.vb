@@ -7,16 +7,22 @@ Imports Renriren.Device
 Public Class pgLogging
     Inherits Renriren.Controls.pgLogging
 
+    ''' <summary>
+    ''' The log controls of each IQ, made once: they stay joined to the device's log.
+    ''' </summary>
+    Private ReadOnly LogPages As New Dictionary(Of Device, pgLogIQ)
+
     Public Overrides Sub Init()
         MyBase.Init()
-        ' The log controls are made again for the selected device each time the page is shown; other
-        ' device types have none, and the page then shows only the saved logs.
+        ' Other device types have no log controls; the page then shows only the saved logs.
         ControlColumn = Nothing
         If Device IsNot Nothing AndAlso Device.Type = DeviceType.IQ Then
-            Dim pg As New pgLogIQ(Me)
-            pg.SetDevice(Device)
-            ControlColumn = pg
-            pg.Init()
+            If Not LogPages.ContainsKey(Device) Then
+                LogPages.Add(Device, New pgLogIQ(Me))
+                LogPages(Device).SetDevice(Device)
+            End If
+            ControlColumn = LogPages(Device)
+            LogPages(Device).Init()
         End If
     End Sub
 

@@ -57,6 +57,20 @@ Public Class EventLogTests
     End Sub
 
     <Fact>
+    Public Sub ALogShownAgainIsReadOnce()
+        TestEnvironment.Fresh()
+        Using main As New DetectorsPro.Main()
+            OpenLog(main)
+            main.pnlSideBar.btnStatus.PerformClick()
+            main.pnlSideBar.btnEventLogging.PerformClick()
+            Dim pg = DirectCast(Page(main).ControlColumn, DetectorsPro.pgLogIQ)
+            WaitFor(Function() pg.btnSeek.Enabled)
+            Read(pg)
+            Assert.Equal(23, Rows(main).Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SeekByDatesKeepsBothDaysAndEnablesRead()
         TestEnvironment.Fresh()
         Using main As New DetectorsPro.Main()

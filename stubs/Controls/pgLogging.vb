@@ -33,16 +33,13 @@ Namespace Renriren.Controls
         End Sub
 
         Private _controlColumn As Page
-        ''' <summary>The device's log controls, shown above the saved logs; the one replaced is disposed.</summary>
+        ''' <summary>The device's log controls, shown above the saved logs in place of the ones before.</summary>
         Public Property ControlColumn As Page
             Get
                 Return _controlColumn
             End Get
             Set(value As Page)
-                If _controlColumn IsNot Nothing Then
-                    pnlControls.Controls.Remove(_controlColumn)
-                    _controlColumn.Dispose()
-                End If
+                If _controlColumn IsNot Nothing Then pnlControls.Controls.Remove(_controlColumn)
                 _controlColumn = value
                 If value Is Nothing Then Return
                 value.Dock = DockStyle.Top
