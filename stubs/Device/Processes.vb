@@ -261,6 +261,24 @@ Namespace Renriren.Device
                 Case Else
                     p.State = CalResult()
             End Select
+            LogProcess(p)
+        End Sub
+
+        ''' <summary>An IQ logs each zero, calibration and bump test it performs: its start, then its result.</summary>
+        Private Sub LogProcess(p As SimProcess)
+            Dim iq As IQ = TryCast(Me, IQ)
+            If iq Is Nothing Then Return
+            Select Case p.Feature
+                Case FeatureType.BumpTest, FeatureType.BUMPTEST_SMART
+                    iq.IQLogging.Record(IQ.LOG_EVENT.BUMP_RESULT, IQ.ACTION_STATUS.BEGUN, CUInt(If(p.Feature = FeatureType.BUMPTEST_SMART, IQ.BUMP_TYPE.QUICK, IQ.BUMP_TYPE.STANDARD)))
+                    iq.IQLogging.Record(IQ.LOG_EVENT.BUMP_RESULT, IQ.ACTION_STATUS.ENDED, CUInt(p.Result))
+                Case FeatureType.ZeroFieldMode, FeatureType.ZeroProdMode, FeatureType.ZeroProdModeQuick
+                    iq.IQLogging.Record(IQ.LOG_EVENT.CALIBRATION_START, IQ.ACTION_STATUS.BEGUN, CSng(Operational.Value))
+                    iq.IQLogging.Record(IQ.LOG_EVENT.CALIBRATION_START, IQ.ACTION_STATUS.ENDED, CUInt(p.State))
+                Case Else
+                    iq.IQLogging.Record(IQ.LOG_EVENT.CALIBRATION_SUCCESS, IQ.ACTION_STATUS.BEGUN, CSng(Num("CalLevel", Range / 2)))
+                    iq.IQLogging.Record(IQ.LOG_EVENT.CALIBRATION_SUCCESS, IQ.ACTION_STATUS.ENDED, CUInt(p.State))
+            End Select
         End Sub
 
         ''' <summary>Sets the zero to the reading now, unless it is already zero or too far off to be clean air.</summary>
