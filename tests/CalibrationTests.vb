@@ -58,7 +58,9 @@ Public Class CalibrationTests
 
     Private Shared Function Result(tab As SWF.TabPage) As String
         Dim lbl As SWF.Label = Find(Of SWF.Label)(tab, "lblResult")
-        WaitFor(Function() lbl.Text <> "")
+        ' Until the result comes, the label shows the text of its own identifier.
+        Dim placeholder As String = Text(TryCast(lbl, Label)?.Identifier)
+        WaitFor(Function() lbl.Text <> "" AndAlso lbl.Text <> placeholder)
         Return lbl.Text
     End Function
 
