@@ -159,6 +159,11 @@ Public Class EventLogTests
     <Fact>
     Public Sub ClearEmptiesTheDeviceLog()
         TestEnvironment.Fresh()
+        Using main As New DetectorsPro.Main()
+            Dim pg = OpenLog(main)
+            Assert.True(pg.btnSeek.Visible)
+            Assert.False(pg.btnClear.Visible)
+        End Using
         Renriren.Controls.AppGlobals.LicenseManager.Type = LicenseManager.LicenseType.Renriren
         Renriren.Controls.AppGlobals.MessageBoxAnswer = DialogResult.Yes
         Using main As New DetectorsPro.Main()

@@ -31,9 +31,12 @@ Namespace Renriren.Controls
             Allow = 0 : AllowAlways = 0 : AllowView = 0 : Critical = 0 : Edit = 0 : EnabledIfInstalled = 0
             Enable = 0 : Inherit = 0 : Modify = 0 : No = 0 : OnlyShow = 0 : Public_Access = 0 : Read = 0
             Release = 0 : Required = 0 : SelectOnly = 0 : Show = 0 : Text = 0 : Unlocked = 0 : View = 0
-            ViewEdit = 0 : Visible = 0 : Warn = 0 : WarnOnWrite = 0 : Write = 0 : Yes = 0 : demo = 0
+            ViewEdit = 0 : Visible = 0 : Warn = 0 : WarnOnWrite = 0 : Write = 0 : demo = 0
             Hide = 1 : Hidden = 1 : Remove = 1 : DisableAndHide = 1
             Disable = 2 : Disabled = 2 : DisableControl = 2 : PreventOperation = 2 : Grey = 2 : [ReadOnly] = 2
+            ' The event log page marks its one licensed control Yes and the rest No; the page enables
+            ' and disables its buttons itself, so the licence hides it.
+            Yes = 1
         End Enum
 
         Public Property Type As LicenseType = LicenseType.None
