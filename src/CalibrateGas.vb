@@ -42,7 +42,7 @@ Public Class CalibrateGas
                 CrossCalData1.Level = CharData.CrossCalLevel1
                 CrossCalData2.Level = CharData.CrossCalLevel2
 
-            Case DeviceType.HT4, DeviceType.IRxx
+            Case DeviceType.MultiRAE, DeviceType.IRxx
                 CrossCalCapable = False
 
         End Select

@@ -38,7 +38,7 @@ Public Class ZeroComplete
         ' Calibration details are written only on Success or AlreadyCalibrated, and only for these
         ' device types.
         Select Case ActiveDevice.Type
-            Case Crowcon.Device.DeviceType.IRxx, Crowcon.Device.DeviceType.HT4
+            Case Crowcon.Device.DeviceType.IRxx
                 'Clear cal info for these two results            
                 If CInt(e.Result) = CAL_STATUS_ZERO.Success Or CInt(e.Result) = CAL_STATUS_ZERO.AlreadyCalibrated Then CType(ActiveDevice, IRxx).SetZeroDetails()
             Case Crowcon.Device.DeviceType.IQSensor
@@ -60,7 +60,7 @@ Public Class ZeroComplete
             Dim ResultCode As Integer = CInt(e.Result)
 
             Select Case ActiveDevice.Type
-                Case Crowcon.Device.DeviceType.IQSensor, DeviceType.IRxx, DeviceType.HT4, DeviceType.IQ, DeviceType.Profusion
+                Case Crowcon.Device.DeviceType.IQSensor, DeviceType.IRxx, DeviceType.IQ
                     Dim Status_Zero As CAL_STATUS_ZERO = ResultCode
 
                     If ResultCode = CAL_STATUS_ZERO.Success Then
