@@ -29,15 +29,6 @@ Public Class CalibrationTests
         Find(Of SWF.Button)(root, name).PerformClick()
     End Sub
 
-    ''' <summary>Pumps the window's messages until cond holds or the time is up.</summary>
-    Private Shared Function WaitFor(cond As Func(Of Boolean), Optional seconds As Double = 10) As Boolean
-        Dim until As Date = Date.Now.AddSeconds(seconds)
-        Do Until cond() OrElse Date.Now > until
-            Application.DoEvents()
-            Thread.Sleep(20)
-        Loop
-        Return cond()
-    End Function
 
     ''' <summary>Picks the tool's tab and presses its Start.</summary>
     Private Shared Function StartTool(page As Control, tabName As String) As SWF.TabPage

@@ -6,15 +6,6 @@ Imports Renriren.Device
 ''' <summary>The configuration page as the main window opens it for the simulated detectors.</summary>
 Public Class ConfigurationTests
 
-    ''' <summary>Runs the message loop until done holds (the page's reads end on it).</summary>
-    Private Shared Sub WaitFor(done As Func(Of Boolean))
-        Dim limit As Date = Date.Now.AddSeconds(20)
-        While Not done()
-            If Date.Now > limit Then Throw New TimeoutException()
-            Application.DoEvents()
-            Thread.Sleep(10)
-        End While
-    End Sub
 
     ''' <summary>Shows the window, scans, selects the device with the serial and opens its configuration.</summary>
     Private Shared Function Open(main As DetectorsPro.Main, serial As String) As DetectorsPro.pgConfiguration
@@ -24,14 +15,14 @@ Public Class ConfigurationTests
         main.SetActiveDevice(main.pnlSideBar.Devices.First(Function(d) d.Serial = serial))
         main.pnlSideBar.btnConfiguration.PerformClick()
         Dim page As DetectorsPro.pgConfiguration = DirectCast(main.ActivePage, DetectorsPro.pgConfiguration)
-        WaitFor(Function() page.ActiveConfigPage.Enabled)
+        Assert.True(WaitFor(Function() page.ActiveConfigPage.Enabled))
         Return page
     End Function
 
     ''' <summary>Clicks a page button and waits for the re-read the page starts after it.</summary>
     Private Shared Sub ClickAndWait(page As DetectorsPro.pgConfiguration, button As Button)
         button.PerformClick()
-        WaitFor(Function() page.ActiveConfigPage.Enabled)
+        Assert.True(WaitFor(Function() page.ActiveConfigPage.Enabled))
     End Sub
 
     ''' <summary>The simulated detector with the serial.</summary>
@@ -194,7 +185,7 @@ Public Class ConfigurationTests
             Unit("IQ-100234").Children.First(Function(c) c.DeviceClass Is GetType(IQSensor)).SetValue("Serial", "S-60001")
             Unit("IQ-100234").SetValue("Identification", "New sensor")
             DirectCast(page.Device, IQ).IQIdentification.ReadFromDevice()
-            WaitFor(Function() iq.Misc.txtIdentification.Text = "New sensor")
+            Assert.True(WaitFor(Function() iq.Misc.txtIdentification.Text = "New sensor"))
         End Using
     End Sub
 

@@ -6,15 +6,6 @@ Imports Renriren.Device.IQ
 ''' <summary>The event log page of a simulated IQ, reached from the side bar as a user does.</summary>
 Public Class EventLogTests
 
-    ''' <summary>Lets the window work until cond holds (the log works on its own thread).</summary>
-    Private Shared Sub WaitFor(cond As Func(Of Boolean))
-        Dim sw As Stopwatch = Stopwatch.StartNew()
-        Do Until cond()
-            Application.DoEvents()
-            Thread.Sleep(10)
-            If sw.Elapsed.TotalSeconds > 20 Then Throw New TimeoutException()
-        Loop
-    End Sub
 
     ''' <summary>Selects the simulated IQ, opens the event log and waits for the counts.</summary>
     Private Shared Function OpenLog(main As DetectorsPro.Main) As DetectorsPro.pgLogIQ
@@ -22,7 +13,7 @@ Public Class EventLogTests
         main.SetActiveDevice(SimulatedDevice.Scan(Nothing, {9600}, 1, 1, True).First())
         main.pnlSideBar.btnEventLogging.PerformClick()
         Dim pg = DirectCast(Page(main).ControlColumn, DetectorsPro.pgLogIQ)
-        WaitFor(Function() pg.btnSeek.Enabled)
+        Assert.True(WaitFor(Function() pg.btnSeek.Enabled))
         Return pg
     End Function
 
@@ -32,12 +23,12 @@ Public Class EventLogTests
 
     Private Shared Sub Seek(pg As DetectorsPro.pgLogIQ)
         pg.btnSeek.PerformClick()
-        WaitFor(Function() pg.btnSeek.Enabled AndAlso pg.lblStatusVal.Text = "Idle")
+        Assert.True(WaitFor(Function() pg.btnSeek.Enabled AndAlso pg.lblStatusVal.Text = "Idle"))
     End Sub
 
     Private Shared Sub Read(pg As DetectorsPro.pgLogIQ)
         pg.btnRead.PerformClick()
-        WaitFor(Function() pg.btnSeek.Enabled AndAlso pg.lblStatusVal.Text = "Idle")
+        Assert.True(WaitFor(Function() pg.btnSeek.Enabled AndAlso pg.lblStatusVal.Text = "Idle"))
     End Sub
 
     Private Shared Function Rows(main As DetectorsPro.Main) As List(Of String)
@@ -64,7 +55,7 @@ Public Class EventLogTests
             main.pnlSideBar.btnStatus.PerformClick()
             main.pnlSideBar.btnEventLogging.PerformClick()
             Dim pg = DirectCast(Page(main).ControlColumn, DetectorsPro.pgLogIQ)
-            WaitFor(Function() pg.btnSeek.Enabled)
+            Assert.True(WaitFor(Function() pg.btnSeek.Enabled))
             Read(pg)
             Assert.Equal(23, Rows(main).Count)
         End Using
@@ -146,10 +137,10 @@ Public Class EventLogTests
         Using main As New DetectorsPro.Main()
             Dim pg = OpenLog(main)
             pg.btnRead.PerformClick()
-            WaitFor(Function() Page(main).GetLastItem() IsNot Nothing)
+            Assert.True(WaitFor(Function() Page(main).GetLastItem() IsNot Nothing))
             Assert.False(main.pnlSideBar.Enabled)
             pg.btnCancel.PerformClick()
-            WaitFor(Function() pg.btnSeek.Enabled AndAlso pg.lblStatusVal.Text = "Idle")
+            Assert.True(WaitFor(Function() pg.btnSeek.Enabled AndAlso pg.lblStatusVal.Text = "Idle"))
             Assert.InRange(Page(main).lvwLog.AllItems.Count, 1, 15)
             Assert.Empty(Page(main).lstSaved.Items)
             Assert.True(main.pnlSideBar.Enabled)
@@ -170,8 +161,8 @@ Public Class EventLogTests
             Dim pg = OpenLog(main)
             pg.btnClear.PerformClick()
             Assert.Equal("Clear the event log in the device?", Renriren.Controls.AppGlobals.LastMessage)
-            WaitFor(Function() pg.lblTotalVal.Text = "0")
-            WaitFor(Function() pg.btnSeek.Enabled)
+            Assert.True(WaitFor(Function() pg.lblTotalVal.Text = "0"))
+            Assert.True(WaitFor(Function() pg.btnSeek.Enabled))
             Assert.Equal("0", pg.lblSeekVal.Text)
         End Using
     End Sub
@@ -234,13 +225,13 @@ Public Class EventLogTests
             pg.cmbFrom.SelectedIndex = 1
             pg.dtpFrom.Value = New Date(2025, 3, 20)
             pg.btnSeek.PerformClick()
-            WaitFor(Function() pg.lblStatusVal.Text = "Seeking the start")
+            Assert.True(WaitFor(Function() pg.lblStatusVal.Text = "Seeking the start"))
             sim.Connected = False
-            WaitFor(Function() pg.lblStatusVal.Text = "Idle")
+            Assert.True(WaitFor(Function() pg.lblStatusVal.Text = "Idle"))
             Assert.True(main.pnlSideBar.Enabled)
             ' Before the seek: the counts cannot be read.
             pg.btnSeek.PerformClick()
-            WaitFor(Function() pg.lblTotalVal.Text = "---")
+            Assert.True(WaitFor(Function() pg.lblTotalVal.Text = "---"))
             Assert.Equal("The log information could not be read from the device.", Renriren.Controls.AppGlobals.LastMessage)
             Assert.True(pg.btnSeek.Enabled)
             Assert.True(main.pnlSideBar.Enabled)

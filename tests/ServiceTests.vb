@@ -29,15 +29,6 @@ Public Class ServiceTests
         Return SimulatedDevice.All.SelectMany(Function(d) {d}.Concat(d.Children)).First(Function(d) CStr(d.GetValue("Serial", "")) = serial)
     End Function
 
-    ''' <summary>Lets the background work and its events run until done holds.</summary>
-    Private Shared Sub WaitFor(done As Func(Of Boolean))
-        Dim limit As Date = Date.Now.AddSeconds(20)
-        While Not done() AndAlso Date.Now < limit
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-        Assert.True(done())
-    End Sub
 
     ''' <summary>On the scan page shown, picks the device on port with that serial and clicks Next.</summary>
     Private Shared Sub Pick(main As Main, port As String, serial As String)
@@ -61,7 +52,7 @@ Public Class ServiceTests
             options.btnLogs.Checked = True
             options.btnNext.PerformClick()
             Dim perform = Active(Of swpIQMainExtractPerform)(main)
-            WaitFor(Function() perform.btnNext.Visible)
+            Assert.True(WaitFor(Function() perform.btnNext.Visible))
             perform.btnNext.PerformClick()
             Active(Of swpIQMainConnectNew)(main).btnContinue.PerformClick()
         Else
@@ -102,7 +93,7 @@ Public Class ServiceTests
         Using main = OpenService()
             ReplaceMainBoard(main, True, "COM3", "")
             Dim download = Active(Of swpIQMainConfigDownload)(main)
-            WaitFor(Function() download.btnNext.Visible)
+            Assert.True(WaitFor(Function() download.btnNext.Visible))
             Dim spare As SimulatedDevice = SimulatedDevice.All.First(Function(d) d.Port = "COM3")
             Assert.Equal("IQ-100234", spare.GetValue("Serial"))
             Assert.Equal(17.0, spare.GetValue("Alarm1OnThreshold"))
@@ -122,7 +113,7 @@ Public Class ServiceTests
             serial.txtSerial.Text = "IQ-200001"
             serial.btnNext.PerformClick()
             Dim download = Active(Of swpIQMainConfigDownload)(main)
-            WaitFor(Function() download.btnNext.Visible)
+            Assert.True(WaitFor(Function() download.btnNext.Visible))
             Assert.Equal("IQ-200001", SimulatedDevice.All.First(Function(d) d.Port = "COM3").GetValue("Serial"))
         End Using
     End Sub
@@ -149,7 +140,7 @@ Public Class ServiceTests
             Active(Of swpIQMainConnectNew)(main).btnContinue.PerformClick()
             Pick(main, "COM4", "D-31188")
             Dim download = Active(Of swpIQDisplayConfigDownload)(main)
-            WaitFor(Function() download.btnNext.Visible)
+            Assert.True(WaitFor(Function() download.btnNext.Visible))
             Dim spare As SimulatedDevice = Sim("D-31188")
             Assert.Equal(80.0, spare.GetValue("Backlight"))
             Assert.Equal(35.0, spare.GetValue("Contrast"))
@@ -167,7 +158,7 @@ Public Class ServiceTests
             Active(Of swpIQMainExtract)(main).srvDefault.PerformClick()
             Pick(main, "COM4", "D-31188")
             Dim download = Active(Of swpIQDisplayConfigDownload)(main)
-            WaitFor(Function() download.btnNext.Visible)
+            Assert.True(WaitFor(Function() download.btnNext.Visible))
             download.btnNext.PerformClick()
             Home(main).srvHistory.PerformClick()
             Dim history = DirectCast(Wizard(main), ServiceHistoryWizard)
@@ -187,23 +178,23 @@ Public Class ServiceTests
             Sim("IQ-100234").Connected = False
             Active(Of swpIQMainExtractOptions)(main).btnNext.PerformClick()
             Dim perform = Active(Of swpIQMainExtractPerform)(main)
-            WaitFor(Function() perform.btnNext.Visible)
+            Assert.True(WaitFor(Function() perform.btnNext.Visible))
             Assert.Equal("Retry", perform.btnNext.Text)
             Assert.True(Page(main).btnHome.Enabled)
             Sim("IQ-100234").Connected = True
             perform.btnNext.PerformClick()
-            WaitFor(Function() perform.btnNext.Visible AndAlso perform.btnNext.Text = "Next")
+            Assert.True(WaitFor(Function() perform.btnNext.Visible AndAlso perform.btnNext.Text = "Next"))
             perform.btnNext.PerformClick()
             Active(Of swpIQMainConnectNew)(main).btnContinue.PerformClick()
             Dim spare As SimulatedDevice = SimulatedDevice.All.First(Function(d) d.Port = "COM3")
             spare.Connected = False
             Pick(main, "COM3", "")
             Dim download = Active(Of swpIQMainConfigDownload)(main)
-            WaitFor(Function() download.btnNext.Visible)
+            Assert.True(WaitFor(Function() download.btnNext.Visible))
             Assert.Equal("Retry", download.btnNext.Text)
             spare.Connected = True
             download.btnNext.PerformClick()
-            WaitFor(Function() download.btnNext.Visible AndAlso download.btnNext.Text = "Next")
+            Assert.True(WaitFor(Function() download.btnNext.Visible AndAlso download.btnNext.Text = "Next"))
             Assert.Equal("IQ-100234", spare.GetValue("Serial"))
             Assert.Equal({False, True, False, True}, ServiceHistory.Load().Select(Function(h) h.Success))
         End Using

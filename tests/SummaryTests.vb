@@ -45,15 +45,6 @@ Public Class SummaryTests
         Return Cell(sect, key)?.Text
     End Function
 
-    ''' <summary>Lets the window run (timers, background reads) until cond holds or time is up.</summary>
-    Private Shared Function WaitFor(cond As Func(Of Boolean), Optional seconds As Integer = 10) As Boolean
-        Dim until As Date = Date.Now.AddSeconds(seconds)
-        Do Until cond() OrElse Date.Now > until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Return cond()
-    End Function
 
     <Fact>
     Public Sub ScanListsTheDetectorsTheSettingsCoverAndAcceptsTheFirst()

@@ -19,4 +19,14 @@ Public Module TestEnvironment
         SimulatedDevice.Reload()
     End Sub
 
+    ''' <summary>Runs the window's messages (timers, background reads) until cond holds or the time is up; gives cond.</summary>
+    Public Function WaitFor(cond As Func(Of Boolean), Optional seconds As Double = 20) As Boolean
+        Dim until As Date = Date.Now.AddSeconds(seconds)
+        Do Until cond() OrElse Date.Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return cond()
+    End Function
+
 End Module
