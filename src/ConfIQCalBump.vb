@@ -23,7 +23,7 @@ Public Class confIQCalBump
         'Add sensor max range
         Dim AppMaxRange As Decimal = CDec(IQ.IQIdentification.SensorRange)
         Dim AppDp As Integer = GetDP(CSng(AppMaxRange))
-        ' The lowest value Setup allows is one unit in the last decimal place: 2 places give 0.01.
+        ' Step is one unit in the last decimal place: 2 places give 0.01.
         Dim AppInc As Decimal = 1D / CDec(10 ^ AppDp)
         nudBumpLower.Setup(AppDp, AppInc, AppMaxRange)
         nudBumpUpper.Setup(AppDp, AppInc, AppMaxRange)

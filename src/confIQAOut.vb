@@ -98,12 +98,13 @@ Public Class confIQAOut
         Else
             max = IQ.IQIdentification.SensorRange
             dp = GetDP(CSng(max))
-            ' The lowest signal range is a twentieth of the sensor range, so a range of 100 starts
-            ' at 5 after rounding to dp places.
+            ' The step is a twentieth of the sensor range, so a range of 100 steps by 5 before
+            ' rounding to dp places.
             inc = Math.Round(max / 20, dp)
         End If
 
-        ' Setup runs before the stored values load, so the range it sets is already in place.
+        ' Setup runs before the stored values load, so the range and step it sets are already in
+        ' place.
         nudSignalRange.Setup(dp, inc, max)
         nudSignalRange.InitValue(Config.SignalRange, nudSignalRange.Maximum)
         nudZeroLimit.InitValue(Config.ZeroLimit, nudZeroLimit.Maximum)

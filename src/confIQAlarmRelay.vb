@@ -28,8 +28,7 @@ Public Class confIQAlarmRelay
         InitStrings()
         Dim SensorRange As Decimal = CType(IQ.IQIdentification.SensorRange, Decimal)
         Dim DP As Integer = GetDP(SensorRange)
-        ' The lowest threshold Setup allows is one unit of the last shown decimal place, e.g. DP 2
-        ' gives 1 / 100 = 0.01.
+        ' Step is one unit of the last shown decimal place, e.g. DP 2 gives 1 / 100 = 0.01.
         Dim Incr As Decimal = Decimal.One / CType(Math.Pow(10, DP), Decimal)
         nudOnThresh1.Setup(DP, Incr, SensorRange)
         nudOnThresh2.Setup(DP, Incr, SensorRange)

@@ -79,7 +79,7 @@ Public Class swpIQMainExtractPerform
     Private Sub StartLogs()
         prgEvent.Mode = ProgressBar.ProgressBarMode.Indeterminate
         prgEvent.Text = LoadStr("Seeking")
-        SeekType = SEEK_TYPE.SEEK_FROM_START
+        SeekType = SEEK_TYPE.TYPE_EVENTLOG
         bgwLogSeek.RunWorkerAsync()
     End Sub
 
@@ -100,10 +100,10 @@ Public Class swpIQMainExtractPerform
 
         Dim cIQ As IQ = ActiveDevice
 
-        ' Seeks run twice: from the start of the log, then to its end, so the read takes the whole
-        ' log. Reading starts only after the second seek, so SeekCount is taken from the last seek.
-        If SeekType = SEEK_TYPE.SEEK_FROM_START Then
-            SeekType = SEEK_TYPE.SEEK_AT_END
+        ' Seeks run twice: the event log first, then the detector log. Reading starts only after
+        ' the second seek, so SeekCount is taken from the last seek.
+        If SeekType = SEEK_TYPE.TYPE_EVENTLOG Then
+            SeekType = SEEK_TYPE.TYPE_DETECTORLOG
             bgwLogSeek.RunWorkerAsync()
         Else
             prgEvent.Mode = ProgressBar.ProgressBarMode.Determinate
@@ -124,9 +124,10 @@ Public Class swpIQMainExtractPerform
             Me.Invoke(New ReadUpdatedInvoke(AddressOf Logging_ReadUpdated), sender, e) : Exit Sub
         End If
 
-        ' Each update adds its batch's entry count to a running total, against Max = SeekCount.
-        ' For example, 200 entries reported 10 at a time fill the bar after 20 updates.
-        prgEvent.Value += CType(e.UserState, List(Of IQLogEntry)).Count
+        ' Each update is added to a running total, so ProgressPercentage counts entries read
+        ' against Max = SeekCount. For example, 200 entries reported 10 at a time fill the bar
+        ' after 20 updates.
+        prgEvent.Value += e.ProgressPercentage
     End Sub
 
     Private Sub Logging_ReadCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles Logging.ReadCompleted

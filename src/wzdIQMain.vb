@@ -90,8 +90,8 @@ Public Class wzdIQMain : Inherits Crowcon.Controls.ServiceWizard
     Private Sub ScanPage2_NextPage(sender As Object, e As EventArgs) Handles ScanPage2.NextPage
         ' A serial equal to the old board's asks whether this is really the new board; any other
         ' non-blank serial means the board is already configured, so the scan repeats. Only a
-        ' blank serial goes on. A blank old serial (the defaults path) matches nothing.
-        If (OldDevice IsNot Nothing AndAlso OldDevice.Serial <> "" AndAlso OldDevice.Serial = AppGlobalsModule.ActiveDevice.Serial) Then
+        ' blank serial goes on.
+        If (OldDevice IsNot Nothing AndAlso OldDevice.Serial = AppGlobalsModule.ActiveDevice.Serial) Then
             SetPage(SameDevicePage)
         ElseIf OldDevice IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(AppGlobalsModule.ActiveDevice.Serial) Then
             AppGlobalsModule.RenrirenMessageBox(AppGlobalsModule.LoadStr("AlreadyConfigured"), "DEFAULT", MessageBoxButtons.OK, Nothing, False, "")

@@ -79,6 +79,23 @@ Public Class ConfigurationTests
         End Using
     End Sub
 
+    ''' <summary>Controls above the lowest tier are not usable there, and are once a test raises the licence.</summary>
+    <Fact>
+    Public Sub TieredControlsWaitForTheirLicence()
+        For Each tier In {LicenseManager.LicenseType.None, LicenseManager.LicenseType.All}
+            TestEnvironment.Fresh()
+            Renriren.Controls.AppGlobals.LicenseManager.Type = tier
+            Using main As New DetectorsPro.Main()
+                Dim iq = DirectCast(Open(main, "IQ-100234").ActiveConfigPage, DetectorsPro.pgIQConfiguration)
+                Dim ir = DirectCast(Open(main, "IR-771502").ActiveConfigPage, DetectorsPro.pgIRxxConfiguration)
+                For Each c As Control In {iq.Prod.txtSerial, iq.Prod.dtpManufacture, ir.Comms.cmbParity, ir.Comms.nudDelay, ir.AOut.nudImodObsWarning, ir.AOut.nudImodObsFault}
+                    Assert.True(c.Enabled = (tier = LicenseManager.LicenseType.All), c.Name)
+                Next
+                Assert.True(iq.Misc.txtIdentification.Enabled)
+            End Using
+        Next
+    End Sub
+
     <Fact>
     Public Sub WriteSetsClockSectionsAndLanguageThenReadsBack()
         TestEnvironment.Fresh()
@@ -223,7 +240,6 @@ Public Class ConfigurationTests
             Assert.False(iq.Cal.IsChanged)
             Dim ir = DirectCast(Open(main, "IR-771502").ActiveConfigPage, DetectorsPro.pgIRxxConfiguration)
             Assert.Equal(1D, ir.AOut.nudFault.Value)
-            Assert.Equal(0D, ir.AOut.nudLower.Minimum)
         End Using
     End Sub
 

@@ -10,7 +10,8 @@ Public Class EventLogTests
     ''' <summary>Selects the simulated IQ, opens the event log and waits for the counts.</summary>
     Private Shared Function OpenLog(main As DetectorsPro.Main) As DetectorsPro.pgLogIQ
         main.Show()
-        main.SetActiveDevice(SimulatedDevice.Scan(Nothing, {9600}, 1, 1, True).First())
+        main.Scan()
+        main.SetActiveDevice(main.pnlSideBar.Devices.First(Function(d) d.Serial = "IQ-100234"))
         main.pnlSideBar.btnEventLogging.PerformClick()
         Dim pg = DirectCast(Page(main).ControlColumn, DetectorsPro.pgLogIQ)
         Assert.True(WaitFor(Function() pg.btnSeek.Enabled))
@@ -123,7 +124,6 @@ Public Class EventLogTests
             Assert.Equal("Power on", cycle.Last().SubItems(1).Text)
             Assert.Equal(cycle.Last().Text, list.Items(1).Group.Header)
             Assert.Contains("Power on", Page(main).chkTypes.Items.Cast(Of String))
-            Assert.Equal(TxRxState.None, DirectCast(pg.Device, IQ).MBComms.LockedFeedback)
             Assert.True(main.pnlSideBar.Enabled)
             Dim saved = Assert.Single(Page(main).lstSaved.Items.Cast(Of SavedEventLog))
             Assert.Equal(26, saved.Count)

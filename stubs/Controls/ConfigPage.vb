@@ -70,14 +70,10 @@ Namespace Renriren.Controls
             Return Controls.OfType(Of ConfigSection)().ToList()
         End Function
 
-        ''' <summary>Gives section this page's device and fills it; a section that fails is left as it was.</summary>
+        ''' <summary>Gives section this page's device and fills it.</summary>
         Protected Sub TryInit(section As ConfigSection)
             section.Device = Device
-            Try
-                section.Init()
-            Catch ex As Exception
-                AppGlobals.OutMsg(section.Name & ": " & ex.Message, False)
-            End Try
+            section.Init()
         End Sub
 
         ''' <summary>Marks the sections set to be written on every write as changed.</summary>

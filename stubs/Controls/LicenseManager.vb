@@ -5,15 +5,16 @@ Namespace Renriren.Controls
     Public Class LicenseManager
 
         ' Tiers rise in this order (LE < Full < Factory; All is the top). The spellings the designer
-        ' files use for "no restriction" share the value of None.
+        ' files use for "no licence needed" share the value of None; a product or feature sits with
+        ' Full, a restriction with All.
         Public Enum LicenseType
             None = 0
             Inherit = 0 : Unspecified = 0 : Undefined = 0 : NotSpecified = 0 : Free = 0 : Public_Access = 0
             NoLimit = 0 : Normal = 0 : Base = 0 : Show = 0 : View = 0 : standard = 0 : ver100 = 0
-            NotCommercial = 0 : Software = 0 : [Sub] = 0 : Independent = 0 : Dependent = 0 : Hidden = 0
-            [ReadOnly] = 0 : Disabled = 0 : User = 0 : BestLogic = 0 : INDI = 0 : IQ = 0 : SharedConfig = 0 : ID = 0
+            NotCommercial = 0 : Software = 0 : Independent = 0 : Dependent = 0 : User = 0
             LE = 1
             Full = 2
+            [Sub] = 2 : BestLogic = 2 : INDI = 2 : IQ = 2 : SharedConfig = 2 : ID = 2
             Service = 3 : Period = 3
             Managers = 4 : Administrators = 4 : Administrator = 4 : Admin = 4 : Advisors = 4 : Level2Technician = 4 : PM = 4
             Engineering = 5 : Diagnostics = 5 : Config = 5 : Production = 5 : ProductionCalibration = 5
@@ -22,18 +23,21 @@ Namespace Renriren.Controls
             PID = 7
             Renriren = 8
             All = 9
+            Hidden = 9 : [ReadOnly] = 9 : Disabled = 9
             CannotLicense = 99
         End Enum
 
         ' What happens to a control whose tier is above the licence: None (nothing), Hide or Disable.
+        ' The spellings that limit use below the tier disable.
         Public Enum LicenseAction
             None = 0
-            Allow = 0 : AllowAlways = 0 : AllowView = 0 : Critical = 0 : Edit = 0 : EnabledIfInstalled = 0
-            Enable = 0 : Inherit = 0 : Modify = 0 : No = 0 : OnlyShow = 0 : Public_Access = 0 : Read = 0
-            Release = 0 : Required = 0 : SelectOnly = 0 : Show = 0 : Text = 0 : Unlocked = 0 : View = 0
-            ViewEdit = 0 : Visible = 0 : Warn = 0 : WarnOnWrite = 0 : Write = 0 : demo = 0
+            Allow = 0 : AllowAlways = 0 : Critical = 0 : EnabledIfInstalled = 0
+            Inherit = 0 : Modify = 0 : No = 0 : OnlyShow = 0 : Public_Access = 0 : Read = 0
+            Release = 0 : Required = 0 : Show = 0 : Text = 0 : View = 0
+            Visible = 0 : Warn = 0 : demo = 0
             Hide = 1 : Hidden = 1 : Remove = 1 : DisableAndHide = 1
             Disable = 2 : Disabled = 2 : DisableControl = 2 : PreventOperation = 2 : Grey = 2 : [ReadOnly] = 2
+            Edit = 2 : Write = 2 : SelectOnly = 2 : AllowView = 2 : ViewEdit = 2 : WarnOnWrite = 2 : Unlocked = 2 : Enable = 2
             ' The event log page marks its one licensed control Yes and the rest No; the page enables
             ' and disables its buttons itself, so the licence hides it.
             Yes = 1

@@ -14,19 +14,12 @@ Namespace Renriren.Device
         IRxx
         IR = IRxx : IRmax = IRxx : IRmaxII = IRxx : IRx16 = IRxx
         IrmaxI
-        IQM
-        IQS
         IQ2
         IR100
         Compact
-        Draegerx3
-        Flame3
         HT4
         MultiRAE
         Profusion
-        Rae
-        Rae_Beta
-        Strider
         Vivid
     End Enum
 

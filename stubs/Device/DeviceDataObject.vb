@@ -29,7 +29,7 @@ Namespace Renriren.Device
         Public Property SaveResult As Integer
 
         ''' <summary>Simulated time a section takes to write to a unit.</summary>
-        Public Shared Property SectionWriteTime As Integer = 150
+        Private Const SectionWriteTime As Integer = 150
 
         Private ReadOnly held As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
 

@@ -6,10 +6,7 @@ Namespace Renriren.Device
     ''' <summary>Identifies the calling application to the library by a 28-character code.</summary>
     Public Class HandShakeObject
 
-        Public Shared Property Code As String
-
         Public Sub New(code As String)
-            HandShakeObject.Code = code
         End Sub
 
     End Class
