@@ -435,6 +435,22 @@ Public Class CalibrationTests
     End Sub
 
     <Fact>
+    Public Sub LeavingThePageEndsTheRampSoAnotherDeviceIsNotForced()
+        TestEnvironment.Fresh()
+        Using main As New DetectorsPro.Main()
+            Dim tab As SWF.TabPage = StartTool(Open(main, DeviceType.IQ), "tpRamp")
+            Find(Of SWF.NumericUpDown)(tab, "nudRamp").Value = 75
+            Find(Of SWF.CheckBox)(tab, "chkRampAuto").Checked = True
+            Assert.True(WaitFor(Function() CDbl(main.Device.GetValue("RampValue", 0.0)) = 75, 3))
+            main.pnlSideBar.btnStatus.PerformClick()
+            Dim other As Device = main.pnlSideBar.Devices.Last(Function(d) d.Type = DeviceType.IQ)
+            main.SetActiveDevice(other)
+            ' Auto-apply would write every second.
+            Assert.False(WaitFor(Function() CInt(other.GetValue("RampMode", 0)) <> ProcessMode.None, 3))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RampValuesWithDecimalsReachTheDevice()
         TestEnvironment.Fresh()
         SimulatedDevice.All.First(Function(s) s.DeviceClass Is GetType(IQ)).SetValue("Range", 50.0)

@@ -94,7 +94,7 @@ Namespace Renriren.Controls
             givenData = data
             ' A container built again for the same tab takes over from the old one.
             Dim old As ToolContainer = TryCast(tab.Tag, ToolContainer)
-            If old IsNot Nothing Then old.replaced = True
+            If old IsNot Nothing Then old.EndTool()
             tab.Tag = Me
             For Each p As ToolPage In pages
                 p.Container = Me
@@ -119,6 +119,14 @@ Namespace Renriren.Controls
             ' Other tools cannot be picked while this one is under way.
             tabs.TabChangeLock = index > 0
             page.Init()
+        End Sub
+
+        ''' <summary>Ends the tool: its pages are disposed with their timers, and it shows no page again.</summary>
+        Public Sub EndTool()
+            replaced = True
+            For Each p As ToolPage In pages
+                p.Dispose()
+            Next
         End Sub
 
         Private Function NewRecord() As Object

@@ -58,10 +58,13 @@ Namespace Renriren.Controls
             End If
         End Sub
 
-        ''' <summary>Stops the live readings and keeps the chart choices.</summary>
+        ''' <summary>Stops the live readings and the tools, and keeps the chart choices.</summary>
         Public Overrides Sub Deinit()
             tmrChart.Stop()
             tmrScroll.Stop()
+            For Each tp As System.Windows.Forms.TabPage In tcTools.TabPages
+                TryCast(tp.Tag, ToolContainer)?.EndTool()
+            Next
             AppGlobals.AppSettings.SaveSettings()
         End Sub
 
