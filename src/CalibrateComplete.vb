@@ -47,6 +47,7 @@ Public Class CalibrateComplete
         ' If the worker failed, reading e.Result throws, and the catch keeps the Error text.
         Try
             Dim intResult As Integer = CInt(e.Result)
+            If Container.Data IsNot Nothing Then Container.Data.Result = intResult
 
             Select Case ActiveDevice.Type
 

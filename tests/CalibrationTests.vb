@@ -405,7 +405,7 @@ Public Class CalibrationTests
             WaitPage(Of DetectorsPro.CalibrateComplete)(tab)
             Assert.Equal(Text("Failed") & ": " & Text("CAL_STATUS_CAL_LowSensitivity"), Result(tab))
             Assert.Null(dev.GetValue("SpanGain"))
-            Assert.Single(Records(dev))
+            Assert.Contains("<Result>" & CInt(IQ.CAL_STATUS_CAL.LowSensitivity) & "</Result>", Records(dev).Single())
         End Using
     End Sub
 
