@@ -392,7 +392,18 @@ Namespace Renriren.Controls
         Inherits System.Windows.Forms.NumericUpDown
 
         Public Property IsChanged As Boolean
+        Private _inError As Boolean
+        ''' <summary>While set, the field shows in the theme's error colour.</summary>
         Public Property InError As Boolean
+            Get
+                Return _inError
+            End Get
+            Set(value As Boolean)
+                If value = _inError Then Return
+                _inError = value
+                SetColours()
+            End Set
+        End Property
         Public Property UnitString As String
         Public Property Identifier As String
         Public Property Prefix As String
