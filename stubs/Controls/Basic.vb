@@ -106,6 +106,16 @@ Namespace Renriren.Controls
             If Not String.IsNullOrEmpty(_identifier) Then Text = _prefix & AppGlobals.ActiveLanguage.LoadString(_identifier) & _suffix
         End Sub
 
+        ''' <summary>
+        ''' Draws the caption whatever the button's colours: Mono draws none on a button too low for a line
+        ''' of it inside its 4-pixel frame (Export to CSV on the calibration page).
+        ''' </summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If ClientSize.Height - 8 >= TextRenderer.MeasureText(Text, Font).Height Then Return
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        End Sub
+
         Private _licenseType As LicenseManager.LicenseType, _licenseAction As LicenseManager.LicenseAction
         Public Property LicenseType As LicenseManager.LicenseType
             Get
