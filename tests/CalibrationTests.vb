@@ -405,7 +405,7 @@ Public Class CalibrationTests
             WaitPage(Of DetectorsPro.CalibrateComplete)(tab)
             Assert.Equal(Text("Failed") & ": " & Text("CAL_STATUS_CAL_LowSensitivity"), Result(tab))
             Assert.Null(dev.GetValue("SpanGain"))
-            Assert.Single(Records(dev))
+            Assert.Contains("<Result>" & CInt(IQ.CAL_STATUS_CAL.LowSensitivity) & "</Result>", Records(dev).Single())
         End Using
     End Sub
 
@@ -431,6 +431,22 @@ Public Class CalibrationTests
             Dim smart As String = Records(dev).Single(Function(r) r.Contains("<BumpType>1</BumpType>"))
             Assert.Contains("<BumpCriteria>40.0 -&gt; 60.0</BumpCriteria>", smart)
             Assert.Contains("<Result>2</Result>", Records(dev).Single(Function(r) r.Contains("<BumpType>0</BumpType>")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LeavingThePageEndsTheRampSoAnotherDeviceIsNotForced()
+        TestEnvironment.Fresh()
+        Using main As New DetectorsPro.Main()
+            Dim tab As SWF.TabPage = StartTool(Open(main, DeviceType.IQ), "tpRamp")
+            Find(Of SWF.NumericUpDown)(tab, "nudRamp").Value = 75
+            Find(Of SWF.CheckBox)(tab, "chkRampAuto").Checked = True
+            Assert.True(WaitFor(Function() CDbl(main.Device.GetValue("RampValue", 0.0)) = 75, 3))
+            main.pnlSideBar.btnStatus.PerformClick()
+            Dim other As Device = main.pnlSideBar.Devices.Last(Function(d) d.Type = DeviceType.IQ)
+            main.SetActiveDevice(other)
+            ' Auto-apply would write every second.
+            Assert.False(WaitFor(Function() CInt(other.GetValue("RampMode", 0)) <> ProcessMode.None, 3))
         End Using
     End Sub
 

@@ -106,6 +106,16 @@ Namespace Renriren.Controls
             If Not String.IsNullOrEmpty(_identifier) Then Text = _prefix & AppGlobals.ActiveLanguage.LoadString(_identifier) & _suffix
         End Sub
 
+        ''' <summary>
+        ''' Draws the caption whatever the button's colours: Mono draws none on a button too low for a line
+        ''' of it inside its 4-pixel frame (Export to CSV on the calibration page).
+        ''' </summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If ClientSize.Height - 8 >= TextRenderer.MeasureText(Text, Font).Height Then Return
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        End Sub
+
         Private _licenseType As LicenseManager.LicenseType, _licenseAction As LicenseManager.LicenseAction
         Public Property LicenseType As LicenseManager.LicenseType
             Get
@@ -392,7 +402,18 @@ Namespace Renriren.Controls
         Inherits System.Windows.Forms.NumericUpDown
 
         Public Property IsChanged As Boolean
+        Private _inError As Boolean
+        ''' <summary>While set, the field shows in the theme's error colour.</summary>
         Public Property InError As Boolean
+            Get
+                Return _inError
+            End Get
+            Set(value As Boolean)
+                If value = _inError Then Return
+                _inError = value
+                SetColours()
+            End Set
+        End Property
         Public Property UnitString As String
         Public Property Identifier As String
         Public Property Prefix As String
