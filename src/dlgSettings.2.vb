@@ -120,8 +120,7 @@ Partial Public Class dlgSettings
     ''' <param name="e">The <see cref="EventArgs"/> instance containing the event data.</param>
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
 
-        ' AppSettings stay untouched, but FormClosing still writes the connection fields on this
-        ' path too.
+        ' AppSettings stay untouched; FormClosing writes the connection fields when they were filled.
         Close()
 
     End Sub
@@ -155,11 +154,12 @@ Partial Public Class dlgSettings
     End Sub
 
     ''' <summary>
-    ''' Runs on every close: OK, Cancel and the title bar. Database connection fields are therefore
-    ''' saved even when the other settings are discarded.
+    ''' Runs on every close: OK, Cancel and the title bar. Database connection fields are saved even
+    ''' when the other settings are discarded, but only at Company 13 or more, where Load filled them.
     ''' </summary>
     Private Sub dlgSettings_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
+        If CInt(LicenseManager.Company) < 13 Then Return
         My.Settings.CSRServer = CommonServiceRepairServer.Text
         My.Settings.CSRDatabase = CommonServiceRepairDatabase.Text
         My.Settings.CSRUser = CommonServiceRepairUser.Text

@@ -107,14 +107,16 @@ Public Class SettingsTests
     <Fact>
     Public Sub ConnectionsTabOnlyForInHouseCompanies()
         TestEnvironment.Fresh()
+        DetectorsPro.My.Settings.XIQDatabase = "stored"
         Using main As New DetectorsPro.Main()
             Dim dlg = OpenSettings(main)
             Assert.DoesNotContain(dlg.tbConnections, dlg.tcSettings.TabPages.Cast(Of System.Windows.Forms.TabPage))
-            dlg.Close()
+            dlg.btnCancel.PerformClick()
 
             Renriren.Controls.AppGlobals.LicenseManager.Company = 13
             dlg = OpenSettings(main)
             Assert.Contains(dlg.tbConnections, dlg.tcSettings.TabPages.Cast(Of System.Windows.Forms.TabPage))
+            Assert.Equal("stored", dlg.XGardDatabase.Text)
             dlg.XGardServer.Text = "changed"
             dlg.tcSettings.SelectedTab = dlg.tbConnections
             Assert.True(dlg.btnReset.Visible)
