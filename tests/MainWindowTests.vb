@@ -14,4 +14,19 @@ Public Class MainWindowTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ScanThatFindsNothingGoesHome()
+        TestEnvironment.Fresh()
+        Using main As New DetectorsPro.Main()
+            main.Show()
+            main.pnlMenu.btnScan.PerformClick()
+            main.pnlSideBar.lstDevices.SelectedIndex = 0
+            Assert.IsType(Of DetectorsPro.pgSummary)(main.ActivePage)
+            Renriren.Device.SimulatedDevice.All.ForEach(Sub(d) d.Connected = False)
+            main.pnlMenu.btnScan.PerformClick()
+            Assert.Empty(main.pnlSideBar.Devices)
+            Assert.Same(main.HomePage, main.ActivePage)
+        End Using
+    End Sub
+
 End Class

@@ -112,6 +112,8 @@ Namespace Renriren.Controls
 
         Private Sub ApplySettings()
             AppGlobals.ActiveColourTheme.Apply(Me)
+            ' The theme repaints the side bar, so the active page's button is marked again.
+            pnlSideBar.ShowActivePage(ActivePage)
             ' Page changes are immediate, so there is no transition to switch off.
         End Sub
 
@@ -130,6 +132,8 @@ Namespace Renriren.Controls
                 pnlSideBar.AddDevice(dev, False)
             Next
             OutMsg(found.Count & " " & AppGlobals.ActiveLanguage.LoadString("DevicesFound"), False)
+            ' A device no longer listed is left for the home page.
+            If Device IsNot Nothing AndAlso Not pnlSideBar.Devices.Contains(Device) Then SetActiveDevice(Nothing)
             If s.AutoAcceptFirst AndAlso found.Count > 0 Then SetActiveDevice(found(0))
         End Sub
 
