@@ -209,7 +209,7 @@ Public Class EventLogTests
             Assert.Equal(5, Page(main).lvwLog.Columns.Count)
             Dim r = Rows(main)
             Assert.Equal(25, r.Count)
-            Assert.Contains(r, Function(s) s.EndsWith("| Status | Entered | FAULT"))
+            Assert.Contains(r, Function(s) s.EndsWith("| Status | Entered | Fault"))
             Dim clock = Page(main).lvwLog.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(1).Text = "Clock set")
             Assert.Equal("84 21 58 2F 06 00 84 21 58 2F", clock.SubItems(4).Text)
         End Using
