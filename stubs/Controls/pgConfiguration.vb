@@ -33,6 +33,9 @@ Namespace Renriren.Controls
             AddHandler btnLoad.Click, AddressOf btnLoad_Click
             AddHandler btnSaveCopy.Click, AddressOf btnSaveCopy_Click
             AddHandler cmbCopies.DropDown, Sub() ListCopies()
+            ' The copy list and the name box show and hide with the Load and Save buttons.
+            AddHandler btnLoad.VisibleChanged, Sub() cmbCopies.Visible = btnLoad.Visible
+            AddHandler btnSaveCopy.VisibleChanged, Sub() txtCopyName.Visible = btnSaveCopy.Visible
             AddHandler pnlSections.ControlAdded, Sub(s, e) AppGlobals.ActiveColourTheme.Apply(e.Control)
         End Sub
 
