@@ -364,6 +364,11 @@ Namespace Renriren.Controls
         End Property
         Public Sub Translate() Implements ITranslatable.Translate
             If Not String.IsNullOrEmpty(_identifier) Then Text = _prefix & AppGlobals.ActiveLanguage.LoadString(_identifier) & _suffix
+            ' With a partner label the text stands on the label alone, so it is drawn once.
+            If PartnerLabel IsNot Nothing AndAlso Text <> "" Then
+                PartnerLabel.Text = Text
+                Text = ""
+            End If
         End Sub
 
         Private _licenseType As LicenseManager.LicenseType, _licenseAction As LicenseManager.LicenseAction
