@@ -158,6 +158,8 @@ Namespace Renriren.Controls
             If Not knownPages.Contains(page) Then knownPages.Add(page)
             If Not visible Then
                 TabPages.Remove(page)
+                ' Mono leaves the tab that takes the removed one's place undrawn.
+                SelectedTab?.Show()
             ElseIf Not TabPages.Contains(page) Then
                 Dim before As Integer = knownPages.Take(knownPages.IndexOf(page)).Count(Function(p) TabPages.Contains(p))
                 TabPages.Insert(before, page)

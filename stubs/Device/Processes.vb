@@ -66,6 +66,8 @@ Namespace Renriren.Device
             Get
                 Select Case Type
                     Case DeviceType.IQ
+                        ' A main board without a sensor has no gas to zero, calibrate or bump.
+                        If SubDevice(Of IQSensor)() Is Nothing Then Return FeatureType.AnalogueOutput Or FeatureType.Ramp Or FeatureType.Relays
                         Return FeatureType.ZeroMenu Or FeatureType.ZeroComplete_24_1 Or FeatureType.Calibrate Or FeatureType.CalPerformProdQuick Or
                             FeatureType.Bump Or FeatureType.AnalogueOutput Or FeatureType.Ramp Or FeatureType.Relays
                     Case DeviceType.IQSensor
