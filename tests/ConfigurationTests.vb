@@ -114,11 +114,13 @@ Public Class ConfigurationTests
     <Fact>
     Public Sub SavedCopyLoadsBackToBeWritten()
         TestEnvironment.Fresh()
-        Unit("IQ-100234").SetValue("Identification", "Copy A")
         Unit("IQ-100234").SetValue("FaultRelayWhenInhibit", 1)
         Using main As New DetectorsPro.Main()
             Dim page = Open(main, "IQ-100234")
             Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
+            ' The copy is saved after a write, which the unit logs.
+            iq.Misc.txtIdentification.Text = "Copy A"
+            ClickAndWait(page, page.btnWrite)
             page.txtCopyName.Text = "Plant A"
             page.btnSaveCopy.PerformClick()
             Assert.True(File.Exists(Path.Combine(ConfigurableConnection.Connection.StorageFolder, "Configurations", "IQ", "Plant A.xml")))

@@ -359,13 +359,14 @@ Namespace Renriren.Device
             Return Directory.GetFiles(Folder(type), "*.xml").Select(Function(f) CStr(XDocument.Load(f).Root.Attribute("name"))).OrderBy(Function(n) n).ToList()
         End Function
 
+        ''' <summary>Stores the device's values that read back from their text (not the unit's event log).</summary>
         Friend Function Save(dev As Device) As Boolean
             If String.IsNullOrEmpty(dev.StoreName) Then Return False
             Dim root As New XElement("Configuration", New XAttribute("name", dev.StoreName))
             SyncLock dev.StoredValues
                 For Each kv As KeyValuePair(Of String, Object) In dev.StoredValues
                     Dim v As Object = If(TypeOf kv.Value Is [Enum], Convert.ToInt32(kv.Value), kv.Value)
-                    If v Is Nothing Then Continue For
+                    If Not TypeOf v Is IConvertible Then Continue For
                     root.Add(New XElement("Value", New XAttribute("name", kv.Key), New XAttribute("type", v.GetType().FullName), Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)))
                 Next
             End SyncLock
