@@ -137,6 +137,17 @@ Public Class ConfigurationTests
             ClickAndWait(page, page.btnWrite)
             Assert.Equal("Copy A", Unit("IQ-100234").GetValue("Identification"))
             Assert.Equal(1US, CUShort(Unit("IQ-100234").GetValue("FaultRelayWhenInhibit")))
+
+            ' An IR copy keeps the unit's Modbus address and baud rate (5 at 19200), which the unit works out.
+            page = Open(main, "IR-771502")
+            Dim ir = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIRxxConfiguration)
+            page.txtCopyName.Text = "Tank B"
+            page.btnSaveCopy.PerformClick()
+            ir.Comms.nudMBAddress.Value = 9
+            page.cmbCopies.SelectedItem = "Tank B"
+            page.btnLoad.PerformClick()
+            Assert.Equal(5D, ir.Comms.nudMBAddress.Value)
+            Assert.Equal(2, ir.Comms.cmbBaudRate.SelectedIndex)
         End Using
     End Sub
 

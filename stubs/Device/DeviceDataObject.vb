@@ -87,8 +87,9 @@ Namespace Renriren.Device
             End SyncLock
         End Sub
 
-        ''' <summary>Takes over the values other holds (a copy of another device's data).</summary>
+        ''' <summary>Takes over every value other shows (a copy of another device's data).</summary>
         Friend Sub CopyFrom(other As DeviceDataObject)
+            other.HoldShown()
             SyncLock other.held
                 For Each kv As KeyValuePair(Of String, Object) In other.held
                     SetField(kv.Key, kv.Value)
@@ -114,6 +115,13 @@ Namespace Renriren.Device
             Parent.OnDataRead()
             Return True
         End Function
+
+        ''' <summary>Holds every value the block's properties show, those the unit works out from others too.</summary>
+        Friend Sub HoldShown()
+            For Each p As Reflection.PropertyInfo In [GetType]().GetProperties(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly).Where(Function(x) x.CanWrite)
+                p.SetValue(Me, p.GetValue(Me))
+            Next
+        End Sub
 
         ''' <summary>
         ''' Sends the held values of the given sections (Nothing = all) to the unit, reporting
@@ -224,13 +232,14 @@ Namespace Renriren.Device
     Partial Public MustInherit Class Device
 
         Private _configuration As DeviceDataObject
-        ''' <summary>The device's configuration block (Nothing for a device without one); another's can be given it.</summary>
+        ''' <summary>The device's configuration block (Nothing for a device without one); another's can be given it, with every value it shows.</summary>
         Public Property Configuration As DeviceDataObject
             Get
                 If _configuration Is Nothing Then _configuration = NewConfiguration()
                 Return _configuration
             End Get
             Set(value As DeviceDataObject)
+                If value?.Parent IsNot Nothing Then value.HoldShown()
                 _configuration = value
             End Set
         End Property
