@@ -186,6 +186,10 @@ Public Class ConfigurationTests
             ClickAndWait(page, page.btnWrite)
             Assert.Equal("Failed: the configuration could not be written.", Renriren.Controls.AppGlobals.LastMessage)
             Assert.False(Unit("IQ-100234").Values.ContainsKey("Identification"))
+
+            page = Open(main, "IR-771502")
+            ClickAndWait(page, page.btnWrite)
+            Assert.Equal("The configuration was written.", Renriren.Controls.AppGlobals.LastMessage)
         End Using
     End Sub
 

@@ -42,7 +42,6 @@ Namespace Renriren.Device
 
         Protected Enum Outcome
             OK
-            NoSections
             NoAnswer
         End Enum
 
@@ -125,10 +124,10 @@ Namespace Renriren.Device
 
         ''' <summary>
         ''' Sends the held values of the given sections (Nothing = all) to the unit, reporting
-        ''' (percent, message id) to worker; IDs that are no section of this object are passed over.
+        ''' (percent, message id) to worker; IDs that are no section of this object are passed over,
+        ''' and no sections write nothing.
         ''' </summary>
         Public Overridable Function WriteToDevice(sections As List(Of Integer), worker As BackgroundWorker) As Boolean
-            If sections IsNot Nothing AndAlso sections.Count = 0 Then Return Finish(Outcome.NoSections)
             Dim ids As List(Of Integer) = If(sections, Enumerable.Range(0, Layout.Length).ToList()).Distinct().Where(Function(i) Names(i).Length > 0).ToList()
             For n As Integer = 0 To ids.Count - 1
                 Report(worker, n * 100 \ ids.Count)

@@ -132,7 +132,6 @@ Namespace Renriren.Device
             Protected Overrides Function ResultCode(o As Outcome) As Integer
                 Select Case o
                     Case Outcome.OK : Return CONFIG_RESULT.OK
-                    Case Outcome.NoSections : Return CONFIG_RESULT.NoSections
                     Case Else : Return CONFIG_RESULT.DeviceWriteError
                 End Select
             End Function

@@ -193,7 +193,6 @@ Namespace Renriren.Device
             Protected Overrides Function ResultCode(o As Outcome) As Integer
                 Select Case o
                     Case Outcome.OK : Return SectionStatus.Complete
-                    Case Outcome.NoSections : Return SectionStatus.InvalidSection
                     Case Else : Return SectionStatus.Closed
                 End Select
             End Function
