@@ -182,7 +182,7 @@ Public Class CalibrationTests
             WaitPage(Of DetectorsPro.ZeroComplete)(tab)
             Assert.Equal(Text("Success"), Result(tab))
             Assert.InRange(Reading(dev), -0.5, 0.5)
-            Assert.NotNull(dev.GetValue("LastZeroDate"))
+            Assert.Equal(Date.Today, Renriren.Device.AppGlobals.CalcDate(DirectCast(dev, IRxx).IRxxIdentification.LastZeroTime).Date)
             Click(tab, "btnFinish")
             Assert.IsType(Of ToolStart)(tab.Controls(0))
             tabs.SelectedTab = Find(Of SWF.TabPage)(page, "tpCalibrate")
@@ -388,6 +388,10 @@ Public Class CalibrationTests
             Click(tab, "btnField")
             WaitPage(Of DetectorsPro.ZeroComplete)(tab)
             Assert.Equal(Text("Success") & ": " & Text("CAL_STATUS_ZERO_AlreadyCalibrated"), Result(tab))
+            ' The summary's last zero follows it.
+            main.pnlSideBar.btnSummary.PerformClick()
+            Dim calBump As DetectorsPro.sumSection = main.ActivePage.Controls.OfType(Of DetectorsPro.sumIQTransmitter)().Single().sectCalBump
+            Assert.True(WaitFor(Function() calBump.tlpData.Controls.OfType(Of Label)().Any(Function(l) l.Identifier = "LastZero" AndAlso calBump.tlpData.GetControlFromPosition(1, calBump.tlpData.GetRow(l)).Text = Date.Today.ToString("dd/MMM/yyyy"))))
         End Using
     End Sub
 

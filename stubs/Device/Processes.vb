@@ -79,7 +79,7 @@ Namespace Renriren.Device
         End Property
 
         ''' <summary>The tool a process or setting belongs to.</summary>
-        Private Shared Function ToolOf(ft As FeatureType) As FeatureType
+        Protected Shared Function ToolOf(ft As FeatureType) As FeatureType
             Select Case ft
                 Case FeatureType.ZeroFieldMode, FeatureType.ZeroProdMode, FeatureType.ZeroProdModeQuick
                     Return FeatureType.ZeroMenu
@@ -264,7 +264,7 @@ Namespace Renriren.Device
             LogProcess(p)
         End Sub
 
-        ''' <summary>An IQ logs each zero, calibration and bump test it performs: its start, then its result.</summary>
+        ''' <summary>An IQ logs each zero, calibration and bump test it performs: its start, then its result; one that succeeds is its last.</summary>
         Private Sub LogProcess(p As SimProcess)
             Dim iq As IQ = TryCast(Me, IQ)
             If iq Is Nothing Then Return
@@ -272,13 +272,22 @@ Namespace Renriren.Device
                 Case FeatureType.BumpTest, FeatureType.BUMPTEST_SMART
                     iq.IQLogging.Record(IQ.LOG_EVENT.BUMP_RESULT, IQ.ACTION_STATUS.BEGUN, CUInt(If(p.Feature = FeatureType.BUMPTEST_SMART, IQ.BUMP_TYPE.QUICK, IQ.BUMP_TYPE.STANDARD)))
                     iq.IQLogging.Record(IQ.LOG_EVENT.BUMP_RESULT, IQ.ACTION_STATUS.ENDED, CUInt(p.Result))
+                    If p.Result = IQ.BUMP_RESULT.Pass Then SetLast("Bump", "")
                 Case FeatureType.ZeroFieldMode, FeatureType.ZeroProdMode, FeatureType.ZeroProdModeQuick
                     iq.IQLogging.Record(IQ.LOG_EVENT.CALIBRATION_START, IQ.ACTION_STATUS.BEGUN, CSng(Operational.Value))
                     iq.IQLogging.Record(IQ.LOG_EVENT.CALIBRATION_START, IQ.ACTION_STATUS.ENDED, CUInt(p.State))
+                    If p.State <> IQ.CAL_STATUS_ZERO.OutOfRange Then SetLast("Zero", "")
                 Case Else
                     iq.IQLogging.Record(IQ.LOG_EVENT.CALIBRATION_SUCCESS, IQ.ACTION_STATUS.BEGUN, CSng(Num("CalLevel", Range / 2)))
                     iq.IQLogging.Record(IQ.LOG_EVENT.CALIBRATION_SUCCESS, IQ.ACTION_STATUS.ENDED, CUInt(p.State))
+                    If p.State = IQ.CAL_STATUS_CAL.Success Then SetLast("Cal", "")
             End Select
+        End Sub
+
+        ''' <summary>Records a zero, calibration or bump ("Zero", "Cal", "Bump") done now, and by whom, under the names the identification reads.</summary>
+        Protected Sub SetLast(what As String, by As String)
+            SetValue("Last" & what & "Time", CDbl(AppGlobals.CalcSecs(Date.Now)))
+            SetValue("Last" & what & "By", by)
         End Sub
 
         ''' <summary>Sets the zero to the reading now, unless it is already zero or too far off to be clean air.</summary>
@@ -370,7 +379,7 @@ Namespace Renriren.Device
             SetValue("LastCalProcess", process.ToString())
             SetValue("LastCalApplication", application)
             SetValue("LastCalFlag", flag)
-            SetValue("LastCalDate", CDbl(AppGlobals.CalcSecs(Date.Now)))
+            SetLast(If(ToolOf(process) = FeatureType.ZeroMenu, "Zero", "Cal"), application)
         End Sub
 
     End Class
@@ -378,12 +387,12 @@ Namespace Renriren.Device
     Partial Public Class IRxx
 
         Public Sub SetZeroDetails()
-            SetValue("LastZeroDate", CDbl(AppGlobals.CalcSecs(Date.Now)))
+            SetLast("Zero", "")
         End Sub
 
         ''' <summary>Records the calibration date and the next one due.</summary>
         Public Sub SetCalDetails()
-            SetValue("LastCalDate", CDbl(AppGlobals.CalcSecs(Date.Now)))
+            SetLast("Cal", "")
             SetValue("CalDueDate", CDbl(AppGlobals.CalcSecs(Date.Today.AddDays(Num("CalIntervalDays", 180)))))
         End Sub
 
