@@ -53,10 +53,11 @@ Namespace Renriren.Controls
             btnNext.Enabled = False
         End Sub
 
-        ''' <summary>Reads the picked device's configuration and language, makes it the active device and goes on.</summary>
+        ''' <summary>Reads the picked device's configuration and language, makes it the active device and goes on; a unit the side bar lists already goes on as listed.</summary>
         Private Sub SelectDevice()
             Dim dev As Renriren.Device.Device = TryCast(lstDevices.SelectedItem, Renriren.Device.Device)
             If dev Is Nothing Then Return
+            dev = If(AppGlobalsModule.MainForm.pnlSideBar.Devices.FirstOrDefault(Function(d) d.Sim Is dev.Sim), dev)
             dev.Configuration?.ReadFromDevice()
             dev.Language?.ReadFromDevice()
             AppGlobalsModule.MainForm.pnlSideBar.AddDevice(dev, True)
