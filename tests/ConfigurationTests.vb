@@ -131,11 +131,13 @@ Public Class ConfigurationTests
     <Fact>
     Public Sub SavedCopyLoadsBackToBeWritten()
         TestEnvironment.Fresh()
-        Unit("IQ-100234").SetValue("Identification", "Copy A")
         Unit("IQ-100234").SetValue("FaultRelayWhenInhibit", 1)
         Using main As New DetectorsPro.Main()
             Dim page = Open(main, "IQ-100234")
             Dim iq = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIQConfiguration)
+            ' The copy is saved after a write, which the unit logs.
+            iq.Misc.txtIdentification.Text = "Copy A"
+            ClickAndWait(page, page.btnWrite)
             page.txtCopyName.Text = "Plant A"
             page.btnSaveCopy.PerformClick()
             Assert.True(File.Exists(Path.Combine(ConfigurableConnection.Connection.StorageFolder, "Configurations", "IQ", "Plant A.xml")))
@@ -152,6 +154,17 @@ Public Class ConfigurationTests
             ClickAndWait(page, page.btnWrite)
             Assert.Equal("Copy A", Unit("IQ-100234").GetValue("Identification"))
             Assert.Equal(1US, CUShort(Unit("IQ-100234").GetValue("FaultRelayWhenInhibit")))
+
+            ' An IR copy keeps the unit's Modbus address and baud rate (5 at 19200), which the unit works out.
+            page = Open(main, "IR-771502")
+            Dim ir = DirectCast(page.ActiveConfigPage, DetectorsPro.pgIRxxConfiguration)
+            page.txtCopyName.Text = "Tank B"
+            page.btnSaveCopy.PerformClick()
+            ir.Comms.nudMBAddress.Value = 9
+            page.cmbCopies.SelectedItem = "Tank B"
+            page.btnLoad.PerformClick()
+            Assert.Equal(5D, ir.Comms.nudMBAddress.Value)
+            Assert.Equal(2, ir.Comms.cmbBaudRate.SelectedIndex)
         End Using
     End Sub
 
@@ -190,6 +203,10 @@ Public Class ConfigurationTests
             ClickAndWait(page, page.btnWrite)
             Assert.Equal("Failed: the configuration could not be written.", Renriren.Controls.AppGlobals.LastMessage)
             Assert.False(Unit("IQ-100234").Values.ContainsKey("Identification"))
+
+            page = Open(main, "IR-771502")
+            ClickAndWait(page, page.btnWrite)
+            Assert.Equal("The configuration was written.", Renriren.Controls.AppGlobals.LastMessage)
         End Using
     End Sub
 

@@ -42,7 +42,6 @@ Namespace Renriren.Device
 
         Protected Enum Outcome
             OK
-            NoSections
             NoAnswer
         End Enum
 
@@ -87,8 +86,9 @@ Namespace Renriren.Device
             End SyncLock
         End Sub
 
-        ''' <summary>Takes over the values other holds (a copy of another device's data).</summary>
+        ''' <summary>Takes over every value other shows (a copy of another device's data).</summary>
         Friend Sub CopyFrom(other As DeviceDataObject)
+            other.HoldShown()
             SyncLock other.held
                 For Each kv As KeyValuePair(Of String, Object) In other.held
                     SetField(kv.Key, kv.Value)
@@ -115,12 +115,19 @@ Namespace Renriren.Device
             Return True
         End Function
 
+        ''' <summary>Holds every value the block's properties show, those the unit works out from others too.</summary>
+        Friend Sub HoldShown()
+            For Each p As Reflection.PropertyInfo In [GetType]().GetProperties(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly).Where(Function(x) x.CanWrite)
+                p.SetValue(Me, p.GetValue(Me))
+            Next
+        End Sub
+
         ''' <summary>
         ''' Sends the held values of the given sections (Nothing = all) to the unit, reporting
-        ''' (percent, message id) to worker; IDs that are no section of this object are passed over.
+        ''' (percent, message id) to worker; IDs that are no section of this object are passed over,
+        ''' and no sections write nothing.
         ''' </summary>
         Public Overridable Function WriteToDevice(sections As List(Of Integer), worker As BackgroundWorker) As Boolean
-            If sections IsNot Nothing AndAlso sections.Count = 0 Then Return Finish(Outcome.NoSections)
             Dim ids As List(Of Integer) = If(sections, Enumerable.Range(0, Layout.Length).ToList()).Distinct().Where(Function(i) Names(i).Length > 0).ToList()
             For n As Integer = 0 To ids.Count - 1
                 Report(worker, n * 100 \ ids.Count)
@@ -224,13 +231,14 @@ Namespace Renriren.Device
     Partial Public MustInherit Class Device
 
         Private _configuration As DeviceDataObject
-        ''' <summary>The device's configuration block (Nothing for a device without one); another's can be given it.</summary>
+        ''' <summary>The device's configuration block (Nothing for a device without one); another's can be given it, with every value it shows.</summary>
         Public Property Configuration As DeviceDataObject
             Get
                 If _configuration Is Nothing Then _configuration = NewConfiguration()
                 Return _configuration
             End Get
             Set(value As DeviceDataObject)
+                If value?.Parent IsNot Nothing Then value.HoldShown()
                 _configuration = value
             End Set
         End Property
@@ -359,13 +367,14 @@ Namespace Renriren.Device
             Return Directory.GetFiles(Folder(type), "*.xml").Select(Function(f) CStr(XDocument.Load(f).Root.Attribute("name"))).OrderBy(Function(n) n).ToList()
         End Function
 
+        ''' <summary>Stores the device's values that read back from their text (not the unit's event log).</summary>
         Friend Function Save(dev As Device) As Boolean
             If String.IsNullOrEmpty(dev.StoreName) Then Return False
             Dim root As New XElement("Configuration", New XAttribute("name", dev.StoreName))
             SyncLock dev.StoredValues
                 For Each kv As KeyValuePair(Of String, Object) In dev.StoredValues
                     Dim v As Object = If(TypeOf kv.Value Is [Enum], Convert.ToInt32(kv.Value), kv.Value)
-                    If v Is Nothing Then Continue For
+                    If Not TypeOf v Is IConvertible Then Continue For
                     root.Add(New XElement("Value", New XAttribute("name", kv.Key), New XAttribute("type", v.GetType().FullName), Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)))
                 Next
             End SyncLock
