@@ -127,6 +127,8 @@ Namespace Renriren.Controls
             Dim bauds As List(Of Integer) = s.BaudRates.Select(Function(b) CInt(b)).ToList()
             OutMsg("Scanning")
             Dim found As List(Of Renriren.Device.Device) = SimulatedDevice.Scan(ports, bauds, s.MinModbusAddress, s.MaxModbusAddress, s.StopScanOnFirst)
+            ' A unit listed already stays listed as it was, so its page goes on.
+            found = found.Select(Function(f) If(pnlSideBar.Devices.FirstOrDefault(Function(d) d.Sim Is f.Sim), f)).ToList()
             pnlSideBar.ClearDevices()
             For Each dev As Renriren.Device.Device In found
                 pnlSideBar.AddDevice(dev, False)

@@ -31,7 +31,8 @@ Namespace Renriren.Device
 
         Public Property COMPort As String = ""
         Public Property BaudRate As Integer
-        Public Property ModbusAddress As Integer
+        ''' <summary>The unit's Modbus address; a new device (the defaults) starts at the lowest, 1.</summary>
+        Public Property ModbusAddress As Integer = 1
 
         ''' <summary>A virtual device is a configuration held on the PC, not a unit on a port.</summary>
         Public ReadOnly Property IsVirtual As Boolean
