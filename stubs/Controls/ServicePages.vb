@@ -57,7 +57,7 @@ Namespace Renriren.Controls
         Private Sub SelectDevice()
             Dim dev As Renriren.Device.Device = TryCast(lstDevices.SelectedItem, Renriren.Device.Device)
             If dev Is Nothing Then Return
-            dev = If(AppGlobalsModule.MainForm.pnlSideBar.Devices.FirstOrDefault(Function(d) d.Sim Is dev.Sim), dev)
+            dev = AppGlobalsModule.MainForm.pnlSideBar.Listed(dev)
             dev.Configuration?.ReadFromDevice()
             dev.Language?.ReadFromDevice()
             AppGlobalsModule.MainForm.pnlSideBar.AddDevice(dev, True)

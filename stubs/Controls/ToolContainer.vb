@@ -32,12 +32,6 @@ Namespace Renriren.Controls
         Private Shared Sub Translate(ctrl As Control)
             For Each c As Control In ctrl.Controls
                 If TypeOf c Is ITranslatable Then DirectCast(c, ITranslatable).Translate()
-                ' A radio button's text stands on its partner label.
-                Dim rad As RadioButton = TryCast(c, RadioButton)
-                If rad?.PartnerLabel IsNot Nothing AndAlso rad.Text <> "" Then
-                    rad.PartnerLabel.Text = rad.Text
-                    rad.Text = ""
-                End If
                 If Not TypeOf c Is ToolPage Then Translate(c)
             Next
         End Sub

@@ -128,7 +128,7 @@ Namespace Renriren.Controls
             OutMsg("Scanning")
             Dim found As List(Of Renriren.Device.Device) = SimulatedDevice.Scan(ports, bauds, s.MinModbusAddress, s.MaxModbusAddress, s.StopScanOnFirst)
             ' A unit listed already stays listed as it was, so its page goes on.
-            found = found.Select(Function(f) If(pnlSideBar.Devices.FirstOrDefault(Function(d) d.Sim Is f.Sim), f)).ToList()
+            found = found.Select(AddressOf pnlSideBar.Listed).ToList()
             pnlSideBar.ClearDevices()
             For Each dev As Renriren.Device.Device In found
                 pnlSideBar.AddDevice(dev, False)
@@ -225,6 +225,11 @@ Namespace Renriren.Controls
                 Return lstDevices.Items.Cast(Of Renriren.Device.Device)()
             End Get
         End Property
+
+        ''' <summary>The listed object for dev's unit, or dev when its unit is not listed.</summary>
+        Public Function Listed(dev As Renriren.Device.Device) As Renriren.Device.Device
+            Return If(Devices.FirstOrDefault(Function(d) d.Sim Is dev.Sim), dev)
+        End Function
 
         ''' <summary>Lists dev unless it is listed already; with selectIt it is selected too.</summary>
         Public Sub AddDevice(dev As Renriren.Device.Device, selectIt As Boolean)
