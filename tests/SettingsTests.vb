@@ -126,4 +126,19 @@ Public Class SettingsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ResetGivesTheDefaultConnectionsAfterASave()
+        TestEnvironment.Fresh()
+        Renriren.Controls.AppGlobals.LicenseManager.Company = 13
+        Using main As New DetectorsPro.Main()
+            OpenSettings(main).btnOK.PerformClick()
+            DetectorsPro.My.Settings.Reload()
+            Dim dlg = OpenSettings(main)
+            dlg.tcSettings.SelectedTab = dlg.tbConnections
+            dlg.btnReset.PerformClick()
+            Assert.Equal("CommonServiceRepair", dlg.CommonServiceRepairDatabase.Text)
+            dlg.Close()
+        End Using
+    End Sub
+
 End Class

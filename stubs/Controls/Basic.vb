@@ -419,7 +419,17 @@ Namespace Renriren.Controls
                 SetColours()
             End Set
         End Property
+        Private _unitString As String
+        ''' <summary>The unit shown after the value; setting it redraws the shown text.</summary>
         Public Property UnitString As String
+            Get
+                Return _unitString
+            End Get
+            Set(value As String)
+                _unitString = value
+                UpdateEditText()
+            End Set
+        End Property
         Public Property Identifier As String
         Public Property Prefix As String
         Public Property Suffix As String

@@ -62,6 +62,8 @@ Namespace Renriren.Controls
 
         ''' <summary>Builds the device's pages, then selects it; Nothing goes back to the home page.</summary>
         Public Sub SetActiveDevice(dev As Renriren.Device.Device)
+            ' A message about the device left does not carry over to the next one.
+            If dev IsNot Device Then ShowStatus("")
             If dev IsNot Nothing Then SetUpPages(dev)
             SelectDevice(dev)
         End Sub
@@ -133,10 +135,11 @@ Namespace Renriren.Controls
             For Each dev As Renriren.Device.Device In found
                 pnlSideBar.AddDevice(dev, False)
             Next
-            OutMsg(found.Count & " " & AppGlobals.ActiveLanguage.LoadString("DevicesFound"), False)
-            ' A device no longer listed is left for the home page.
+            ' A device no longer listed is left for the home page; one still listed is marked again.
             If Device IsNot Nothing AndAlso Not pnlSideBar.Devices.Contains(Device) Then SetActiveDevice(Nothing)
+            pnlSideBar.SetActiveDevice()
             If s.AutoAcceptFirst AndAlso found.Count > 0 Then SetActiveDevice(found(0))
+            OutMsg(found.Count & " " & AppGlobals.ActiveLanguage.LoadString("DevicesFound"), False)
         End Sub
 
         ''' <summary>Compares the selected device's clock with the PC's.</summary>
