@@ -219,15 +219,8 @@ Namespace Renriren.Controls
 
         ''' <summary>Translates the title and the controls that carry an identifier.</summary>
         Public Overridable Sub InitStrings()
-            Translate(Me)
+            Language.Update(Me, GetType(ConfigSection))
             Invalidate()
-        End Sub
-
-        Private Shared Sub Translate(ctl As Control)
-            For Each c As Control In ctl.Controls
-                If TypeOf c Is ITranslatable Then DirectCast(c, ITranslatable).Translate()
-                If Not TypeOf c Is ConfigSection Then Translate(c)
-            Next
         End Sub
 
         ''' <summary>Shows the values dev holds (a stored copy).</summary>

@@ -64,11 +64,15 @@ Namespace Renriren.Controls
             Next
         End Sub
 
-        ''' <summary>Translates again ctrl and every control in it that has an identifier.</summary>
-        Public Shared Sub Update(ctrl As Control)
+        ''' <summary>Translates again ctrl and every control in it that has an identifier; with skip, not the controls inside one of that type.</summary>
+        Public Shared Sub Update(ctrl As Control, Optional skip As Type = Nothing)
             If TypeOf ctrl Is ITranslatable Then DirectCast(ctrl, ITranslatable).Translate()
             For Each c As Control In ctrl.Controls
-                Update(c)
+                If skip IsNot Nothing AndAlso skip.IsInstanceOfType(c) Then
+                    If TypeOf c Is ITranslatable Then DirectCast(c, ITranslatable).Translate()
+                Else
+                    Update(c, skip)
+                End If
             Next
         End Sub
 

@@ -23,17 +23,10 @@ Namespace Renriren.Controls
 
         ''' <summary>Takes the texts of the page's controls from the active language.</summary>
         Public Overridable Sub InitStrings()
-            Translate(Me)
+            Language.Update(Me, GetType(ToolPage))
         End Sub
 
         Public Overridable Sub InitLicensing()
-        End Sub
-
-        Private Shared Sub Translate(ctrl As Control)
-            For Each c As Control In ctrl.Controls
-                If TypeOf c Is ITranslatable Then DirectCast(c, ITranslatable).Translate()
-                If Not TypeOf c Is ToolPage Then Translate(c)
-            Next
         End Sub
 
         Protected Sub OnNextPage()

@@ -136,8 +136,7 @@ Namespace Renriren.Controls
                 pnlSideBar.AddDevice(dev, False)
             Next
             ' A device no longer listed is left for the home page; one still listed is marked again.
-            If Device IsNot Nothing AndAlso Not pnlSideBar.Devices.Contains(Device) Then SetActiveDevice(Nothing)
-            pnlSideBar.SetActiveDevice()
+            If Device IsNot Nothing AndAlso Not pnlSideBar.Devices.Contains(Device) Then SetActiveDevice(Nothing) Else pnlSideBar.SetActiveDevice()
             If s.AutoAcceptFirst AndAlso found.Count > 0 Then SetActiveDevice(found(0))
             OutMsg(found.Count & " " & AppGlobals.ActiveLanguage.LoadString("DevicesFound"), False)
         End Sub
