@@ -43,7 +43,7 @@ Public Class AOutSetup
     End Sub
 
     Private Sub bgwRun_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwRun.RunWorkerCompleted
-        If CBool(e.Result) Then
+        If e.Error Is Nothing AndAlso CBool(e.Result) Then
             MyBase.OnNextPage()
         Else
             RenrirenMessageBox(LoadStr("CalFailedStart"), "DEFAULT", MessageBoxButtons.OK, Nothing, False, "")
