@@ -73,6 +73,12 @@ Public Class BumpComplete
 
     Private Sub bgwFinish_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwFinish.RunWorkerCompleted
 
+        If e.Error IsNot Nothing Then
+            lblResult.Text = AppGlobalsModule.LoadStr("Error")
+            lblResult.ForeColor = AppGlobalsModule.ActiveColourTheme.ErrorText
+            Return
+        End If
+
         OnCancel()
 
     End Sub
@@ -93,17 +99,19 @@ Public Class BumpComplete
 
         Dim strResult As String = AppGlobalsModule.LoadStr("Error")
         Dim bolSuccess As Boolean = False
-        If Container.Data IsNot Nothing Then
+        If Container.Data IsNot Nothing AndAlso e.Error Is Nothing Then
             Container.Data.Result = CType(e.Result, Integer)
         End If
 
         Select Case ActiveDevice.Type
 
             Case Renriren.Device.DeviceType.IQ
-                strResult = AppGlobalsModule.LoadEStr(CType(CType(e.Result, Integer), IQ.BUMP_RESULT))
-                ' Only result 1 counts as a pass. Other device types keep the Error text in the
-                ' failure colour.
-                bolSuccess = (CType(e.Result, Integer) = 1)
+                If e.Error Is Nothing Then
+                    strResult = AppGlobalsModule.LoadEStr(CType(CType(e.Result, Integer), IQ.BUMP_RESULT))
+                    ' Only result 1 counts as a pass. Other device types keep the Error text in the
+                    ' failure colour.
+                    bolSuccess = (CType(e.Result, Integer) = 1)
+                End If
 
         End Select
 
