@@ -109,7 +109,7 @@ Public Class BumpStarting
         tag.BumpCriteria = criteria
 
         ' get the result
-        Dim result As Integer = CInt(e.Result)
+        Dim result As Integer = If(e.Error Is Nothing, CInt(e.Result), 255)
 
         ' State 2 is the state the running page keeps polling on, so it moves forward. Any other
         ' end state goes straight to the final page.
