@@ -86,6 +86,11 @@ Public Class CalibrateComplete
     End Sub
     Private Sub bgwFinish_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwFinish.RunWorkerCompleted
         ' The base finish handling runs only once the latch has been released.
+        If e.Error IsNot Nothing Then
+            lblResult.Text = AppGlobalsModule.LoadStr("Error")
+            lblResult.ForeColor = AppGlobalsModule.ActiveColourTheme.ErrorText
+            Return
+        End If
         MyBase.btnFinish_Click(sender, e)
 
     End Sub
