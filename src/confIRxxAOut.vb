@@ -48,7 +48,7 @@ Public Class confIRxxAOut
 
         'load fields
         Me.nudSignalRange.InitValue(Me.Config.SignalRange, 100)
-        Me.nudTimeout.InitValue(Me.Config.OutputHoldTimeout, 5)
+        Me.nudTimeout.InitValue(Me.Config.OutputHoldTimeout, Me.nudTimeout.Minimum)
         Me.nudObscuration.InitValue(Me.Config.ObscurationWarningLevel, 10)
 
         'levels
