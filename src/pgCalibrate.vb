@@ -167,7 +167,7 @@ Public Class pgCalibrate
 		tpBump.Identifier = 3
 		tpAnalogueOut.Identifier = 4
 		tpSpan.Identifier = 5
-		tpSpan.Identifier = 6
+		tpTrim.Identifier = 6
 		tpRamp.Identifier = 7
 		tpRelays.Identifier = 8
 		InitLicensing()
@@ -276,7 +276,7 @@ Public Class pgCalibrate
 		pageList.Add(New ToolStart("Relay"))
 		pageList.Add(New RelayControl())
 
-		SpanContainer = New ToolContainer(Me, FeatureType.Relays, tcTools, tpRelays, pageList, Nothing)
+		RlayContainer = New ToolContainer(Me, FeatureType.Relays, tcTools, tpRelays, pageList, Nothing)
 	End Sub
 
 	Private Sub InitGraphs()
@@ -458,7 +458,7 @@ Public Class pgCalibrate
 		If Device Is Nothing Then Throw New NullReferenceException("Cannot update the graph with no device.")
 		If Device.Operational Is Nothing Then Throw New NullReferenceException("Cannot update the graph with no operational data.")
 
-		If CBool(e.Result) = False Then
+		If e.Error IsNot Nothing OrElse CBool(e.Result) = False Then
 			AppGlobalsModule.OutMsg("Failed retrieving output values.", False)
 
 			' RunWorkerAsync throws while the worker is busy, so this waits for it. DoEvents keeps
