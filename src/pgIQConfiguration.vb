@@ -244,7 +244,11 @@ Public Class pgIQConfiguration
         Dim iqDevice As IQ = Device
 
         If iqDevice.IsVirtual Then
-            iqDevice.IQConfiguration.WriteToDatabase(False)
+            If Not iqDevice.IQConfiguration.WriteToDatabase(False) Then
+                e.Result = IQ.CONFIG_RESULT.DeviceConfig
+                Exit Sub
+            End If
+            e.Result = IQ.CONFIG_RESULT.OK
         Else
 
             ' A failed configuration write stops here, so language data is never written after it.
@@ -276,12 +280,18 @@ Public Class pgIQConfiguration
             Dim l As New List(Of Integer)
             l.Add(2)    'language only
 
-            iqDevice.IQDisplay.IQDisplayConfiguration.WriteToDevice(l, Nothing)
+            If Not iqDevice.IQDisplay.IQDisplayConfiguration.WriteToDevice(l, Nothing) Then
+                e.Result = IQ.CONFIG_RESULT.DeviceLanguage
+            End If
         End If
 
     End Sub
 
     Private Sub bgwWrite_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwWrite.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            WriteComplete(IQ.CONFIG_RESULT.SoftwareError)
+            Exit Sub
+        End If
         WriteComplete(CInt(e.Result))
     End Sub
 
@@ -345,7 +355,7 @@ Public Class pgIQConfiguration
         ' other sections. If it was the only change, bgwWrite finds an empty list and reports OK.
         Sections.Remove(7)
 
-        If CBool(e.Result) Then
+        If e.Error Is Nothing AndAlso CBool(e.Result) Then
             bgwWrite.RunWorkerAsync()
         Else
             WriteComplete(IQ.CONFIG_RESULT.SynchroniseFailed)
