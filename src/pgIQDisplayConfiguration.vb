@@ -123,7 +123,7 @@ Partial Public Class pgIQDisplayConfiguration
     End Sub
     Private Sub bgwWrite_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwWrite.RunWorkerCompleted
 
-        Dim result As Boolean = CBool(e.Result)
+        Dim result As Boolean = e.Error Is Nothing AndAlso CBool(e.Result)
 
         Dim Message As String = If(result, "Successfully_Complete", "Failed_WriteError")
         Progress.SetResult(Message, result)
