@@ -74,6 +74,11 @@ Public Class pgIQSensorConfiguration
         Dim ResultString As String = ""
         Dim Success As Boolean = False
 
+        If e.Error IsNot Nothing Then
+            Progress.SetResult("Failed_Software_Error", False)
+            Exit Sub
+        End If
+
         ' A value not listed leaves an empty message and Success False.
         Select Case CType(e.Result, Renriren.Device.IQ.LAST_ERROR)
             Case Renriren.Device.IQ.LAST_ERROR.IQ_ERROR_SOFTWARE_ERROR
