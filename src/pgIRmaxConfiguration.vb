@@ -96,6 +96,10 @@ Public Class pgIRmaxConfiguration
     Private Sub bgwInit_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwInit.RunWorkerCompleted
         'Now that the config data object is loaded ant populated, the it can be passed
         'to init each config section
+        If e.Error IsNot Nothing Then
+            RenrirenMessageBox("Init read failure", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
+            Return
+        End If
 
         TryInit(Prod)
         TryInit(Misc)
@@ -130,7 +134,7 @@ Public Class pgIRmaxConfiguration
 
         ' Any other code shows no message. The page stays disabled until the reload that follows
         ' re-enables it.
-        Select Case CInt(e.Result)
+        Select Case If(e.Error Is Nothing, CInt(e.Result), 1)
 
             Case -1
                 'Init failure
