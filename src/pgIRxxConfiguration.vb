@@ -115,6 +115,7 @@ Public Class pgIRxxConfiguration
         Progress.InitProgress(Sections.Count, "WritingToDevice")
 
         If Not bgwWrite.IsBusy Then
+            OldKeepalive = AppSettings.KeepAlive
             bgwWrite.RunWorkerAsync()
         End If
 
@@ -252,7 +253,7 @@ Public Class pgIRxxConfiguration
         AppSettings.KeepAlive = OldKeepalive
 
         ' Any other result leaves the text empty and reports failure.
-        Select Case CInt(e.Result)
+        Select Case If(e.Error Is Nothing, CInt(e.Result), CInt(Renriren.Device.SaveResult.WriteError))
             Case Renriren.Device.SaveResult.SoftwareError
                 resultText = "Failed_Software_error"
             Case Renriren.Device.SaveResult.Success

@@ -204,7 +204,16 @@ Public Class ConfigurationTests
             Assert.Equal("Failed: the configuration could not be written.", Renriren.Controls.AppGlobals.LastMessage)
             Assert.False(Unit("IQ-100234").Values.ContainsKey("Identification"))
 
+            ' A failed I-Module write leaves the keep-alive setting as it was.
+            Renriren.Controls.AppGlobals.LicenseManager.Type = LicenseManager.LicenseType.All
             page = Open(main, "IR-771502")
+            DirectCast(page.ActiveConfigPage, DetectorsPro.pgIRxxConfiguration).AOut.nudImodObsWarning.Value -= 1
+            Unit("IR-771502").Children(0).Connected = False
+            ClickAndWait(page, page.btnWrite)
+            Assert.Equal("Failed: the gas characterisation could not be written.", Renriren.Controls.AppGlobals.LastMessage)
+            Assert.True(Renriren.Controls.AppGlobals.AppSettings.KeepAlive)
+
+            Unit("IR-771502").Children(0).Connected = True
             ClickAndWait(page, page.btnWrite)
             Assert.Equal("The configuration was written.", Renriren.Controls.AppGlobals.LastMessage)
         End Using
