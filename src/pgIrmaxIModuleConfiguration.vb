@@ -49,6 +49,7 @@ Public Class pgIrmaxIModuleConfiguration
         ' Initialise the progress bar / dialog
         Progress.InitProgress(Sections.Count, "WritingToDevice")
 
+        OldKeepalive = AppSettings.KeepAlive
         If (Not bgwWrite.IsBusy = True) Then bgwWrite.RunWorkerAsync()
 
         Progress.ShowDialog()
@@ -78,13 +79,13 @@ Public Class pgIrmaxIModuleConfiguration
 
 
     Private Sub bgwWrite_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwWrite.DoWork
-        ' Section 5 first needs the gas characterisation set. If that fails, Result is 4 and the
+        ' Section 5 first needs the gas characterisation set. If that fails, Result is -1 and the
         ' device write below is skipped.
         If (Sections.Contains(5)) Then
             If (IMod.SetGasCharacterisation(GasID, Nothing) = True) Then
                 e.Result = 0
             Else
-                e.Result = 4
+                e.Result = -1
             End If
 
         End If
@@ -112,7 +113,7 @@ Public Class pgIrmaxIModuleConfiguration
         Dim ProgressStatus As Boolean = False
 
         AppSettings.KeepAlive = OldKeepalive
-        Select Case CInt(e.Result)
+        Select Case If(e.Error Is Nothing, CInt(e.Result), -1)
             Case 0
                 ProgressLabel = "FAILED_INVALIDSECTION"
             Case 1
