@@ -245,7 +245,7 @@ Public Class pgLogIQ
     ''' Logging has initialised
     ''' </summary>
     Private Sub bgwIQLogInit_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwIQLogInit.RunWorkerCompleted
-        Dim res = CBool(e.Result)
+        Dim res = e.Error Is Nothing AndAlso CBool(e.Result)
 
         ' Set the log values
         If res Then
@@ -391,7 +391,11 @@ Public Class pgLogIQ
     ''' <param name="e">The arguments passed from the object</param>
     Private Sub bgwIQSeek_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwIQSeek.RunWorkerCompleted, bgwIQRead.RunWorkerCompleted
         ' Did the operation fail (then the UI lock the Seek or Read took is released too)
-        If Not CBool(e.Result) Then Mode = LogMode.Idle : Renriren.Controls.AppGlobals.SetUILock(False)
+        If e.Error IsNot Nothing OrElse Not CBool(e.Result) Then
+            Mode = LogMode.Idle
+            Renriren.Controls.AppGlobals.SetUILock(False)
+            CType(Device, CommsObject).MBComms.LockFeedback(TxRxState.None)
+        End If
 
         ' Enable the window
         Me.Enabled = True
@@ -617,11 +621,11 @@ Public Class pgLogIQ
             Case LogMode.Reading
                 ' Mode is set to Cancel before cancelling so that the completion handlers see a
                 ' non-seeking state. Writing matches no case and cannot be cancelled here.
-                Mode = LogMode.Cancel
+                Me.Invoke(New MethodInvoker(Sub() Mode = LogMode.Cancel))
                 IQ.IQLogging.CancelRead()
             ' Currently seeking so kill a sequence
             Case LogMode.SeekingFrom, LogMode.SeekingTo
-                Mode = LogMode.Cancel
+                Me.Invoke(New MethodInvoker(Sub() Mode = LogMode.Cancel))
                 IQ.IQLogging.CancelSeek()
             Case LogMode.Idle
                 ' Do nothing
@@ -967,7 +971,7 @@ Public Class pgLogIQ
                 ' Need to append to the previous one (if relevent)
                 result = Nothing        ' we don't add a new event row, we might have to grab the one above, if for this same column type
                 Dim actionColumn As ListViewExItem = Me.Logging.GetLastItem
-                If actionColumn.SubItems(2).Text.Equals(LoadEStr(SENSOR_INFO.FIRMWARE)) Then    ' we can skip the test actually...
+                If actionColumn IsNot Nothing AndAlso actionColumn.SubItems(2).Text.Equals(LoadEStr(SENSOR_INFO.FIRMWARE)) Then    ' we can skip the test actually...
                     Dim s As String = actionColumn.SubItems(3).Text
                     actionColumn.SubItems(3).Text = item.DataText & s
                 End If
