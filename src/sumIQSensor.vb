@@ -109,6 +109,11 @@ Public Class sumIQSensor
 
     Private Sub bgwRefresh_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwRefresh.RunWorkerCompleted
 
+        If e.Error IsNot Nothing Then
+            sectSensor.AddItem("Status", e.Error.Message, True)
+            Return
+        End If
+
         PopulateLiveData()
 
     End Sub
@@ -155,8 +160,12 @@ Public Class sumIQSensor
 
         ' The live rows are written again straight after, so they don't fall back to the "---"
         ' placeholders until the next tick.
-        PopulateData()
-        PopulateLiveData()
+        If e.Error IsNot Nothing Then
+            RenrirenMessageBox(e.Error.Message)
+        Else
+            PopulateData()
+            PopulateLiveData()
+        End If
 
         btnRefresh.Enabled = True
         imgIQ.BackgroundImage = DeviceImage
