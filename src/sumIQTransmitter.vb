@@ -211,12 +211,17 @@ Public Class sumIQTransmitter
 
     ''' <summary>
     ''' This handler runs back on the UI thread, so the sections are refilled here and not in
-    ''' DoWork. It runs after every pass, including timer ones, and restores the picture and button
-    ''' that a manual refresh changed.
+    ''' DoWork. It runs after every pass, including timer ones, and restores the button that a
+    ''' manual refresh changed. The picture is restored after a good read and stays grey after a
+    ''' failed one.
     ''' </summary>
     Private Sub bgwUpdate_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwUpdate.RunWorkerCompleted
-        PopulateData()
         btnRefresh.Enabled = True
+        If e.Error IsNot Nothing Then
+            imgIQ.BackgroundImage = DisabledDeviceImage
+            Return
+        End If
+        PopulateData()
         imgIQ.BackgroundImage = DeviceImage
     End Sub
 
