@@ -44,7 +44,7 @@ Public Class sumSection
     Private Function AddRow() As Integer
         tlpData.RowStyles.Add(New RowStyle(SizeType.AutoSize, 1))
         tlpData.RowCount = tlpData.RowStyles.Count
-        Return tlpData.RowCount
+        Return tlpData.RowCount - 1
     End Function
 
     ''' <summary>

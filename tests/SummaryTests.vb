@@ -97,6 +97,8 @@ Public Class SummaryTests
             Assert.Equal("IR-771502", page.lblDeviceSerial.Text)
             Assert.Equal("Tank farm 2", Row(page.sectHost, "Identification"))
             Assert.Equal("IM-30118", Row(page.sectSensor, "Serial"))
+            ' The first row sits straight under the section's header.
+            Assert.NotNull(page.sectHost.tlpData.GetControlFromPosition(0, 1))
 
             Pick(main, iq)
             Assert.Equal("IQ-100234", Shown(Of DetectorsPro.sumIQTransmitter)(main).lblDeviceSerial.Text)
