@@ -81,7 +81,8 @@ Public Class swpIQMainConfigDownload
 
     '________________________________________________________________
     Private Sub bgwConfig_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwConfig.RunWorkerCompleted
-        If CBool(e.Result) Then
+        Dim bResult As Boolean = (e.Error Is Nothing) AndAlso CBool(e.Result)
+        If bResult Then
             prgConfig.Text = LoadStr("Completed")
         Else
             ' bSensor was set by the worker thread and is only read here, after it has finished.
@@ -93,7 +94,7 @@ Public Class swpIQMainConfigDownload
         End If
 
         'do this before setting Value
-        Wizard.AddWizardEvent(CBool(e.Result), "Configure")
+        Wizard.AddWizardEvent(bResult, "Configure")
 
         prgConfig.Mode = Crowcon.Controls.ProgressBar.ProgressBarMode.Stepped
         ' Fill the bar on either outcome so it shows the step as finished.
@@ -105,7 +106,7 @@ Public Class swpIQMainConfigDownload
 
         ' Next appears only once the write has ended; after a failure it reads Retry and writes
         ' again.
-        PageResult = CBool(e.Result)
+        PageResult = bResult
         btnNext.Text = LoadStr(If(PageResult, "Next", "Retry"))
         btnNext.Visible = True
 
