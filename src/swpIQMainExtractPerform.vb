@@ -58,7 +58,7 @@ Public Class swpIQMainExtractPerform
     End Sub
 
     Private Sub bgwConfig_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwConfig.RunWorkerCompleted
-        If CBool(e.Result) Then
+        If e.Error Is Nothing AndAlso CBool(e.Result) Then
             prgConfig.Mode = ProgressBar.ProgressBarMode.Determinate
             prgConfig.Value = prgConfig.Max
             prgConfig.Text = LoadStr("Completed")
@@ -96,6 +96,13 @@ Public Class swpIQMainExtractPerform
         ' thread, and Exit Sub stops the first call from touching controls.
         If Me.InvokeRequired Then
             Me.Invoke(New SeekCompleteInvoke(AddressOf Logging_SeekCompleted), sender, e) : Exit Sub
+        End If
+
+        If e.Error IsNot Nothing Then
+            prgEvent.Text = LoadStr("Failed")
+            prgEvent.Refresh()
+            HandleComplete(False)
+            Exit Sub
         End If
 
         Dim cIQ As IQ = ActiveDevice
@@ -144,6 +151,13 @@ Public Class swpIQMainExtractPerform
     Private Sub Logging_WriteCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles Logging.WriteCompleted
         If Me.InvokeRequired Then
             Me.Invoke(New WriteCompleteInvoke(AddressOf Logging_WriteCompleted), sender, e) : Exit Sub
+        End If
+
+        If e.Error IsNot Nothing Then
+            prgEvent.Text = LoadStr("Failed")
+            prgEvent.Refresh()
+            HandleComplete(False)
+            Exit Sub
         End If
 
         prgEvent.Mode = ProgressBar.ProgressBarMode.Determinate
