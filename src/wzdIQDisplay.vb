@@ -83,6 +83,8 @@ Public Class wzdIQDisplay
             ConfigDownloadPage.OldDevice = OldDevice
             SetPage(ConfigDownloadPage)
         Else
+            MainForm.SetActiveDevice(Nothing)
+            MyBase.UpdateDevice()
             SetPage(ScanPage2)
         End If
     End Sub

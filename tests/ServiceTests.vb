@@ -203,6 +203,17 @@ Public Class ServiceTests
             Active(Of swpIQMainSameDevice)(main).srvBack.PerformClick()
             Assert.IsType(Of swpCommonScan)(Wizard(main).ActivePage)
             Assert.Null(Renriren.Controls.AppGlobals.ActiveDevice)
+
+            ' The display board wizard does the same.
+            Page(main).btnHome.PerformClick()
+            Page(main).StartProcess(Renriren.Controls.pgServicing.ProcessType.ReplaceXGardIQDisplayBoard)
+            Active(Of swpIQMainExtract)(main).srvExtract.PerformClick()
+            Pick(main, "COM1", "D-20417")
+            Active(Of swpIQMainConnectNew)(main).btnContinue.PerformClick()
+            Pick(main, "COM1", "D-20417")
+            Active(Of swpIQMainSameDevice)(main).srvBack.PerformClick()
+            Assert.IsType(Of swpCommonScan)(Wizard(main).ActivePage)
+            Assert.Null(Renriren.Controls.AppGlobals.ActiveDevice)
         End Using
     End Sub
 
