@@ -32,7 +32,7 @@ Public Class BumpSetup
     End Sub
 
     Private Sub bgwRun_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwRun.RunWorkerCompleted
-        If CBool(e.Result) Then
+        If e.Error Is Nothing AndAlso CBool(e.Result) Then
             Me.OnNextPage()
         Else
             RenrirenMessageBox(LoadStr("BumpFailedStart"), "DEFAULT", MessageBoxButtons.OK, Nothing, False, "")

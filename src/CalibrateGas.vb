@@ -171,7 +171,7 @@ Public Class CalibrateGas
 
     Private Sub bgwRun_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwRun.RunWorkerCompleted
 
-        If CBool(e.Result) Then
+        If e.Error Is Nothing AndAlso CBool(e.Result) Then
             MyBase.OnNextPage()
         Else
             AppGlobalsModule.RenrirenMessageBox(AppGlobalsModule.LoadStr("CalFailedStart"))

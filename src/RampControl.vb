@@ -143,7 +143,7 @@ Public Class RampControl
     End Sub
 
     Private Sub bgwRamp_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwRamp.RunWorkerCompleted
-        Dim result As Boolean = CBool(e.Result)
+        Dim result As Boolean = e.Error Is Nothing AndAlso CBool(e.Result)
 
         btnRampApply.Enabled = True
         If result = False Then

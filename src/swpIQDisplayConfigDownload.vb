@@ -50,14 +50,15 @@ Public Class swpIQDisplayConfigDownload
     End Sub
 
     Private Sub bgwConfig_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwConfig.RunWorkerCompleted
-        If CBool(e.Result) Then
+        Dim bResult As Boolean = (e.Error Is Nothing) AndAlso CBool(e.Result)
+        If bResult Then
             prgConfig.Text = LoadStr("Completed")
         Else
             prgConfig.Text = LoadStr("Failed")
         End If
 
         ' The outcome is logged on both success and failure.
-        Me.Wizard.AddWizardEvent(CBool(e.Result), "Configure")
+        Me.Wizard.AddWizardEvent(bResult, "Configure")
 
         Me.LockHomeButton(False)
         prgConfig.Mode = ProgressBar.ProgressBarMode.Static
