@@ -60,7 +60,7 @@ Public Class RampControl
     ''' RampValueChanging stops this handler and nudRamp_TextChanged from triggering each other
     ''' endlessly.
     ''' </summary>
-    Private Sub trkRamp_Scroll() Handles trkRamp.ValueChanged
+    Private Sub trkRamp_ValueChanged() Handles trkRamp.ValueChanged
         If RampValueChanging = True Then Exit Sub
 
         RampValueChanging = True

@@ -24,7 +24,7 @@ Public Class swpIQMainExtract
         OnNextPage()
     End Sub
 
-    Private Sub srvManual_Clicked(sender As Object, e As EventArgs) Handles srvDefault.Clicked
+    Private Sub srvDefault_Clicked(sender As Object, e As EventArgs) Handles srvDefault.Clicked
         PageResult = False
         OnNextPage()
     End Sub

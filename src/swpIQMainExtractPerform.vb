@@ -86,7 +86,7 @@ Public Class swpIQMainExtractPerform
     ''' <summary>
     ''' The page goes on from Logging.SeekCompleted, not from this worker's own completion event.
     ''' </summary>
-    Private Sub bgwLogs_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwLogSeek.DoWork
+    Private Sub bgwLogSeek_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwLogSeek.DoWork
         Dim cIQ As IQ = ActiveDevice
         cIQ.IQLogging.PerformSeek(SeekType, 0)
     End Sub

@@ -13,12 +13,12 @@ Public Class swpIQMainSameDevice : Inherits Crowcon.Controls.ServiceWizardPage
         srvContinue.Init()
     End Sub
 
-    Private Sub srvExtract_Clicked(sender As Object, e As EventArgs) Handles srvContinue.Clicked
+    Private Sub srvContinue_Clicked(sender As Object, e As EventArgs) Handles srvContinue.Clicked
         PageResult = True
         OnNextPage()
     End Sub
 
-    Private Sub srvManual_Clicked(sender As Object, e As EventArgs) Handles srvBack.Clicked
+    Private Sub srvBack_Clicked(sender As Object, e As EventArgs) Handles srvBack.Clicked
         PageResult = False
         OnNextPage()
     End Sub
