@@ -61,13 +61,13 @@ Public Class BumpStarting
     Private Sub bgwRun_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwRun.RunWorkerCompleted
 
         ' cast into this tools container type so we can access the default bump values
-        Dim tag As BumpDataContainer = Container.Data
+        Dim bumpData As BumpDataContainer = Container.Data
 
         Dim criteria As String = String.Empty
         Dim format As String
         ' Decimal places follow the range: 10 or less uses N2 (5 shows as "5.00"), up to 100 uses
         ' N1, and above that N0.
-        Dim range As Single = tag.Range
+        Dim range As Single = bumpData.Range
 
         ' default the format
         If range <= 10 Then
@@ -82,7 +82,7 @@ Public Class BumpStarting
         Select Case Container.Type
             Case FeatureType.BumpTest
 
-                tag.BumpType = 0
+                bumpData.BumpType = 0
 
                 ' With range 50 and AlarmOne 20, polarity 0 gives "< 20.0" and any other polarity
                 ' gives "> 20.0".
@@ -92,11 +92,11 @@ Public Class BumpStarting
                     criteria = "> "
                 End If
 
-                criteria += tag.AlarmOne.ToString(format)
+                criteria += bumpData.AlarmOne.ToString(format)
 
             Case FeatureType.BUMPTEST_SMART
 
-                tag.BumpType = 1
+                bumpData.BumpType = 1
 
                 criteria = CType(ActiveDevice, IQ).IQConfiguration.SmartBumpLower.ToString(format)
                 criteria += " -> "
@@ -106,7 +106,7 @@ Public Class BumpStarting
 
         ' The criteria are stored before the result is checked. For a type other than BumpTest or
         ' BUMPTEST_SMART they stay empty and BumpType is left unchanged.
-        tag.BumpCriteria = criteria
+        bumpData.BumpCriteria = criteria
 
         ' get the result
         Dim result As Integer = If(e.Error Is Nothing, CInt(e.Result), 255)

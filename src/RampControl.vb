@@ -79,23 +79,23 @@ Public Class RampControl
         RampValueChanging = True
 
         ' Check that ramp value text is a valid number
-        Dim intValue As Decimal
+        Dim parsedValue As Decimal
         ' Decimal text such as "20.9" passes too, as the box shows decimals for small ranges.
-        If Decimal.TryParse(nudRamp.Text, intValue) = False Then
+        If Decimal.TryParse(nudRamp.Text, parsedValue) = False Then
             ' The guard must be cleared on every exit, or both handlers stay blocked.
             RampValueChanging = False
             Exit Sub
         End If
 
         ' Check that ramp value is within controls range
-        If intValue < nudRamp.Minimum Or intValue > nudRamp.Maximum Then
+        If parsedValue < nudRamp.Minimum Or parsedValue > nudRamp.Maximum Then
             RampValueChanging = False
             Exit Sub
         End If
 
         ' Update RampValue and trackbar control
         RampValue = nudRamp.Text
-        trkRamp.Value = intValue
+        trkRamp.Value = parsedValue
 
         RampValueChanging = False
     End Sub

@@ -18,12 +18,12 @@ Public Class confIRxxGas
         cmbChar.Items.Clear()
 
         Dim charList As List(Of Renriren.Device.GasDatabaseComms.GasItem) = DBComms.GetCharacterisationList(Renriren.Device.IRmaxDatabaseComms.Instruments.Xgard)
-        For Each resRow As Renriren.Device.GasDatabaseComms.GasItem In charList
-            cmbChar.AddItem(resRow.Name, resRow.ID)
+        For Each gasItem As Renriren.Device.GasDatabaseComms.GasItem In charList
+            cmbChar.AddItem(gasItem.Name, gasItem.ID)
             ' The match is on the sensor's UID, while each item keeps its ID as tag; if no UID
             ' matches, nothing is preselected.
-            If resRow.UID = IRmax.IRxxIdentification.SensorUID Then
-                cmbChar.InitValue(resRow.Name)
+            If gasItem.UID = IRmax.IRxxIdentification.SensorUID Then
+                cmbChar.InitValue(gasItem.Name)
             End If
         Next
 

@@ -32,7 +32,7 @@ Public Class pgCalibrate
 	Protected RampContainer As Renriren.Controls.ToolContainer
 	Protected TrimContainer As Renriren.Controls.ToolContainer
 	Protected SpanContainer As Renriren.Controls.ToolContainer
-	Protected RlayContainer As Renriren.Controls.ToolContainer
+	Protected RelayContainer As Renriren.Controls.ToolContainer
 #End Region
 
 	Public Sub New()
@@ -276,7 +276,7 @@ Public Class pgCalibrate
 		pageList.Add(New ToolStart("Relay"))
 		pageList.Add(New RelayControl())
 
-		RlayContainer = New ToolContainer(Me, FeatureType.Relays, tcTools, tpRelays, pageList, Nothing)
+		RelayContainer = New ToolContainer(Me, FeatureType.Relays, tcTools, tpRelays, pageList, Nothing)
 	End Sub
 
 	Private Sub InitGraphs()

@@ -39,7 +39,7 @@ Public Class pgIRmaxConfiguration
     Public Overrides Function WriteToActive() As Boolean
         Enabled = False
 
-        Dim Sen As ConfigSection
+        Dim section As ConfigSection
 
         Prod.TryToDataStructure()
         Misc.TryToDataStructure()
@@ -54,9 +54,9 @@ Public Class pgIRmaxConfiguration
         Dim cntr = 1
 
         'Work out which config sections have changed
-        For Each Sen In Controls
-            If Sen IsNot Nothing Then
-                If Sen.IsChanged Then
+        For Each section In Controls
+            If section IsNot Nothing Then
+                If section.IsChanged Then
                     Sections.Add(cntr)
                 End If
                 cntr += 1

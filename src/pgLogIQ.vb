@@ -970,10 +970,10 @@ Public Class pgLogIQ
             Case SENSOR_INFO.CHEMICAL_FORMULA_A, SENSOR_INFO.CHEMICAL_FORMULA_B, SENSOR_INFO.CHEMICAL_FORMULA_C
                 ' Need to append to the previous one (if relevent)
                 result = Nothing        ' we don't add a new event row, we might have to grab the one above, if for this same column type
-                Dim actionColumn As ListViewExItem = Me.Logging.GetLastItem
-                If actionColumn IsNot Nothing AndAlso actionColumn.SubItems(2).Text.Equals(LoadEStr(SENSOR_INFO.FIRMWARE)) Then    ' we can skip the test actually...
-                    Dim s As String = actionColumn.SubItems(3).Text
-                    actionColumn.SubItems(3).Text = item.DataText & s
+                Dim previousItem As ListViewExItem = Me.Logging.GetLastItem
+                If previousItem IsNot Nothing AndAlso previousItem.SubItems(2).Text.Equals(LoadEStr(SENSOR_INFO.FIRMWARE)) Then    ' we can skip the test actually...
+                    Dim s As String = previousItem.SubItems(3).Text
+                    previousItem.SubItems(3).Text = item.DataText & s
                 End If
             Case SENSOR_INFO.SENSOR_RESULT
                 ' Record sensor check result

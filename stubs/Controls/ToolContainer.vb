@@ -52,7 +52,7 @@ Namespace Renriren.Controls
         Private ReadOnly pages As List(Of ToolPage)
         Private ReadOnly startType As FeatureType
         Private ReadOnly givenData As Object
-        Private replaced As Boolean
+        Private ended As Boolean
 
         ''' <summary>The process the tool runs; pages change it to the mode chosen, and it returns to the start value on the first page.</summary>
         Public Property Type As FeatureType
@@ -91,7 +91,7 @@ Namespace Renriren.Controls
 
         ''' <summary>Shows page index (enabled, initialised); leaving the first page starts a new record.</summary>
         Public Sub ShowPage(index As Integer)
-            If replaced OrElse index < 0 OrElse index >= pages.Count Then Return
+            If ended OrElse index < 0 OrElse index >= pages.Count Then Return
             If index = 0 Then Type = startType
             If PageIndex = 0 AndAlso index > 0 Then Data = If(givenData, NewRecord())
             Dim page As ToolPage = pages(index)
@@ -110,7 +110,7 @@ Namespace Renriren.Controls
 
         ''' <summary>Ends the tool: its pages are disposed with their timers, and it shows no page again.</summary>
         Public Sub EndTool()
-            replaced = True
+            ended = True
             For Each p As ToolPage In pages
                 p.Dispose()
             Next
