@@ -119,6 +119,6 @@ Module AppGlobalsModule
                 bm.SetPixel(x, y, Color.FromArgb(clr.A, av, av, av))
             Next y
         Next x
-        Return DirectCast(bm, Image) 'Return the image.
+        Return bm 'Return the image.
     End Function
 End Module

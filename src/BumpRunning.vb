@@ -41,9 +41,9 @@ Public Class BumpRunning
         ' loop and becomes the worker result.
         Do
             ' poll the device to get the current state of the calibrate / bump
-            processState = CType(ActiveDevice, Device).GetProcessState(Container.Type)
+            processState = ActiveDevice.GetProcessState(Container.Type)
 
-            bgwRun.ReportProgress(CType(ActiveDevice, Device).StateTimeout)
+            bgwRun.ReportProgress(ActiveDevice.StateTimeout)
 
             Threading.Thread.Sleep(500) ' 500milliseconds = 0.5 secs
 

@@ -84,9 +84,7 @@ Public Class CalibrateGas
 
             ' This branch reads the default level from the IRxx configuration rather than the
             ' sensor characterisation.
-            Dim LocalDevice As IRxx = CType(ActiveDevice, IRxx)
-
-            nudValue.Value = LocalDevice.IRxxConfiguration.DefaultCalLevel
+            nudValue.Value = CType(ActiveDevice, IRxx).IRxxConfiguration.DefaultCalLevel
         End If
 
     End Sub

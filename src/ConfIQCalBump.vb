@@ -71,8 +71,8 @@ Public Class confIQCalBump
         nudBumpDue.Value = CDec(IQConf.BumpDueInterval / 60 / 60 / 24)
         cmbBumpAction.SelectedIndex = CInt(IQConf.BumpDueAction)
         cmbCalAction.SelectedIndex = CInt(IQConf.CalDueAction)
-        nudBumpReponse.Value = CDec(CInt(IQConf.BumpTestResponseTimeout))
-        nudBumpTime.Value = CDec(CInt(IQConf.BumpTestTime))
+        nudBumpReponse.Value = CDec(IQConf.BumpTestResponseTimeout)
+        nudBumpTime.Value = CDec(IQConf.BumpTestTime)
         nudBumpLower.Value = CDec(IQConf.SmartBumpLower)
         nudBumpUpper.Value = CDec(IQConf.SmartBumpUpper)
     End Sub

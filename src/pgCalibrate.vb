@@ -480,8 +480,7 @@ Public Class pgCalibrate
 			' IQ devices with a Managers licence or higher chart the unsuppressed value. The text
 			' reading below always shows Value.
 			If Device.Type = DeviceType.IQ And CInt(LicenseManager.Type) >= LicenseManager.LicenseType.Managers Then
-				Dim iqDevice = DirectCast(Device, IQ)
-				chrtGas.Series.Item(0).Points.AddXY(val, iqDevice.IQOperational.ValueNoSuppression)
+				chrtGas.Series.Item(0).Points.AddXY(val, DirectCast(Device, IQ).IQOperational.ValueNoSuppression)
 			Else
 				chrtGas.Series.Item(0).Points.AddXY(val, Device.Operational.Value)
 			End If
@@ -508,8 +507,7 @@ Public Class pgCalibrate
 		citSupplyVoltage.Reading = Device.Operational.SupplyVoltage.ToString("F") & " " & LoadStr("UnitVolts")
 		citMaxGas.Reading = Device.Operational.MaxValue.ToString("F") & " " & Device.Unit
 		If (Device.Type = DeviceType.IQ) Then
-			Dim iqDevice As IQ = Me.Device
-			citPellRef.Reading = iqDevice.IQOperational.PellRef.ToString() & " mV"
+			citPellRef.Reading = DirectCast(Device, IQ).IQOperational.PellRef.ToString() & " mV"
 		End If
 		citTemperature.Reading = GetTemperatureString(Device.Operational.Temperature)
 		If Device.Type = DeviceType.IQ Then

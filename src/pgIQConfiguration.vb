@@ -257,7 +257,7 @@ Public Class pgIQConfiguration
                 Exit Sub
             End If
 
-            e.Result = CType(iqDevice.Configuration, DeviceDataObject).SaveResult
+            e.Result = iqDevice.Configuration.SaveResult
 
         End If
 

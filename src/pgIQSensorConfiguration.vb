@@ -40,7 +40,7 @@ Public Class pgIQSensorConfiguration
 
     Private Sub bgwInit_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwInit.DoWork
         ' Virtual devices are read from the database, real ones from hardware.
-        If CType(Device, Renriren.Device.CommsObject).IsVirtual Then
+        If Device.IsVirtual Then
             e.Result = Device.Configuration.ReadFromDatabase
         Else
             e.Result = Device.Configuration.ReadFromDevice

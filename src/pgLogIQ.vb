@@ -394,7 +394,7 @@ Public Class pgLogIQ
         If e.Error IsNot Nothing OrElse Not CBool(e.Result) Then
             Mode = LogMode.Idle
             Renriren.Controls.AppGlobals.SetUILock(False)
-            CType(Device, CommsObject).MBComms.LockFeedback(TxRxState.None)
+            Device.MBComms.LockFeedback(TxRxState.None)
         End If
 
         ' Enable the window
@@ -511,7 +511,7 @@ Public Class pgLogIQ
 
             ' Reading is where you may have a login level timeout so lock the feedback from the
             ' receive message thread so it does not interfere with that process
-            CType(Device, CommsObject).MBComms.LockFeedback(TxRxState.Receive)
+            Device.MBComms.LockFeedback(TxRxState.Receive)
 
             ' Perform the reading
             bgwIQRead.RunWorkerAsync()
@@ -601,7 +601,7 @@ Public Class pgLogIQ
         ReadTimer.Stop()
 
         ' enable the logged in instrumenter timeout code now
-        CType(Device, CommsObject).MBComms.LockFeedback(TxRxState.None)
+        Device.MBComms.LockFeedback(TxRxState.None)
 
     End Sub
 

@@ -93,8 +93,7 @@ Public Class pgServiceHome
   End Sub
 
   Private Sub ServiceItemSelected(ByVal sender As System.Object, ByVal e As srvItem.ServiceItemSelectedEventArgs)
-    Dim ets As ToolSelectedEventArgs = New ToolSelectedEventArgs(e.ProcessType)
-    RaiseEvent ToolSelected(Me, ets)
+    RaiseEvent ToolSelected(Me, New ToolSelectedEventArgs(e.ProcessType))
   End Sub
 
 

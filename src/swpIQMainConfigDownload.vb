@@ -71,9 +71,7 @@ Public Class swpIQMainConfigDownload
         CalBlocksToCopy.Add(5)
         CalBlocksToCopy.Add(6)
 
-        Dim bSuccess As Boolean = NewDevice.IQConfiguration.WriteToDevice(CalBlocksToCopy, Nothing)
-
-        If bSuccess Then
+        If NewDevice.IQConfiguration.WriteToDevice(CalBlocksToCopy, Nothing) Then
             e.Result = True
         End If
 

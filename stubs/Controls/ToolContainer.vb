@@ -121,7 +121,7 @@ Namespace Renriren.Controls
                 Case FeatureType.Calibrate
                     Return New CalDataContainer()
                 Case FeatureType.BumpTest
-                    Dim bump As New BumpDataContainer With {.Range = CSng(DirectCast(Device, Fixed).Identification.SensorRange)}
+                    Dim bump As New BumpDataContainer With {.Range = DirectCast(Device, Fixed).Identification.SensorRange}
                     If TypeOf Device Is IQ Then bump.AlarmOne = DirectCast(Device, IQ).IQConfiguration.Alarm1OnThreshold
                     Return bump
             End Select

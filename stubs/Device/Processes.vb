@@ -276,7 +276,7 @@ Namespace Renriren.Device
                     iq.IQLogging.Record(IQ.LOG_EVENT.BUMP_RESULT, IQ.ACTION_STATUS.ENDED, CUInt(p.Result))
                     If p.Result = IQ.BUMP_RESULT.Pass Then SetLast("Bump", "")
                 Case FeatureType.ZeroFieldMode, FeatureType.ZeroProdMode, FeatureType.ZeroProdModeQuick
-                    iq.IQLogging.Record(IQ.LOG_EVENT.CALIBRATION_START, IQ.ACTION_STATUS.BEGUN, CSng(Operational.Value))
+                    iq.IQLogging.Record(IQ.LOG_EVENT.CALIBRATION_START, IQ.ACTION_STATUS.BEGUN, Operational.Value)
                     iq.IQLogging.Record(IQ.LOG_EVENT.CALIBRATION_START, IQ.ACTION_STATUS.ENDED, CUInt(p.State))
                     If p.State <> IQ.CAL_STATUS_ZERO.OutOfRange Then SetLast("Zero", "")
                 Case Else
