@@ -108,9 +108,9 @@ Public Class BumpComplete
             Case Renriren.Device.DeviceType.IQ
                 If e.Error Is Nothing Then
                     strResult = AppGlobalsModule.LoadEStr(CType(CType(e.Result, Integer), IQ.BUMP_RESULT))
-                    ' Only result 1 counts as a pass. Other device types keep the Error text in the
-                    ' failure colour.
-                    bolSuccess = (CType(e.Result, Integer) = 1)
+                    ' Only a Pass result counts as a pass. Other device types keep the Error text in
+                    ' the failure colour.
+                    bolSuccess = (CType(e.Result, Integer) = IQ.BUMP_RESULT.Pass)
                 End If
 
         End Select

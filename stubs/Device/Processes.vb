@@ -247,7 +247,7 @@ Namespace Renriren.Device
                 If elapsed < p.Durations(i) Then
                     p.State = CUShort(i + 1)
                     p.Progress = CInt(100 * elapsed / p.Durations(i))
-                    If i = 2 AndAlso p.Result = 0 Then p.Result = BumpResult(p.Feature)
+                    If i = 2 AndAlso p.Result = IQ.BUMP_RESULT.None Then p.Result = BumpResult(p.Feature)
                     Return
                 End If
                 elapsed -= p.Durations(i)
@@ -256,7 +256,7 @@ Namespace Renriren.Device
             p.Progress = 100
             Select Case p.Feature
                 Case FeatureType.BumpTest, FeatureType.BUMPTEST_SMART
-                    If p.Result = 0 Then p.Result = BumpResult(p.Feature)
+                    If p.Result = IQ.BUMP_RESULT.None Then p.Result = BumpResult(p.Feature)
                     p.State = 0
                 Case FeatureType.ZeroFieldMode, FeatureType.ZeroProdMode, FeatureType.ZeroProdModeQuick
                     p.State = ZeroResult()
