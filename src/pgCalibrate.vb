@@ -107,7 +107,7 @@ Public Class pgCalibrate
 				With IQ
 					Select Case CType(.IQIdentification.SensorType, IQ.SENSOR_TECH)
 						Case IQ.SENSOR_TECH.SmartIR, IQ.SENSOR_TECH.OptoReflective_AutoFocus
-							citObscuration.Visible = True ' only smartir uses obscuration
+							citObscuration.Visible = True ' only SmartIR and opto-reflective sensors use obscuration
 					End Select
 				End With
 				' Alarm thresholds are only read from IQ devices, so the option is hidden and

@@ -140,7 +140,7 @@ Public Class pgIQConfiguration
         ' bgwWrite, so the two writes never run at once.
         If Sections.Contains(7) Then
 
-            bgwTime.RunWorkerAsync(Time.GetDateTime()) '8091025BD
+            bgwTime.RunWorkerAsync(Time.GetDateTime())
         Else
             If Not bgwWrite.IsBusy Then
                 bgwWrite.RunWorkerAsync()
@@ -343,7 +343,7 @@ Public Class pgIQConfiguration
                 strProgressResult = "Failed_Configuration"
 
             Case IQ.CONFIG_RESULT.SynchroniseFailed
-                strProgressResult = "SynchroniseFailed"  '8091025AB
+                strProgressResult = "SynchroniseFailed"
 
         End Select
 

@@ -76,7 +76,7 @@ Partial Public Class pgIQDisplayConfiguration
     End Sub
     Private Sub bgwInit_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwInit.DoWork
 
-        ' Simulated units load from the database and skip the language read.
+        ' Virtual devices load from the database and skip the language read.
         If Me.Device.IsVirtual Then
             e.Result = Me.Device.Configuration.ReadFromDatabase
             Exit Sub

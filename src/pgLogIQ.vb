@@ -14,7 +14,7 @@ Public Class pgLogIQ
     Inherits Page
 
     ''' <summary>
-    ''' Stores a local copy of the IQ logging object
+    ''' Stores a local copy of the IQ device
     ''' </summary>
     Dim IQ As Crowcon.Device.IQ
 
@@ -225,7 +225,7 @@ Public Class pgLogIQ
         Logging.AddColumn(LoadStr("EventType"), 125)
         Logging.AddColumn(LoadStr("Details"), 125)
         Logging.AddColumn(LoadStr("FurtherData"), 200)
-        ' add the raw bytes column if this is a service licence
+        ' add the raw bytes column only under the All licence
         If LicenseManager.Type = LicenseManager.LicenseType.All Then
             Logging.AddColumn(LoadStr("RawBytes"), 200)
         End If
@@ -233,7 +233,7 @@ Public Class pgLogIQ
 
 
     ''' <summary>
-    ''' Logging has initialised
+    ''' Reads the log setup data
     ''' </summary>
     Private Sub bgwIQLogInit_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwIQLogInit.DoWork
         ' The Boolean result is read by the completion handler; False shows "---" and cancels any
@@ -880,7 +880,7 @@ Public Class pgLogIQ
         ' Add the name
         result.AddSubItem(LoadEStr(ps))
 
-        ' Now add the trip level
+        ' Now add the switch state
         If ps = PELLISTOR_STATUS.SWITCH_CHANGED Then
             ' A DataUInt32 of zero means disabled; any other value means enabled.
             If item.DataUInt32 = 0 Then

@@ -4,7 +4,7 @@ Imports Renriren.Device
 ''' <summary>The service page as the Service button shows it: the home tiles, the board wizards, the history.</summary>
 Public Class ServiceTests
 
-    ''' <summary>The main window shown with the Service page open; the licence is raised only when asked.</summary>
+    ''' <summary>The main window shown with the Service page open, at the licence tier given (Service unless another is asked).</summary>
     Private Shared Function OpenService(Optional licence As LicenseManager.LicenseType = LicenseManager.LicenseType.Service) As Main
         Renriren.Controls.AppGlobals.LicenseManager.Type = licence
         Dim main As New Main()

@@ -1,8 +1,7 @@
 ' Stand-in for the outside controls library (Renriren.Controls): the calibration page's controls. A
 ' ChartItem is one live reading (name, value) that, when graphable, can show or hide its chart and pick
 ' its series colour. Also the tab control's page hiding and tab lock, the track bar's decimal values,
-' a radio button's CheckState, the numeric box's Setup, a progress bar's transparent background and a
-' button's width that follows its text.
+' a radio button's CheckState and a button's width that follows its text.
 Namespace Renriren.Controls
 
     Public Class ChartItem
