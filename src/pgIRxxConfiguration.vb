@@ -220,8 +220,7 @@ Public Class pgIRxxConfiguration
         ' if no errors, send the main detector configuration
         If CInt(e.Result) = SaveResult.Success Then
             ' Keepalive is switched off while the configuration and identification are written.
-            ' bgwWrite_RunWorkerCompleted puts the saved value back.
-            OldKeepalive = AppSettings.KeepAlive
+            ' bgwWrite_RunWorkerCompleted puts back the value saved before the write started.
             AppSettings.KeepAlive = False
 
             ' Only the section IDs in Sections are written, and bgwWrite is passed in so the write

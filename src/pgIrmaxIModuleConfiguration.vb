@@ -92,8 +92,8 @@ Public Class pgIrmaxIModuleConfiguration
         ' Without section 5, Result is still Nothing. CInt(Nothing) is 0, so the write goes ahead.
         If CInt(e.Result) = 0 Then
 
-            ' Turn off the keepalive because it can cause the write commands to hang...
-            OldKeepalive = AppSettings.KeepAlive
+            ' Turn off the keepalive because it can cause the write commands to hang; the value
+            ' saved before the write started is put back when it completes.
             AppSettings.KeepAlive = False
 
             ' bgwWrite is passed in so the write can report progress. This relies on
