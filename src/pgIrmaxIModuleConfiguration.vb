@@ -10,7 +10,7 @@ Public Class pgIrmaxIModuleConfiguration
     Dim OldKeepalive As Boolean
 
     Public Overrides Sub Init()
-        ' The page stays disabled until bgwInit completes and re-enables it.
+        ' The page stays disabled until bgwInit has read the configuration and re-enables it.
         Enabled = False
 
         ' Init the strings
@@ -73,6 +73,11 @@ Public Class pgIrmaxIModuleConfiguration
     End Sub
 
     Private Sub bgwInit_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwInit.RunWorkerCompleted
+        ' A failed read leaves the page disabled rather than showing what was held before.
+        If e.Error IsNot Nothing OrElse Not CBool(e.Result) Then
+            RenrirenMessageBox("Init read failure", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
+            Return
+        End If
         TryInit(Prod)
         Enabled = True
     End Sub

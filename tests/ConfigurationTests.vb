@@ -79,6 +79,26 @@ Public Class ConfigurationTests
         End Using
     End Sub
 
+    ''' <summary>A read that fails says so and leaves the IR and I-Module panels shut, rather than showing what they held before.</summary>
+    <Fact>
+    Public Sub AFailedReadSaysSoAndKeepsThePanelShut()
+        TestEnvironment.Fresh()
+        Renriren.Controls.AppGlobals.LicenseManager.Type = LicenseManager.LicenseType.Factory
+        Using main As New DetectorsPro.Main()
+            Open(main, "IQ-100234")
+            For Each sim In {Unit("IR-771502"), Unit("IR-771502").Children(0)}
+                Dim serial As String = CStr(sim.GetValue("Serial"))
+                sim.Connected = False
+                Renriren.Controls.AppGlobals.LastMessage = ""
+                main.SetActiveDevice(main.pnlSideBar.Devices.First(Function(d) d.Serial = serial))
+                main.pnlSideBar.btnConfiguration.PerformClick()
+                Assert.True(WaitFor(Function() Renriren.Controls.AppGlobals.LastMessage = "Init read failure"), serial)
+                Assert.False(DirectCast(main.ActivePage, DetectorsPro.pgConfiguration).ActiveConfigPage.Enabled)
+                sim.Connected = True
+            Next
+        End Using
+    End Sub
+
     ''' <summary>Controls above the lowest tier are not usable there, and are once a test raises the licence.</summary>
     <Fact>
     Public Sub TieredControlsWaitForTheirLicence()
