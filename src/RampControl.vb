@@ -166,6 +166,8 @@ Public Class RampControl
     End Sub
 
     Private Sub bgwClearRamp_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwClearRamp.DoWork
+        ' A ramp write still running finishes first, so the clear is the last write the device gets.
+        Do While bgwRamp.IsBusy : Threading.Thread.Sleep(10) : Loop
 
         e.Result = ActiveDevice.SetProcessState(Renriren.Device.FeatureType.Diagnostics, Renriren.Device.ProcessMode.None)
 
