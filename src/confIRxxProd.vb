@@ -20,9 +20,10 @@ Public Class confIRxxProd
 
     Public Overrides Sub ToDataStructure()
 
+        ' Text that does not parse as a date throws FormatException, before the serial is set.
+        Dim manufactured As Date = Convert.ToDateTime(txtDate.Text)
         IRmax.Serial = txtSerial.Text
-        ' Text that does not parse as a date throws FormatException.
-        IRmax.IRxxIdentification.DateOfManufacture = Convert.ToDateTime(txtDate.Text)
+        IRmax.IRxxIdentification.DateOfManufacture = manufactured
 
     End Sub
 
