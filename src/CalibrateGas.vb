@@ -112,7 +112,7 @@ Public Class CalibrateGas
         End If
 
         ' Locks the page while the device is written to. The worker's completion either moves on
-        ' or shows the failure message.
+        ' or shows the failure message and unlocks the page.
         Me.Enabled = False
 
         ' CrossCal holds 0 for the target gas and 1 or 2 for the matching cross-cal radio button.
@@ -173,6 +173,7 @@ Public Class CalibrateGas
             MyBase.OnNextPage()
         Else
             AppGlobalsModule.RenrirenMessageBox(AppGlobalsModule.LoadStr("CalFailedStart"))
+            Me.Enabled = True
         End If
 
     End Sub
