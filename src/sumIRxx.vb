@@ -110,9 +110,13 @@ Public Class sumIRxx
 
     Private Sub bgwUpdate_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwUpdate.RunWorkerCompleted
         ' RunWorkerCompleted runs on the UI thread, so controls are updated here rather than in
-        ' DoWork, which only talks to the device.
-        UpdateHost()
-        UpdateSensor()
+        ' DoWork, which only talks to the device. A failed read shows its error in place of the reading.
+        If e.Error IsNot Nothing Then
+            sectOutput.AddItem("GasReading", e.Error.Message, True)
+        Else
+            UpdateHost()
+            UpdateSensor()
+        End If
         btnRefresh.Enabled = True
     End Sub
 
