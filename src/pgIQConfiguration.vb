@@ -209,6 +209,12 @@ Public Class pgIQConfiguration
     End Sub
 
     Private Sub bgwInit_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwInit.RunWorkerCompleted
+        ' A failed read leaves the page disabled rather than showing what was held before.
+        If e.Error IsNot Nothing OrElse Not CBool(e.Result) Then
+            RenrirenMessageBox("Init read failure", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
+            ResumeDrawing()
+            Return
+        End If
         TryInit(Prod)
         TryInit(Misc)
         TryInit(AOut)

@@ -88,6 +88,11 @@ Partial Public Class pgIQDisplayConfiguration
     End Sub
     Private Sub bgwInit_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwInit.RunWorkerCompleted
 
+        ' A failed read leaves the page disabled rather than showing what was held before.
+        If e.Error IsNot Nothing OrElse Not CBool(e.Result) Then
+            RenrirenMessageBox("Init read failure", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
+            Return
+        End If
         MyBase.TryInit(Prod)
         MyBase.TryInit(Lang)
         Me.Enabled = True

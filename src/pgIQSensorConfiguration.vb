@@ -3,7 +3,7 @@ Public Class pgIQSensorConfiguration
 
     Public Overrides Sub Init()
 
-        ' Stays disabled until bgwInit completes and re-enables it.
+        ' Stays disabled until bgwInit has read the configuration and re-enables it.
         Enabled = False
 
         Me.InitStrings()
@@ -48,6 +48,11 @@ Public Class pgIQSensorConfiguration
     End Sub
 
     Private Sub bgwInit_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwInit.RunWorkerCompleted
+        ' A failed read leaves the page disabled rather than showing what was held before.
+        If e.Error IsNot Nothing OrElse Not CBool(e.Result) Then
+            RenrirenMessageBox("Init read failure", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
+            Return
+        End If
         MyBase.TryInit(Prod)
         Enabled = True
     End Sub

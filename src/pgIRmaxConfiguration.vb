@@ -96,7 +96,7 @@ Public Class pgIRmaxConfiguration
     Private Sub bgwInit_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwInit.RunWorkerCompleted
         'Now that the config data object is loaded ant populated, the it can be passed
         'to init each config section
-        If e.Error IsNot Nothing Then
+        If e.Error IsNot Nothing OrElse Not CBool(e.Result) Then
             RenrirenMessageBox("Init read failure", "DEFAULT", System.Windows.Forms.MessageBoxButtons.OK, Nothing, False, "")
             Return
         End If

@@ -79,14 +79,14 @@ Public Class ConfigurationTests
         End Using
     End Sub
 
-    ''' <summary>A read that fails says so and leaves the IR and I-Module panels shut, rather than showing what they held before.</summary>
+    ''' <summary>A read that fails says so and leaves the panel shut, rather than showing what it held before (IR, I-Module, IQ sensor and display).</summary>
     <Fact>
     Public Sub AFailedReadSaysSoAndKeepsThePanelShut()
         TestEnvironment.Fresh()
         Renriren.Controls.AppGlobals.LicenseManager.Type = LicenseManager.LicenseType.Factory
         Using main As New DetectorsPro.Main()
             Open(main, "IQ-100234")
-            For Each sim In {Unit("IR-771502"), Unit("IR-771502").Children(0)}
+            For Each sim In {Unit("IR-771502"), Unit("IR-771502").Children(0)}.Concat(Unit("IQ-100234").Children)
                 Dim serial As String = CStr(sim.GetValue("Serial"))
                 sim.Connected = False
                 Renriren.Controls.AppGlobals.LastMessage = ""
@@ -220,9 +220,12 @@ Public Class ConfigurationTests
 
             iq.Misc.txtIdentification.Text = "Lost"
             Unit("IQ-100234").Connected = False
-            ClickAndWait(page, page.btnWrite)
+            page.btnWrite.PerformClick()
             Assert.Equal("Failed: the configuration could not be written.", Renriren.Controls.AppGlobals.LastMessage)
             Assert.False(Unit("IQ-100234").Values.ContainsKey("Identification"))
+            ' The read that follows fails too, so the page says so and stays shut.
+            Assert.True(WaitFor(Function() Renriren.Controls.AppGlobals.LastMessage = "Init read failure"))
+            Assert.False(iq.Enabled)
 
             ' A failed I-Module write leaves the keep-alive setting as it was.
             Renriren.Controls.AppGlobals.LicenseManager.Type = LicenseManager.LicenseType.All
