@@ -7,15 +7,15 @@ Imports Renriren.Device
 Public Class ConfigurationTests
 
 
-    ''' <summary>Shows the window, scans, selects the device with the serial and opens its configuration.</summary>
-    Private Shared Function Open(main As DetectorsPro.Main, serial As String) As DetectorsPro.pgConfiguration
+    ''' <summary>Shows the window, scans, selects the device with the serial and opens its configuration; waits for the read unless told it fails.</summary>
+    Private Shared Function Open(main As DetectorsPro.Main, serial As String, Optional readable As Boolean = True) As DetectorsPro.pgConfiguration
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         main.Show()
         If Not main.pnlSideBar.Devices.Any(Function(d) d.Serial = serial) Then main.Scan()
         main.SetActiveDevice(main.pnlSideBar.Devices.First(Function(d) d.Serial = serial))
         main.pnlSideBar.btnConfiguration.PerformClick()
         Dim page As DetectorsPro.pgConfiguration = DirectCast(main.ActivePage, DetectorsPro.pgConfiguration)
-        Assert.True(WaitFor(Function() page.ActiveConfigPage.Enabled))
+        If readable Then Assert.True(WaitFor(Function() page.ActiveConfigPage.Enabled))
         Return page
     End Function
 
@@ -90,10 +90,9 @@ Public Class ConfigurationTests
                 Dim serial As String = CStr(sim.GetValue("Serial"))
                 sim.Connected = False
                 Renriren.Controls.AppGlobals.LastMessage = ""
-                main.SetActiveDevice(main.pnlSideBar.Devices.First(Function(d) d.Serial = serial))
-                main.pnlSideBar.btnConfiguration.PerformClick()
+                Dim page = Open(main, serial, readable:=False)
                 Assert.True(WaitFor(Function() Renriren.Controls.AppGlobals.LastMessage = "Init read failure"), serial)
-                Assert.False(DirectCast(main.ActivePage, DetectorsPro.pgConfiguration).ActiveConfigPage.Enabled)
+                Assert.False(page.ActiveConfigPage.Enabled)
                 sim.Connected = True
             Next
         End Using
